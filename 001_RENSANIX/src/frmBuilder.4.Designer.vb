@@ -1,0 +1,51 @@
+Partial Class frmBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PanelTypeTooBar As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnOpenPanelType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnSavePanelType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnPreviewPanelType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnuDeleteType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnuRefreshType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents pnlProperty As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents cboTypes As System.Windows.Forms.ComboBox
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents txtPanelTypeDescription As System.Windows.Forms.TextBox
+    Friend WithEvents C1DockingTab As C1.Win.C1Command.C1DockingTab
+    Friend WithEvents c1dtpPanelTypes As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents lstTypesList As System.Windows.Forms.ListBox
+    Friend WithEvents c1dtpProperties As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents lblProperties As System.Windows.Forms.Label
+    Friend WithEvents ElementPropertyGrid As System.Windows.Forms.PropertyGrid
+    Friend WithEvents PanelPropertyGrid As System.Windows.Forms.PropertyGrid
+    Friend WithEvents ToptrimPropertyGrid As System.Windows.Forms.PropertyGrid
+    Friend WithEvents pnlGroup As System.Windows.Forms.Panel
+    Friend WithEvents pnlDesign As System.Windows.Forms.Panel
+    Friend WithEvents lblPanelTypeName As System.Windows.Forms.Label
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents pnlType As System.Windows.Forms.Panel
+    Friend WithEvents pnlTopCap As System.Windows.Forms.Panel
+    Protected WithEvents mnuPopupPanel As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuCPanel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCatalogView_Panel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCRemoveTop As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCRemoveAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCClearAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCMatch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCProperties As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents picTopTrimOption As System.Windows.Forms.PictureBox
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents lblTopCap As System.Windows.Forms.Label
+    Friend WithEvents pnlSideLabel As System.Windows.Forms.Panel
+    Friend WithEvents lblOutside As System.Windows.Forms.Label
+    Friend WithEvents lblInside As System.Windows.Forms.Label
+    Public WithEvents OutsidePanelTwo As System.Windows.Forms.Panel
+    Friend WithEvents OutsideStackOnTwo As System.Windows.Forms.Label
+    Friend WithEvents OutsideStackOnThree As System.Windows.Forms.Label
+    Public WithEvents OutsidePanel_raceway As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuPN As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuGraphic As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOnTop As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStatusbar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuShowTip As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuPath As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOptions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSIFOptions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSIFTAG3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSIFTag4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSIFTag5SideLevel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSIFTag5Color As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPanelOptions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuRemoveTop As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRemoveAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuClearAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuMatch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuProperties As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer As System.Windows.Forms.Timer
+    Friend WithEvents pnlGroup As System.Windows.Forms.Panel
+    Friend WithEvents TabG_6 As System.Windows.Forms.RadioButton
+    Friend WithEvents Tab_Page6 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_Page5 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage_systemFrame As System.Windows.Forms.TabPage
+    Friend WithEvents Ex_SSBaseFrame_6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_SSBaseFrame_7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_SSBaseFrame_5 As System.Windows.Forms.PictureBox
+    Public WithEvents Label144 As System.Windows.Forms.Label
+    Public WithEvents Label146 As System.Windows.Forms.Label
+    Public WithEvents Label147 As System.Windows.Forms.Label
+    Public WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Ex_SSBaseFrame_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_SSBaseFrame_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_SSBaseFrame_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_SSBaseFrame_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_SSBaseFrame_2 As System.Windows.Forms.PictureBox
+    Public WithEvents _lblComm_20 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_17 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_18 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_19 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents OutsidePanel_2 As System.Windows.Forms.Panel
+    Friend WithEvents OutsideStackOn_2 As System.Windows.Forms.Label
+    Friend WithEvents OutsideStackOn_3 As System.Windows.Forms.Label
+    Public WithEvents InsidePanel_2 As System.Windows.Forms.Panel
+    Friend WithEvents InsideStackOn_3 As System.Windows.Forms.Label
+    Friend WithEvents InsideStackOn_2 As System.Windows.Forms.Label
+    Friend WithEvents OutsidePanel_0 As System.Windows.Forms.Panel
+    Friend WithEvents MarkOutside_3 As System.Windows.Forms.Label
+    Friend WithEvents MarkOutside_2 As System.Windows.Forms.Label
+    Friend WithEvents MarkOutside_1 As System.Windows.Forms.Label
+    Public WithEvents picHeightBox As System.Windows.Forms.Panel
+    Friend WithEvents lblNumberOfStack As System.Windows.Forms.Label
+    Public WithEvents lblStackHeight As System.Windows.Forms.Label
+    Public WithEvents lblBaseHeight As System.Windows.Forms.Label
+    Public WithEvents LabelStackHeight As System.Windows.Forms.Label
+    Public WithEvents LabelBaseHeight As System.Windows.Forms.Label
+    Public WithEvents lblTotalHeight As System.Windows.Forms.Label
+    Public WithEvents LabelTotalHeight As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Ex_SSBaseFrame_8 As System.Windows.Forms.PictureBox
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Ex_FBaseFrame8 As System.Windows.Forms.PictureBox
+    Public WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Ex_FBaseFrame6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_FBaseFrame7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_FBaseFrame5 As System.Windows.Forms.PictureBox
+    Public WithEvents Label19 As System.Windows.Forms.Label
+    Public WithEvents Label22 As System.Windows.Forms.Label
+    Public WithEvents Label23 As System.Windows.Forms.Label
+    Public WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Ex_FBaseFrame3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_FBaseFrame4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_FBaseFrame0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_FBaseFrame1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_FBaseFrame2 As System.Windows.Forms.PictureBox
+    Public WithEvents Label25 As System.Windows.Forms.Label
+    Public WithEvents Label26 As System.Windows.Forms.Label
+    Public WithEvents Label27 As System.Windows.Forms.Label
+    Public WithEvents Label28 As System.Windows.Forms.Label
+    Public WithEvents Label29 As System.Windows.Forms.Label
+    Public WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents TabG_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents Tab_Page0 As TabControl
+    Friend WithEvents TabPage_systemDoor As TabPage
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Ex_Door As PictureBox
+    Friend WithEvents TabPage_SlidingDoor As TabPage
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Ex_SlidingDoorR As PictureBox
+    Public WithEvents Label13 As System.Windows.Forms.Label
+End Class

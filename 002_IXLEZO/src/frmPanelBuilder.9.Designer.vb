@@ -1,0 +1,49 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Ex_SlidingDoorL As System.Windows.Forms.PictureBox
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents TabPage_RawFrame As System.Windows.Forms.TabPage
+    Public WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Ex_FHSFrame8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_RawFrame8 As System.Windows.Forms.PictureBox
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Ex_RawFrame6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_RawFrame7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_RawFrame5 As System.Windows.Forms.PictureBox
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Public WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Ex_RawFrame3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_RawFrame4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_RawFrame0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_RawFrame1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_RawFrame2 As System.Windows.Forms.PictureBox
+    Public WithEvents Label31 As System.Windows.Forms.Label
+    Public WithEvents Label32 As System.Windows.Forms.Label
+    Public WithEvents Label33 As System.Windows.Forms.Label
+    Public WithEvents Label39 As System.Windows.Forms.Label
+    Public WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents TabPage_fullHeightDoor As System.Windows.Forms.TabPage
+    Friend WithEvents Ex_FullHeightDoor As System.Windows.Forms.PictureBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents SystemStracker As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Ex_Stacker1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_Stacker2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_Stacker3 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStackNumber_1 As System.Windows.Forms.Label
+    Friend WithEvents lblStackNumber_2 As System.Windows.Forms.Label
+    Friend WithEvents lblStackNumber_3 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents FillerStacker As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Ex_Stacker4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_Stacker5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_Stacker6 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStackNumber_4 As System.Windows.Forms.Label
+    Friend WithEvents lblStackNumber_5 As System.Windows.Forms.Label
+End Class
