@@ -269,6 +269,14 @@ Module mDeclare
     ''' </summary>
     Public cTile(44) As BRASADEX
     ''' <summary>
+    ''' The highest tile slot that holds a tile: 44 tiles are made, 0 to 43.
+    ''' </summary>
+    Public Const nMaxTiles As Integer = 43
+    ''' <summary>
+    ''' The number of option types a print page lists.
+    ''' </summary>
+    Public Const IntMaxONTypes As Integer = 9
+    ''' <summary>
     ''' The base frame sits at 0, with room for two stacker frames, which matches the stacker
     ''' check's limit of two.
     ''' </summary>

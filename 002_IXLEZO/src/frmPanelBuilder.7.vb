@@ -420,28 +420,24 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub SetPanelOptionLabel(ByVal I As Integer)
-        With mDeclare
             lblFramePN(I).Text = cPanel(I).PartNumber
             pnlDesign.Refresh()
-            .Insidepanel(0).Refresh()
-            .Outsidepanel(0).Refresh()
-        End With
+            mDeclare.Insidepanel(0).Refresh()
+            mDeclare.Outsidepanel(0).Refresh()
     End Sub
 
     Private Sub AssignTilePartnumber(ByVal cnt As Integer)
-        With mDeclare
             ' Only placed tiles get a caption. Depending on the setting it shows the part number
             ' or the tile type name.
-            If .cTile(cnt).Placed = True Then
+            If mDeclare.cTile(cnt).Placed = True Then
 
                 If boolViewPartNumber = True Then
-                    .cTile(cnt).Caption = .cTile(cnt).PartNumber
+                    mDeclare.cTile(cnt).Caption = mDeclare.cTile(cnt).PartNumber
                 Else
-                    .cTile(cnt).Caption = mTileInfo.ConvertTileType_TT_STR(.cTile(cnt).tType, BRASADEX.TileHeights.TH_0)
+                    mDeclare.cTile(cnt).Caption = mTileInfo.ConvertTileType_TT_STR(mDeclare.cTile(cnt).tType, BRASADEX.TileHeights.TH_0)
                 End If
-                .cTile(cnt).Refresh()
+                mDeclare.cTile(cnt).Refresh()
             End If
-        End With
     End Sub
 
 End Class

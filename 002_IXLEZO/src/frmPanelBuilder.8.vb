@@ -45,28 +45,28 @@ Partial Public Class frmPanelBuilder
         Select Case index
             Case 1, 4, 7, 11, 13
                 ' Limit 85 for indexes 1, 4, 7, 11 and 13.
-                If ConvertStrToInt(lblTotalHeight.Text) <= 85 Then
+                If cmm.ConvertStrToInt(lblTotalHeight.Text) <= 85 Then
                     Return True
                 Else
                     Return False
                 End If
             Case 2, 5, 8
                 ' Limit 79 for indexes 2, 5 and 8.
-                If ConvertStrToInt(lblTotalHeight.Text) <= 79 Then
+                If cmm.ConvertStrToInt(lblTotalHeight.Text) <= 79 Then
                     Return True
                 Else
                     Return False
                 End If
             Case 3, 6, 9
                 ' Limit 73 for indexes 3, 6 and 9.
-                If ConvertStrToInt(lblTotalHeight.Text) <= 73 Then
+                If cmm.ConvertStrToInt(lblTotalHeight.Text) <= 73 Then
                     Return True
                 Else
                     Return False
                 End If
             Case 10, 12
                 ' Limit 91 for indexes 10 and 12.
-                If ConvertStrToInt(lblTotalHeight.Text) <= 91 Then
+                If cmm.ConvertStrToInt(lblTotalHeight.Text) <= 91 Then
                     Return True
                 Else
                     Return False
@@ -418,7 +418,7 @@ Partial Public Class frmPanelBuilder
             ' The total is rebuilt from the label texts, not from the enums.
             ' CheckMaximumPanelHeight reads lblTotalHeight, so its result is only current after
             ' this line runs.
-            lblTotalHeight.Text = ConvertStrToInt(lblStackHeight.Text) + ConvertStrToInt(lblBaseHeight.Text)
+            lblTotalHeight.Text = cmm.ConvertStrToInt(lblStackHeight.Text) + cmm.ConvertStrToInt(lblBaseHeight.Text)
             cPanel(0).pHeightTotal = ConvertPanelHeight_STR_PH(lblTotalHeight.Text)
             cboTypes.Text = lblTotalHeight.Text
 
