@@ -404,7 +404,7 @@ Partial Public Class frmPanelBuilder
                 ' read starts uncancelled.
                 If Cancel Then
                     Cancel = False
-                    IncompleteOptions_Panel(True, 0)
+                    IncompleteOptions_Panel(True, index)
                 End If
 
                 If cPanel(index).Complete Then

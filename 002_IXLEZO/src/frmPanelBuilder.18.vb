@@ -134,6 +134,8 @@ Partial Public Class frmPanelBuilder
         End If
         ' A tile left with no options turned on is marked incomplete.
         If cTile(IntcurrentTile).TileON_Counter <= 0 Then cTile(IntcurrentTile).Complete = False
+        ' A cancelled new tile is already cleared, so its Cancel is not left for the next frame.
+        Cancel = False
     End Sub
 
     Private Sub mnuCatalogView_Tile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCatalogView_Tile.Click

@@ -261,14 +261,13 @@ Module mReadCatalog
                         ReDim .sifData.ODs(GTCount, OptCount)
                         ReDim .sifData.OGs(GTCount, OptCount)
                         ReDim .sifData.OLs(GTCount, OptCount)
+                        .Complete = True
                         For nG = 1 To .GTable_Counter
                             .FrameON_Level(nG) = ONCounter(nG)
                             For n = 1 To .FrameON_Level(nG)
                                 .sifData.ONs(nG, n) = sG(nG, n)
                                 If (.sifData.ONs(nG, n) = "??" Or .sifData.ONs(nG, n) = "?") Then
                                     .Complete = False
-                                Else
-                                    .Complete = True
                                 End If
                                 .sifData.ODs(nG, n) = sO(nG, n)
                                 ' The options are joined with a trailing space, for example "A B
@@ -305,6 +304,7 @@ Module mReadCatalog
                     ReDim .sifData.ODs(GTCount, OptCount)
                     ReDim .sifData.OGs(GTCount, OptCount)
                     ReDim .sifData.OLs(GTCount, OptCount)
+                    .Complete = True
                     For nG = 1 To .GTable_Counter
                         .TileON_Level(nG) = ONCounter(nG)
                         For n = 1 To ONCounter(nG)
@@ -312,8 +312,6 @@ Module mReadCatalog
                             .sifData.ONs(nG, n) = sG(nG, n)
                             If (.sifData.ONs(nG, n) = "??" Or .sifData.ONs(nG, n) = "?") Then
                                 .Complete = False
-                            Else
-                                .Complete = True
                             End If
                             .sifData.ODs(nG, n) = sO(nG, n)
                             .sifData.OLs(nG, n) = sOL(nG, n)
