@@ -31,7 +31,7 @@ Partial Public Class frmPanelBuilder
             ElseIf mDeclare.cTile(Index).PanelLocation = PanelLocations.Outside Then
                 If Not StatusBar.Items(1).Text = "Outside" Then StatusBar.Items(1).Text = "Outside"
             End If
-            mDeclare.cTile(Index).Level = mTileInfo.CheckTileLevel(Index)
+            mDeclare.cTile(Index).Level = mTileInfo.CheckTileLevel(mDeclare.cTile(Index).Top)
             With StatusBar
                 .Items(2).Text = CStr(mDeclare.cTile(Index).Level)
                 ' IconGreen prevents reassigning the same image on every call. IconRed is cleared

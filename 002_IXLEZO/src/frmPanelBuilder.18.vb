@@ -253,7 +253,7 @@ Partial Public Class frmPanelBuilder
         UpdatePanelOptionMenu()
     End Sub
 
-    Private Sub mnuOptions_DropDownOpening(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuOptions_DropDownOpening(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOptions.DropDownOpening
         UpdatePanelOptionMenu()
     End Sub
 

@@ -675,6 +675,7 @@ Partial Class frmPanelBuilder
         Me.Controls.Add(Me.pnlGroup)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.Name = "frmPanelBuilder"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -247,7 +247,9 @@ Partial Public Class frmPanelBuilder
 
         t = cTile(Index)
 
-        If TileLocation = DragButton.PBDragButton.PanelLocations.Insidepanel Then
+        ' Full-height tiles come as Left and Right: left is the outside face, drawn on the left, and
+        ' right the inside face.
+        If TileLocation = DragButton.PBDragButton.PanelLocations.Insidepanel Or TileLocation = DragButton.PBDragButton.PanelLocations.Right Then
             ' Level 0 means there is no valid slot. The tile stays where it is and is not marked
             ' placed.
             Select Case t.Level
@@ -302,7 +304,7 @@ Partial Public Class frmPanelBuilder
                     t.Left = insidePanelLeft
                     t.Top = Tile_Level16
             End Select
-        ElseIf TileLocation = DragButton.PBDragButton.PanelLocations.Outsidepanel Then
+        ElseIf TileLocation = DragButton.PBDragButton.PanelLocations.Outsidepanel Or TileLocation = DragButton.PBDragButton.PanelLocations.Left Then
             Select Case t.Level
                 Case 0
                     Exit Sub

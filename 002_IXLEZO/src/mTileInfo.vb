@@ -413,10 +413,9 @@ Module mTileInfo
     ''' the midpoint of two neighbouring levels. With Tile_Level1 = 300 and Tile_Level2 = 250 the
     ''' boundary is 275, so a Top of 280 gives level 1.
     ''' </summary>
-    Public Function CheckTileLevel(ByVal Index As Short) As Short
-        Dim tTop, tBottom As Integer
-        tTop = cTile(Index).Top
-        tBottom = tTop + cTile(Index).Height
+    Public Function CheckTileLevel(ByVal tileTop As Integer) As Short
+        Dim tTop As Integer
+        tTop = tileTop
 
         ' / on integers yields a Double here, so a boundary can fall on .5 and the Integer Top is
         ' compared against it without rounding.

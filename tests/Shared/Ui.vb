@@ -1,30 +1,72 @@
 Imports System.Reflection
+Imports System.Runtime.ExceptionServices
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Drives the builders' windows from a test: a modal window is answered by steps run from a
-''' Windows Forms timer, and a form's private handlers are reached as its events would reach them.
+''' Drives the builders' windows from a test: the builder runs in its own modal loop, and the test's
+''' body runs inside it from a Windows Forms timer; dialogs and message boxes it opens are answered
+''' the same way. Events are raised on the form's controls as the user's clicks raise them.
 ''' </summary>
 Public Module Ui
+    ''' <summary>The text of each message box answered by AnswerMessage, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly Pending As New List(Of Timer)
+
     ''' <summary>
-    ''' Starts a timer that calls each step in turn, every 100 ms, until the step returns True;
-    ''' the steps run inside whatever modal loop is open. Call before the modal call.
+    ''' Calls launch, which opens a builder window of type T modally, runs body on that window once
+    ''' it is shown, and closes it (saying No to a prompt for saving). A failure in body is thrown
+    ''' when launch returns.
     ''' </summary>
-    Public Sub Answer(ParamArray steps As Func(Of Boolean)())
-        Dim i As Integer = 0
-        Dim started As Date = Now
+    Public Sub RunBuilder(Of T As Form)(launch As Action, body As Action(Of T))
+        Dim failure As Exception = Nothing
+        Dim ticks As Integer = 0, busy As Boolean = False, done As Boolean = False
+        Messages.Clear()
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
+                                   If busy OrElse done Then Exit Sub
+                                   Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                   If f Is Nothing OrElse Not f.Visible Then Exit Sub
+                                   ticks += 1
+                                   If ticks < 3 Then Exit Sub ' lets the Shown handlers end
+                                   busy = True
+                                   Try
+                                       body(f)
+                                   Catch ex As Exception
+                                       failure = ex
+                                   End Try
+                                   done = True
+                                   timer.Stop()
+                                   AnswerMessage("No")
+                                   f.Close()
+                               End Sub
+        timer.Start()
+        Try
+            launch()
+        Finally
+            timer.Dispose()
+            For Each p As Timer In Pending.ToList()
+                p.Dispose()
+            Next
+            Pending.Clear()
+        End Try
+        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Starts a timer that calls each step in turn, every 100 ms, until the step returns True; the
+    ''' steps run inside whatever modal loop is open. Call before the modal call.
+    ''' </summary>
+    Public Sub Answer(ParamArray steps As Func(Of Boolean)())
+        Dim i As Integer = 0, busy As Boolean = False
+        Dim timer As New Timer With {.Interval = 100}
+        Pending.Add(timer)
+        AddHandler timer.Tick, Sub()
+                                   If busy Then Exit Sub
                                    If i >= steps.Length Then timer.Stop() : Exit Sub
-                                   If (Now - started).TotalSeconds > 60 Then
-                                       timer.Stop()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                           f.Close()
-                                       Next
-                                       Exit Sub
-                                   End If
+                                   busy = True
                                    If steps(i)() Then i += 1
+                                   busy = False
                                End Sub
         timer.Start()
     End Sub
@@ -34,17 +76,71 @@ Public Module Ui
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
     End Function
 
-    ''' <summary>Calls a form's private handler (or any private method) by name.</summary>
+    ''' <summary>When a visible form of type T opens (a dialog), calls act on it once.</summary>
+    Public Sub Later(Of T As Form)(act As Action(Of T))
+        Dim timer As New Timer With {.Interval = 100}
+        Pending.Add(timer)
+        AddHandler timer.Tick, Sub()
+                                   Dim f As T = Application.OpenForms.OfType(Of T)().LastOrDefault(Function(x) x.Visible)
+                                   If f Is Nothing Then Exit Sub
+                                   timer.Stop()
+                                   Pending.Remove(timer)
+                                   act(f)
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>When a message box opens, keeps its text in Messages and clicks its button named answer.</summary>
+    Public Sub AnswerMessage(answer As String)
+        Dim t As New Timer With {.Interval = 100}
+        Pending.Add(t)
+        AddHandler t.Tick, Sub()
+                               Dim box As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.GetType().Name = "MessageBoxForm")
+                               If box Is Nothing Then Exit Sub
+                               t.Stop()
+                               Pending.Remove(t)
+                               Messages.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
+                               box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer).PerformClick()
+                           End Sub
+        t.Start()
+    End Sub
+
+    ''' <summary>Raises an event on a control as Windows Forms does (OnMouseDown, OnClick, ...).</summary>
+    Public Sub Raise(target As Object, onEvent As String, e As EventArgs)
+        Invoke(target, onEvent, e)
+    End Sub
+
+    ''' <summary>Moves the pointer to a screen point and waits until the form knows it is there.</summary>
+    Public Sub MovePointer(screen As Point)
+        Cursor.Position = screen
+        Dim until As Date = Now.AddSeconds(2)
+        While Control.MousePosition <> screen AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    Public Function Mouse(x As Integer, y As Integer, Optional button As MouseButtons = MouseButtons.Left) As MouseEventArgs
+        Return New MouseEventArgs(button, 1, x, y, 0)
+    End Function
+
+    ''' <summary>Calls a private method (a handler) of the target by name.</summary>
     Public Function Invoke(target As Object, name As String, ParamArray args As Object()) As Object
-        Dim m As MethodInfo = target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Static)
+        Dim m As MethodInfo = Nothing
+        Dim t As Type = target.GetType()
+        While m Is Nothing AndAlso t IsNot Nothing
+            m = t.GetMethods(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.DeclaredOnly).FirstOrDefault(Function(x) x.Name = name AndAlso x.GetParameters().Length = args.Length)
+            t = t.BaseType
+        End While
         Try
             Return m.Invoke(target, args)
         Catch ex As TargetInvocationException
-            Throw ex.InnerException
+            ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+            Return Nothing
         End Try
     End Function
 
-    ''' <summary>A private field of the form, such as a control.</summary>
+    ''' <summary>A private field of the form, such as a control or a flag.</summary>
     Public Function Field(Of T)(target As Object, name As String) As T
         Dim f As FieldInfo = target.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase)
         If f IsNot Nothing Then Return CType(f.GetValue(target), T)
@@ -59,7 +155,7 @@ Public Module Ui
         Return p
     End Function
 
-    ''' <summary>Writes the host's keys for a builder, as the example host does.</summary>
+    ''' <summary>Writes the host's keys for a builder into a new INI, as the example host does.</summary>
     Public Sub WriteHostKeys(builder As String, project As String, catalog As String)
         Dim c As New PBComm.cComm
         Dim ini As String = c.iniPath(builder)
