@@ -78,6 +78,7 @@ End Class
 ''' time the grid asks.
 ''' </summary>
 Public Class cPanelFrameProperty
+    Inherits PBComm.cPanelType
 
 	Private x As Integer
 
@@ -86,6 +87,7 @@ Public Class cPanelFrameProperty
     Private _t4 As String
 
     Public Sub New(ByVal sT4 As String, ByVal index As Integer)
+        MyBase.New(sT4)
 
 		_t4 = sT4
 

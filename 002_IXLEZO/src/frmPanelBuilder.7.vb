@@ -312,9 +312,9 @@ Partial Public Class frmPanelBuilder
         boolViewTips = My.Settings.ViewTips
         ShowTips()
 
-        sifOption_Color(My.Settings.Tag5IsColor)
+        sifOption_Color(cmm.ConvertStrToBool(cmm.INI_Read("Options", "TAG 5 Is Color", strPathINI, CStr(My.Settings.Tag5IsColor))))
 
-        bool_TAG4 = My.Settings.Tag4
+        bool_TAG4 = cmm.ConvertStrToBool(cmm.INI_Read("Options", "TAG 4", strPathINI, CStr(My.Settings.Tag4)))
         mnuSIFTag4.Checked = bool_TAG4
 
         boolCatalogView = My.Settings.CatalogView

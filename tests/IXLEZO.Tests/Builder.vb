@@ -2,8 +2,8 @@ Imports IXLEZO
 
 ''' <summary>Starts IXLEZO as its host does, on a new project, and reaches into the open form.</summary>
 Public Module Builder
-    Public Sub Run(body As Action(Of frmPanelBuilder), Optional project As String = Nothing)
-        WriteHostKeys("IXLEZO", If(project, NewProject()), "OBMEVEX")
+    Public Sub Run(body As Action(Of frmPanelBuilder), Optional project As String = Nothing, Optional freshIni As Boolean = True)
+        WriteHostKeys("IXLEZO", If(project, NewProject()), "OBMEVEX", freshIni)
         RunBuilder(Of frmPanelBuilder)(Sub() Call New cPBCNU().LaunchPanelBuilder(False, False, "1.0"), body)
     End Sub
 
@@ -30,6 +30,11 @@ Public Module Builder
             Raise(tile, "OnMouseMove", Mouse(10, 5))
         Next
         Raise(tile, "OnMouseUp", Mouse(10, 5))
+    End Sub
+
+    ''' <summary>Clicks a button of the main toolbar, which the form handles in ItemClicked.</summary>
+    Public Sub ToolbarClick(f As frmPanelBuilder, button As String)
+        Raise(Field(Of ToolStrip)(f, "MnuToolBar"), "OnItemClicked", New ToolStripItemClickedEventArgs(Field(Of ToolStripItem)(f, button)))
     End Sub
 
     ''' <summary>The form point of a tile's top left at a level of the outside (or inside) face.</summary>

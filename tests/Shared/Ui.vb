@@ -90,6 +90,56 @@ Public Module Ui
         timer.Start()
     End Sub
 
+    ''' <summary>When a visible window titled title opens (a dialog built in code), calls act on it once.</summary>
+    Public Sub LaterDialog(title As String, act As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 100}
+        Pending.Add(timer)
+        AddHandler timer.Tick, Sub()
+                                   Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.Text = title)
+                                   If f Is Nothing Then Exit Sub
+                                   timer.Stop()
+                                   Pending.Remove(timer)
+                                   act(f)
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Clicks the button of a dialog whose name or text is given.</summary>
+    Public Sub ClickButton(dialog As Form, nameOrText As String)
+        Dim all As New List(Of Control)
+        Dim walk As Action(Of Control) = Sub(c)
+                                              all.Add(c)
+                                              For Each child As Control In c.Controls
+                                                  walk(child)
+                                              Next
+                                          End Sub
+        walk(dialog)
+        all.OfType(Of Button)().First(Function(b) b.Name = nameOrText OrElse b.Text.Replace("&", "") = nameOrText).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Sets a property through a property grid as a user's edit does, raising the grid's
+    ''' PropertyValueChanged.
+    ''' </summary>
+    Public Sub EditInGrid(grid As PropertyGrid, name As String, value As Object)
+        Dim root As GridItem = grid.SelectedGridItem
+        While root.Parent IsNot Nothing
+            root = root.Parent
+        End While
+        Dim items As New List(Of GridItem)
+        Dim walk As Action(Of GridItem) = Sub(g)
+                                               items.Add(g)
+                                               For Each child As GridItem In g.GridItems
+                                                   walk(child)
+                                               Next
+                                           End Sub
+        walk(root)
+        Dim item As GridItem = items.First(Function(g) g.PropertyDescriptor IsNot Nothing AndAlso g.PropertyDescriptor.Name = name)
+        Dim old As Object = item.Value
+        item.PropertyDescriptor.SetValue(grid.SelectedObject, value)
+        Raise(grid, "OnPropertyValueChanged", New PropertyValueChangedEventArgs(item, old))
+    End Sub
+
     ''' <summary>When a message box opens, keeps its text in Messages and clicks its button named answer.</summary>
     Public Sub AnswerMessage(answer As String)
         Dim t As New Timer With {.Interval = 100}
@@ -155,11 +205,14 @@ Public Module Ui
         Return p
     End Function
 
-    ''' <summary>Writes the host's keys for a builder into a new INI, as the example host does.</summary>
-    Public Sub WriteHostKeys(builder As String, project As String, catalog As String)
+    ''' <summary>
+    ''' Writes the host's keys for a builder into its INI, as the example host does; into a new INI
+    ''' unless the builder's own keys are to be kept.
+    ''' </summary>
+    Public Sub WriteHostKeys(builder As String, project As String, catalog As String, Optional freshIni As Boolean = True)
         Dim c As New PBComm.cComm
         Dim ini As String = c.iniPath(builder)
-        If File.Exists(ini) Then File.Delete(ini)
+        If freshIni AndAlso File.Exists(ini) Then File.Delete(ini)
         c.INI_Write(builder, "Project Path", project, ini)
         c.INI_Write(builder, "Project Name", Path.GetFileName(project), ini)
         c.INI_Write(builder, "SIF Path", Path.Combine(project, "SIF"), ini)
