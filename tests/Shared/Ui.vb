@@ -78,24 +78,19 @@ Public Module Ui
 
     ''' <summary>When a visible form of type T opens (a dialog), calls act on it once.</summary>
     Public Sub Later(Of T As Form)(act As Action(Of T))
-        Dim timer As New Timer With {.Interval = 100}
-        Pending.Add(timer)
-        AddHandler timer.Tick, Sub()
-                                   Dim f As T = Application.OpenForms.OfType(Of T)().LastOrDefault(Function(x) x.Visible)
-                                   If f Is Nothing Then Exit Sub
-                                   timer.Stop()
-                                   Pending.Remove(timer)
-                                   act(f)
-                               End Sub
-        timer.Start()
+        WhenOpen(Function(x) TypeOf x Is T, Sub(f) act(CType(f, T)))
     End Sub
 
     ''' <summary>When a visible window titled title opens (a dialog built in code), calls act on it once.</summary>
     Public Sub LaterDialog(title As String, act As Action(Of Form))
+        WhenOpen(Function(x) x.Text = title, act)
+    End Sub
+
+    Private Sub WhenOpen(match As Func(Of Form, Boolean), act As Action(Of Form))
         Dim timer As New Timer With {.Interval = 100}
         Pending.Add(timer)
         AddHandler timer.Tick, Sub()
-                                   Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.Text = title)
+                                   Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso match(x))
                                    If f Is Nothing Then Exit Sub
                                    timer.Stop()
                                    Pending.Remove(timer)
@@ -142,17 +137,11 @@ Public Module Ui
 
     ''' <summary>When a message box opens, keeps its text in Messages and clicks its button named answer.</summary>
     Public Sub AnswerMessage(answer As String)
-        Dim t As New Timer With {.Interval = 100}
-        Pending.Add(t)
-        AddHandler t.Tick, Sub()
-                               Dim box As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.GetType().Name = "MessageBoxForm")
-                               If box Is Nothing Then Exit Sub
-                               t.Stop()
-                               Pending.Remove(t)
-                               Messages.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
-                               box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer).PerformClick()
-                           End Sub
-        t.Start()
+        WhenOpen(Function(x) x.GetType().Name = "MessageBoxForm",
+                 Sub(box)
+                     Messages.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
+                     ClickButton(box, answer)
+                 End Sub)
     End Sub
 
     ''' <summary>Raises an event on a control as Windows Forms does (OnMouseDown, OnClick, ...).</summary>
