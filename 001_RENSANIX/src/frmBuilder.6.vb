@@ -15,7 +15,7 @@ Partial Public Class frmBuilder
         Dim oldtype As cCAPPanel.PanelTypes
         Dim oldheight As cCAPPanel.PanelHeights
 
-        index = ConvertStrToInt(CType(sender, PictureBox).Tag) '0 - top cap panel
+        index = CommComponent.ConvertStrToInt(CType(sender, PictureBox).Tag) '0 - top cap panel
         oldtype = mDeclare.cPanel(0).Type
         oldheight = mDeclare.cPanel(0).pHeight
 
@@ -73,7 +73,7 @@ Partial Public Class frmBuilder
         Dim oldtype As cCAPPanel.PanelTypes
         Dim oldheight As cCAPPanel.PanelHeights
 
-		index = ConvertStrToInt(CType(sender, PictureBox).Tag) '0 - top cap panel
+		index = CommComponent.ConvertStrToInt(CType(sender, PictureBox).Tag) '0 - top cap panel
 		oldtype = mDeclare.cPanel(0).Type
 		oldheight = mDeclare.cPanel(0).pHeight
 
@@ -184,7 +184,7 @@ Partial Public Class frmBuilder
         Dim oldtype As cCAPPanel.PanelTypes
         Dim oldheight As cCAPPanel.PanelHeights
 
-		index = ConvertStrToInt(CType(sender, PictureBox).Tag) '0 - top cap panel
+		index = CommComponent.ConvertStrToInt(CType(sender, PictureBox).Tag) '0 - top cap panel
 		oldtype = mDeclare.cPanel(0).Type
 		oldheight = mDeclare.cPanel(0).pHeight
 
@@ -239,7 +239,7 @@ Partial Public Class frmBuilder
         Dim oldtype As cCAPPanel.PanelTypes
         Dim oldheight As cCAPPanel.PanelHeights
 
-		index = ConvertStrToInt(CType(sender, PictureBox).Tag) '0 - top cap panel
+		index = CommComponent.ConvertStrToInt(CType(sender, PictureBox).Tag) '0 - top cap panel
 		oldtype = mDeclare.cPanel(0).Type
 		oldheight = mDeclare.cPanel(0).pHeight
 
@@ -689,7 +689,7 @@ Partial Public Class frmBuilder
             lblStackHeight.Text = mDeclare.cPanel(0).Find_TotalHeight_StackOnsSTR
             ' The total is the numeric sum of the stack-on and base labels, converted back into a
             ' PanelHeights value for pHeightTotal.
-            lblTotalHeight.Text = CStr(ConvertStrToInt(lblStackHeight.Text) + ConvertStrToInt(lblBaseHeight.Text))
+            lblTotalHeight.Text = CStr(CommComponent.ConvertStrToInt(lblStackHeight.Text) + CommComponent.ConvertStrToInt(lblBaseHeight.Text))
             mDeclare.cPanel(0).pHeightTotal = mPanelInfo.ConvertPanelHeight_STR_PH(lblTotalHeight.Text)
             cboTypes.Text = lblTotalHeight.Text
 

@@ -30,29 +30,29 @@ Partial Public Class frmBuilder
         If cPanel(PanelIndex).Type = cCAPPanel.PanelTypes.Glass_Stacker Then
             Select Case cPanel(PanelIndex).pHeight
                 Case cCAPPanel.PanelHeights.PH_8
-                    lblStackNumber_0.Text = ConvertStrToInt(lblStackNumber_0.Text) - 1
+                    lblStackNumber_0.Text = CommComponent.ConvertStrToInt(lblStackNumber_0.Text) - 1
                     Ex_AddFrame_0.Image = My.Resources.StackG16
                 Case cCAPPanel.PanelHeights.PH_16
-                    lblStackNumber_1.Text = ConvertStrToInt(lblStackNumber_1.Text) - 1
+                    lblStackNumber_1.Text = CommComponent.ConvertStrToInt(lblStackNumber_1.Text) - 1
                     Ex_AddFrame_1.Image = My.Resources.StackG16
                 Case cCAPPanel.PanelHeights.PH_24
-                    lblStackNumber_2.Text = ConvertStrToInt(lblStackNumber_2.Text) - 1
+                    lblStackNumber_2.Text = CommComponent.ConvertStrToInt(lblStackNumber_2.Text) - 1
                     Ex_AddFrame_2.Image = My.Resources.StackG24
             End Select
 
         ElseIf cPanel(PanelIndex).Type = cCAPPanel.PanelTypes.Stacker Then
             Select Case cPanel(PanelIndex).pHeight
                 Case cCAPPanel.PanelHeights.PH_8
-                    lblStackNumber_3.Text = ConvertStrToInt(lblStackNumber_3.Text) - 1
+                    lblStackNumber_3.Text = CommComponent.ConvertStrToInt(lblStackNumber_3.Text) - 1
                     Ex_AddFrame_3.Image = My.Resources.Stack8
                 Case cCAPPanel.PanelHeights.PH_16
-                    lblStackNumber_4.Text = ConvertStrToInt(lblStackNumber_4.Text) - 1
+                    lblStackNumber_4.Text = CommComponent.ConvertStrToInt(lblStackNumber_4.Text) - 1
                     Ex_AddFrame_4.Image = My.Resources.Stack16
 
             End Select
 
         ElseIf cPanel(PanelIndex).Type = cCAPPanel.PanelTypes.Screen Then
-            lblStackNumber_5.Text = ConvertStrToInt(lblStackNumber_5.Text) - 1
+            lblStackNumber_5.Text = CommComponent.ConvertStrToInt(lblStackNumber_5.Text) - 1
             Ex_AddFrame_5.Image = My.Resources.StackG8
             ' Taking off a screen or screen-channel frame puts the base panel back to the
             ' full-frame top cap. SetTopcap below then applies it.
@@ -61,10 +61,10 @@ Partial Public Class frmBuilder
         ElseIf cPanel(PanelIndex).Type = cCAPPanel.PanelTypes.ScreenChanel Then
             Select Case cPanel(PanelIndex).pHeight
                 Case cCAPPanel.PanelHeights.PH_8
-                    lblStackNumber_6.Text = ConvertStrToInt(lblStackNumber_6.Text) - 1
+                    lblStackNumber_6.Text = CommComponent.ConvertStrToInt(lblStackNumber_6.Text) - 1
                     Ex_AddFrame_6.Image = My.Resources.StackGSC
                 Case cCAPPanel.PanelHeights.PH_16
-                    lblStackNumber_7.Text = ConvertStrToInt(lblStackNumber_7.Text) - 1
+                    lblStackNumber_7.Text = CommComponent.ConvertStrToInt(lblStackNumber_7.Text) - 1
                     Ex_AddFrame_7.Image = My.Resources.StackGSC16
 
             End Select
@@ -718,7 +718,7 @@ Partial Public Class frmBuilder
 
         ' Tag holds the page index as text. Both the checked and the unchecked event arrive here,
         ' so the flat style is switched on and off.
-        TabIndex = ConvertStrToInt(CStr(CType(sender, RadioButton).Tag))
+        TabIndex = CommComponent.ConvertStrToInt(CStr(CType(sender, RadioButton).Tag))
         With Pages(TabIndex)
             If .Checked = True Then
                 .FlatStyle = FlatStyle.Flat

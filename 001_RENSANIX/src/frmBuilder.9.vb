@@ -72,7 +72,7 @@ Partial Public Class frmBuilder
 
 #Region "Mouse Key Down"
     Private Sub OutsidePanel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
-        OutsidePanel_0.MouseDown, OutsidePanel_1.MouseDown, OutsidePanel_2.MouseDown
+        InsidePanelRaceway.MouseDown, OutsidePanel_1.MouseDown, OutsidePanelTwo.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Call InsertTile(DragButton.PBDragButton.PanelLocations.OutSide)
         End If
@@ -82,7 +82,7 @@ Partial Public Class frmBuilder
 #Region "Mouse Position"
 
     Private Sub OutsidePanel_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
-        OutsidePanel_0.MouseMove, OutsidePanel_1.MouseMove, OutsidePanel_2.MouseMove
+        InsidePanelRaceway.MouseMove, OutsidePanel_1.MouseMove, OutsidePanelTwo.MouseMove
         selectedPanelIndex = CommComponent.ConvertStrToInt(CType(sender, Panel).Tag)
 
         If Not Captured Then

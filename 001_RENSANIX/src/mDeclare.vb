@@ -34,6 +34,10 @@ Module mDeclare
     ''' Twenty entries, indices 0 to 19.
     ''' </summary>
     Public cTile(19) As CAPPAD
+    ''' <summary>
+    ''' The number of tile slots, 0 to 19.
+    ''' </summary>
+    Public Const MAXTILES As Integer = 20
     Public Captured As Boolean
     Public Outsidepanel(2), Insidepanel(2) As Windows.Forms.Panel
     Public boolViewPartNumber As Boolean

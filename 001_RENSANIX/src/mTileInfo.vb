@@ -21,7 +21,7 @@ Module mTileInfo
         Dim i As Short
 
         For i = 0 To mDeclare.MAXTILES - 1
-            If mDeclare.cTile.Item(i).Placed = False Then
+            If mDeclare.cTile(i).Placed = False Then
                 FindAvailableTileIndex = i
                 Exit Function
             End If
