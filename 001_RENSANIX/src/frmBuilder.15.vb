@@ -401,7 +401,7 @@ Partial Public Class frmBuilder
         End If
     End Sub
 
-    Private Sub mnuTileToDefault_Click(sender As Object, e As EventArgs)
+    Private Sub mnuTileToDefault_Click(sender As Object, e As EventArgs) Handles mnuTileToDefault.Click
         ' The ACAD colour is derived from the same colour so the tile's two colour values stay in
         ' step.
         cTile(IntcurrentTile).ButtonColor = picStatusBarColor.BackColor
@@ -409,7 +409,7 @@ Partial Public Class frmBuilder
 
     End Sub
 
-    Private Sub mnuDefaultToTile_Click(sender As Object, e As EventArgs)
+    Private Sub mnuDefaultToTile_Click(sender As Object, e As EventArgs) Handles mnuDefaultToTile.Click
         picStatusBarColor.BackColor = cTile(IntcurrentTile).ButtonColor
         ' Saved to settings so the default fabric colour survives a restart.
         My.Settings.FabricColor = picStatusBarColor.BackColor

@@ -274,7 +274,7 @@ Partial Public Class frmBuilder
         End If
     End Sub
 
-    Private Sub mnuCatalogView_Tile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuCatalogView_Tile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCatalogView_Tile.Click
         Call GetTileCatalogView()
 
         ' Suppresses the grid's selection events while the tile grid is shown and refreshed.

@@ -190,7 +190,7 @@ Partial Public Class frmBuilder
         End If
     End Function
 
-    Private Sub Timer_Tick(sender As Object, e As System.EventArgs)
+    Private Sub Timer_Tick(sender As Object, e As System.EventArgs) Handles Timer.Tick
         If Not PanelBuilderClosed Then
             Timer.Enabled = True
             If Not PMRegistered Then
@@ -453,7 +453,7 @@ Partial Public Class frmBuilder
 
     End Sub
 
-    Private Sub Ex_AddFrame_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Ex_AddFrame_5.MouseDown, Ex_AddFrame_0.MouseDown, Ex_AddFrame_3.MouseDown, Ex_AddFrame_6.MouseDown, Ex_AddFrame_7.MouseDown
+    Private Sub Ex_AddFrame_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Ex_AddFrame_5.MouseDown, Ex_AddFrame_0.MouseDown, Ex_AddFrame_3.MouseDown, Ex_AddFrame_6.MouseDown, Ex_AddFrame_7.MouseDown, Ex_AddFrame_1.MouseDown, Ex_AddFrame_2.MouseDown, Ex_AddFrame_4.MouseDown
 
         ' Stack_Ok is computed while the pointer moves over the picture, so a click acts on the
         ' result of the last hover check.
@@ -499,11 +499,11 @@ Partial Public Class frmBuilder
         SetStackOnLabel()
     End Sub
 
-    Private Sub Ex_AddFrame_MouseLeave(sender As Object, e As System.EventArgs) Handles Ex_AddFrame_5.MouseLeave, Ex_AddFrame_0.MouseLeave, Ex_AddFrame_3.MouseLeave, Ex_AddFrame_6.MouseLeave, Ex_AddFrame_7.MouseLeave
+    Private Sub Ex_AddFrame_MouseLeave(sender As Object, e As System.EventArgs) Handles Ex_AddFrame_5.MouseLeave, Ex_AddFrame_0.MouseLeave, Ex_AddFrame_3.MouseLeave, Ex_AddFrame_6.MouseLeave, Ex_AddFrame_7.MouseLeave, Ex_AddFrame_1.MouseLeave, Ex_AddFrame_2.MouseLeave, Ex_AddFrame_4.MouseLeave
         Status_Text_Icon("", Nothing)
     End Sub
 
-    Private Sub Ex_AddFrame_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Ex_AddFrame_5.MouseMove, Ex_AddFrame_0.MouseMove, Ex_AddFrame_3.MouseMove, Ex_AddFrame_6.MouseMove, Ex_AddFrame_7.MouseMove
+    Private Sub Ex_AddFrame_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Ex_AddFrame_5.MouseMove, Ex_AddFrame_0.MouseMove, Ex_AddFrame_3.MouseMove, Ex_AddFrame_6.MouseMove, Ex_AddFrame_7.MouseMove, Ex_AddFrame_1.MouseMove, Ex_AddFrame_2.MouseMove, Ex_AddFrame_4.MouseMove
         Dim stText As String = ""
         Dim Index As Integer = CommComponent.ConvertStrToInt(CStr(CType(sender, PictureBox).Tag))
 
@@ -597,7 +597,8 @@ Partial Public Class frmBuilder
 
 #End Region
 
-    Private Sub Ex_SPBaseFrame_1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Ex_SPBaseFrame_1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
+        Ex_SPBaseFrame_1.MouseDown, Ex_SPBaseFrame_2.MouseDown, Ex_SPBaseFrame_3.MouseDown, Ex_SPBaseFrame_4.MouseDown
         Dim Index As Integer = CommComponent.ConvertStrToInt(CStr(CType(sender, PictureBox).Tag))
         ' The old type and height are kept so they can be restored if the option window sets
         ' Cancel.

@@ -9,7 +9,8 @@ Partial Public Class frmBuilder
     Inherits System.Windows.Forms.Form
 
 #Region "BaseFrames"
-	Private Sub Ex_PSBaseFrame_0_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub Ex_PSBaseFrame_0_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
+        Ex_PSBaseFrame_0.MouseDown, Ex_PSBaseFrame_1.MouseDown, Ex_PSBaseFrame_2.MouseDown, Ex_PSBaseFrame_3.MouseDown, Ex_PSBaseFrame_4.MouseDown
 
 		Dim index As Integer
         Dim oldtype As cCAPPanel.PanelTypes
@@ -68,7 +69,8 @@ Partial Public Class frmBuilder
         End If
 
     End Sub
-	Private Sub Ex_PPBaseFrame_1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub Ex_PPBaseFrame_1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
+        Ex_PPBaseFrame_1.MouseDown, Ex_PPBaseFrame_2.MouseDown, Ex_PPBaseFrame_3.MouseDown, Ex_PPBaseFrame_4.MouseDown
 		Dim index As Integer
         Dim oldtype As cCAPPanel.PanelTypes
         Dim oldheight As cCAPPanel.PanelHeights
@@ -179,7 +181,8 @@ Partial Public Class frmBuilder
 
     End Function
 
-    Private Sub Ex_HBaseFrame_0_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Ex_HBaseFrame_0_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
+        Ex_HBaseFrame_0.MouseDown, Ex_HBaseFrame_1.MouseDown, Ex_HBaseFrame_2.MouseDown, Ex_HBaseFrame_3.MouseDown, Ex_HBaseFrame_4.MouseDown
 		Dim index As Integer
         Dim oldtype As cCAPPanel.PanelTypes
         Dim oldheight As cCAPPanel.PanelHeights
@@ -233,7 +236,8 @@ Partial Public Class frmBuilder
 
 	End Sub
 
-    Private Sub Ex_SSBaseFrame_0_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Ex_SSBaseFrame_0_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
+        Ex_SSBaseFrame_0.MouseDown, Ex_SSBaseFrame_1.MouseDown, Ex_SSBaseFrame_2.MouseDown, Ex_SSBaseFrame_3.MouseDown, Ex_SSBaseFrame_4.MouseDown
 
 		Dim index As Integer
         Dim oldtype As cCAPPanel.PanelTypes
@@ -288,12 +292,22 @@ Partial Public Class frmBuilder
 
 
     End Sub
-	Private Sub Ex_BaseFrame_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub Ex_BaseFrame_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+        Ex_SSBaseFrame_0.MouseLeave, Ex_SSBaseFrame_1.MouseLeave, Ex_SSBaseFrame_2.MouseLeave, Ex_SSBaseFrame_3.MouseLeave, Ex_SSBaseFrame_4.MouseLeave, _
+        Ex_SPBaseFrame_1.MouseLeave, Ex_SPBaseFrame_2.MouseLeave, Ex_SPBaseFrame_3.MouseLeave, Ex_SPBaseFrame_4.MouseLeave, _
+        Ex_PSBaseFrame_0.MouseLeave, Ex_PSBaseFrame_1.MouseLeave, Ex_PSBaseFrame_2.MouseLeave, Ex_PSBaseFrame_3.MouseLeave, Ex_PSBaseFrame_4.MouseLeave, _
+        Ex_PPBaseFrame_1.MouseLeave, Ex_PPBaseFrame_2.MouseLeave, Ex_PPBaseFrame_3.MouseLeave, Ex_PPBaseFrame_4.MouseLeave, _
+        Ex_HBaseFrame_0.MouseLeave, Ex_HBaseFrame_1.MouseLeave, Ex_HBaseFrame_2.MouseLeave, Ex_HBaseFrame_3.MouseLeave, Ex_HBaseFrame_4.MouseLeave
 		CType(sender, Control).Cursor = Cursors.Default
 		Status_Text_Icon("", Nothing)
     End Sub
 
-	Private Sub Ex_BaseFrame_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub Ex_BaseFrame_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
+        Ex_SSBaseFrame_0.MouseMove, Ex_SSBaseFrame_1.MouseMove, Ex_SSBaseFrame_2.MouseMove, Ex_SSBaseFrame_3.MouseMove, Ex_SSBaseFrame_4.MouseMove, _
+        Ex_SPBaseFrame_1.MouseMove, Ex_SPBaseFrame_2.MouseMove, Ex_SPBaseFrame_3.MouseMove, Ex_SPBaseFrame_4.MouseMove, _
+        Ex_PSBaseFrame_0.MouseMove, Ex_PSBaseFrame_1.MouseMove, Ex_PSBaseFrame_2.MouseMove, Ex_PSBaseFrame_3.MouseMove, Ex_PSBaseFrame_4.MouseMove, _
+        Ex_PPBaseFrame_1.MouseMove, Ex_PPBaseFrame_2.MouseMove, Ex_PPBaseFrame_3.MouseMove, Ex_PPBaseFrame_4.MouseMove, _
+        Ex_HBaseFrame_0.MouseMove, Ex_HBaseFrame_1.MouseMove, Ex_HBaseFrame_2.MouseMove, Ex_HBaseFrame_3.MouseMove, Ex_HBaseFrame_4.MouseMove
 		CType(sender, Control).Cursor = Cursors.Hand
 		Status_Text_Icon("Click to select a base frame.", Nothing)
 

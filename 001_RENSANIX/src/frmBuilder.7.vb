@@ -760,12 +760,12 @@ Handles TabG_0.MouseMove, TabG_1.MouseMove, TabG_2.MouseMove, TabG_3.MouseMove, 
 
         End If
     End Sub
-    Private Sub PanelOptions_Click(sender As Object, e As System.EventArgs)
+    Private Sub PanelOptions_Click(sender As Object, e As System.EventArgs) Handles PanelOptions1.Click
         ShowPanelOption()
         ' Cancel is reset after each dialog so the next opening starts clear.
         If Cancel = True Then Cancel = False
     End Sub
-    Private Sub PanelOptions_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub PanelOptions_MouseLeave(sender As Object, e As System.EventArgs) Handles PanelOptions1.MouseLeave
         CType(sender, Control).Cursor = Cursors.Default
         CType(sender, PictureBox).Image = My.Resources.Page_Corner1
         CType(sender, PictureBox).Height = 16
@@ -773,7 +773,7 @@ Handles TabG_0.MouseMove, TabG_1.MouseMove, TabG_2.MouseMove, TabG_3.MouseMove, 
         Status_Text_Icon("")
 
     End Sub
-    Private Sub PanelOptions_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PanelOptions_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelOptions1.MouseMove
         CType(sender, PictureBox).Image = My.Resources.Page_Corner2
         ' On hover the corner grows from 16 to 31 pixels high and moves left from 265 to 190.
         ' MouseLeave puts back exactly those values.

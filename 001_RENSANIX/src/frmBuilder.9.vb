@@ -489,11 +489,11 @@ Partial Public Class frmBuilder
         Call UpdateFrameProperty(selectedPanelIndex)
     End Sub
 
-    Private Sub mnuDeleteTile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuDeleteTile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDeleteTile.Click
         Call ClearTile(IntcurrentTile)
     End Sub
 
-    Private Sub mnuTileProperties_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuTileProperties_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTileProperties.Click
         Call UpdatePadProperty(IntcurrentTile)
     End Sub
 
@@ -509,7 +509,7 @@ Partial Public Class frmBuilder
     ''' Dispatch depends on each toolbar item's Tag text; "Status" maps to the "StatusBar" menu
     ''' action. Errors in this handler are skipped silently.
     ''' </summary>
-    Private Sub MnuToolBar_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub MnuToolBar_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MnuToolBar.ItemClicked
         On Error Resume Next
         Select Case e.ClickedItem.Tag.ToString
             Case "New"
@@ -616,7 +616,7 @@ Partial Public Class frmBuilder
         End If
     End Sub
 
-    Private Sub mnuEditColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuEditColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEditColor.Click
         Call EditTileColor(cTile(IntcurrentTile).ButtonColor, True)
         ' newProperty is True only while these property window calls run.
         newProperty = True
@@ -717,7 +717,7 @@ Partial Public Class frmBuilder
         Call DoPrint()
     End Sub
 
-    Private Sub mnuInsertTile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuInsertTile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInsertTile.Click
         Call CaptureTile(IntcurrentTile)
     End Sub
 
