@@ -15,6 +15,7 @@ Module Host
         Dim catalog As String
         Select Case builder
             Case "IXLEZO" : catalog = "OBMEVEX"
+            Case "RENSANIX" : catalog = "CAP"
             Case Else
                 Console.Error.WriteLine("unknown builder: " & args(0))
                 Return 2
@@ -34,6 +35,7 @@ Module Host
         Application.EnableVisualStyles()
         Select Case builder
             Case "IXLEZO" : Call New IXLEZO.cPBCNU().LaunchPanelBuilder(False, False, HostVersion)
+            Case "RENSANIX" : Call New RENSANIX.cPBCAP().LaunchPanelBuilder(False, False, HostVersion)
         End Select
         Return 0
     End Function
