@@ -45,7 +45,7 @@ Partial Public Class frmPanelBuilder
             Save_SIF(strTheSIFFiles_Dir)
             Save_MSB(strThe3DSym_Dir & "\" & strPanelTypeName & ".msb")
 
-            Call SavePanelBMP(strTheSIFFiles_Dir & "\" & strPanelTypeName)
+            Call SavePanelBMP(IO.Path.Combine(strTheSIFFiles_Dir, strPanelTypeName))
 
             Dim ThisFile As String = strPanelTypeName & ".pty"
 

@@ -109,7 +109,8 @@ Module mPanelInfo
 		End Select
 	End Function
 	''' <summary>
-	''' Matching ignores case. The numeric codes "2" and "1" are accepted as well as the words.
+	''' Matching ignores case. The numeric codes are accepted as well as the words: "2" and "1",
+	''' and the codes of Left and Right, the sides of full-height tiles.
 	''' </summary>
 	Function ConvertLocation_STR_PL(ByVal PanelLocation As String) As DragButton.PBDragButton.PanelLocations
 
@@ -118,6 +119,10 @@ Module mPanelInfo
 				Return DragButton.PBDragButton.PanelLocations.Inside
 			Case "OUTSIDE", "1"
 				Return DragButton.PBDragButton.PanelLocations.Outside
+			Case "LEFT", CStr(DragButton.PBDragButton.PanelLocations.Left)
+				Return DragButton.PBDragButton.PanelLocations.Left
+			Case "RIGHT", CStr(DragButton.PBDragButton.PanelLocations.Right)
+				Return DragButton.PBDragButton.PanelLocations.Right
 			Case Else
 				Return DragButton.PBDragButton.PanelLocations.None
 		End Select

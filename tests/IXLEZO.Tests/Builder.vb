@@ -32,9 +32,9 @@ Public Module Builder
         Raise(tile, "OnMouseUp", Mouse(10, 5))
     End Sub
 
-    ''' <summary>Clicks a button of the main toolbar, which the form handles in ItemClicked.</summary>
-    Public Sub ToolbarClick(f As frmPanelBuilder, button As String)
-        Raise(Field(Of ToolStrip)(f, "MnuToolBar"), "OnItemClicked", New ToolStripItemClickedEventArgs(Field(Of ToolStripItem)(f, button)))
+    ''' <summary>Clicks a button of a toolbar (the main one unless named), which the form handles in ItemClicked.</summary>
+    Public Sub ToolbarClick(f As frmPanelBuilder, button As String, Optional toolbar As String = "MnuToolBar")
+        Raise(Field(Of ToolStrip)(f, toolbar), "OnItemClicked", New ToolStripItemClickedEventArgs(Field(Of ToolStripItem)(f, button)))
     End Sub
 
     ''' <summary>The form point of a tile's top left at a level of the outside (or inside) face.</summary>

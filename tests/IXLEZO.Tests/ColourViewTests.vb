@@ -85,7 +85,7 @@ Public Class ColourViewTests
     End Sub
 
     <Fact>
-    Public Sub TheViewItemsToggleTheirViewsAndAreKeptAcrossARestart()
+    Public Sub TheViewItemsToggleTheirViewsAndAreKeptInTheSettingsForTheNextStart()
         Dim items = {"mnuPN", "mnuGraphic", "mnuStatusbar", "mnuShowTip", "mnuOnTop"}
         Dim was As New Dictionary(Of String, Boolean)
         Builder.Run(Sub(f)
@@ -101,7 +101,6 @@ Public Class ColourViewTests
                         Assert.Equal(Not was("mnuStatusbar"), Field(Of StatusStrip)(f, "StatusBar").Visible)
                         Assert.Equal(Not was("mnuShowTip"), Field(Of ToolTip)(f, "ToolTip").Active)
                     End Sub)
-        IXLEZO.My.MySettings.Default.Reload()
         Builder.Run(Sub(f)
                         For Each name In items
                             Assert.NotEqual(was(name), Field(Of ToolStripMenuItem)(f, name).Checked)

@@ -41,9 +41,24 @@ Public Module Ui
                                    f.Close()
                                End Sub
         timer.Start()
+        ' A message box that no step answers within 5 seconds is taken as a failure and closed, so
+        ' that a test never waits forever.
+        Dim unanswered As New List(Of String)
+        Dim seen As New Dictionary(Of Form, Integer)
+        Dim watchdog As New Timer With {.Interval = 500}
+        AddHandler watchdog.Tick, Sub()
+                                      For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.GetType().Name = "MessageBoxForm").ToList()
+                                          seen(box) = If(seen.ContainsKey(box), seen(box), 0) + 1
+                                          If seen(box) < 10 Then Continue For
+                                          unanswered.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
+                                          box.Controls.OfType(Of Button)().Last().PerformClick()
+                                      Next
+                                  End Sub
+        watchdog.Start()
         Try
             launch()
         Finally
+            watchdog.Dispose()
             timer.Dispose()
             For Each p As Timer In Pending.ToList()
                 p.Dispose()
@@ -51,6 +66,7 @@ Public Module Ui
             Pending.Clear()
         End Try
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+        If unanswered.Count > 0 Then Throw New Xunit.Sdk.XunitException("Unanswered message: " & String.Join(" | ", unanswered))
     End Sub
 
     ''' <summary>
