@@ -27,7 +27,7 @@ Partial Public Class frmPanelBuilder
 
 
             'Replace existing file with same Name
-            If boolReplaceExistFile = True Then
+            If cmm.ReplaceExistingFile = True Then
                 ' Widths 12 to 60 in steps of 6, skipping 54.
                 For N As Integer = 12 To 60 Step 6
                     If Not N = 54 Then
