@@ -19,8 +19,11 @@ End Class
 ''' <summary>Pictures of controls as they are drawn on screen.</summary>
 Public Class cCaptureScreen
     Public Function GetFormImage(ByVal c As Control) As Bitmap
+        ' Taken from the screen: Mono's DrawToBitmap leaves out the child controls (frames, tiles).
         Dim bmp As New Bitmap(Math.Max(1, c.Width), Math.Max(1, c.Height))
-        c.DrawToBitmap(bmp, New Rectangle(0, 0, bmp.Width, bmp.Height))
+        Using g As Graphics = Graphics.FromImage(bmp)
+            g.CopyFromScreen(c.PointToScreen(Point.Empty), Point.Empty, bmp.Size)
+        End Using
         Return bmp
     End Function
 End Class
