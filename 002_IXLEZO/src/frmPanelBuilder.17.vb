@@ -315,6 +315,9 @@ Partial Public Class frmPanelBuilder
         Visible = False
 
         ShowPrintPreview(SelectedListIndex)
+        ' A form hidden in ShowDialog ends its dialog once this handler returns: answer messages
+        ' here until Timer_Tick has shown it again.
+        Do Until Visible : Application.DoEvents() : Threading.Thread.Sleep(10) : Loop
         SelectedListIndex = 0
     End Sub
 
