@@ -355,6 +355,9 @@ Partial Public Class frmBuilder
         CommComponent.INI_Write("Print", "PrintClosed", "False", strPathINI)
         Me.Visible = False
         ShowPrintPreview(SelectedListIndex)
+        ' A form hidden in ShowDialog ends its dialog once this handler returns: answer messages
+        ' here until Timer_Tick has shown it again.
+        Do Until Visible : Application.DoEvents() : Threading.Thread.Sleep(10) : Loop
         ' Reset so the next print or preview must set the count again.
         SelectedListIndex = 0
     End Sub
