@@ -7,21 +7,12 @@ Imports PBPrint
 ''' message box.
 ''' </summary>
 Public Class PrintTests
-    Private builderHidden As Boolean
-
     <Fact>
     Public Sub PreviewLaysOutTheSavedTypeAndShowsTheBuilderAgain()
         Builder.Run(Sub(f)
                         Click(f, "Ex_SSBaseFrame_4")
-                        Answering(f, Sub() Invoke(f, "SaveFiles"))
-                        Dim doc As cPanelTypeDocument = Answering(f, Sub() Invoke(f, "DoPrintPreview"))
-                        Assert.True(builderHidden)
-                        Assert.True(f.Visible)
-                        Assert.Equal("True", New PBComm.cComm().INI_Read("Print", "PrintClosed", mDeclare.strPathINI))
-
-                        Dim p As cPreviewPage = Assert.Single(doc.Pages)
-                        Assert.Equal("61", p.TypeName)
-                        Assert.Equal(Field(Of Panel)(f, "pnlDesign").Size, p.Picture.Size)
+                        Dim doc As cPanelTypeDocument = PreviewSaved(f, "61", mDeclare.strPathINI)
+                        Dim p As cPreviewPage = doc.Pages(0)
                         Assert.Equal({mDeclare.cPanel(0).PartNumber, " ", "??", "INCOMPLETE OPTIONS", ""}, Assert.Single(p.Options))
                         Assert.Equal(2, p.Legend.Count)
                         Assert.StartsWith(mDeclare.ColorText(1) & "=Color1", p.Legend(0))
@@ -74,44 +65,39 @@ Public Class PrintTests
                         Invoke(f, "DoPrint")
                         Assert.Equal({"37.pty", "61.pty"}, listed)
                         Assert.Equal(-1, mDeclare.SelectedListIndex)
-                        Assert.Equal("False", New PBComm.cComm().INI_Read("Print", "PrintClosed", mDeclare.strPathINI))
+                        Assert.Equal("False", PrintClosed(mDeclare.strPathINI))
 
                         LaterDialog("Print Panel Types", Sub(d)
                                                              Types(d).SetItemChecked(1, True)
                                                              ClickButton(d, "btnPrint")
                                                          End Sub)
-                        Dim doc As cPanelTypeDocument = Answering(f, Sub() Invoke(f, "DoPrint"))
-                        Assert.Equal({"61"}, doc.Pages.Select(Function(p) p.TypeName))
+                        Dim shown = Answering(f, Sub() Invoke(f, "DoPrint"))
+                        Assert.Equal({"61"}, shown.Document.Pages.Select(Function(p) p.TypeName))
                         Assert.True(f.Visible)
                     End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The labels come as the builders join them: a ";" entry a type, in it "left|right" comma
+    ''' lists of texts and of their tops. (Neither builder hands any yet: the tile locations their
+    ''' labels are picked by are never set.)
+    ''' </summary>
+    <Fact>
+    Public Sub PreviewPutsEachTypesLabelsBesideItsPicture()
+        Dim options As PBComm.cPanelBuilder.PanelOptionPreviewType() = {Nothing, Nothing}
+        Dim ini As String = Path.GetTempFileName(), shown As Boolean
+        Dim pages As List(Of cPreviewPage) = Answering(Nothing, Sub() shown = New cPanelTypePreview().LoadPrintPreview(
+            {New Bitmap(10, 10), New Bitmap(10, 10)}, "|;40,70|10", "|;FB1,MARKBD|FB2", {"C:\P\A.pty", "C:\P\B.pty"}, New String(1, 1) {}, 760,
+            Nothing, New String(1, 2) {}, 9, 2, {"", ""}, options, Nothing, ini, False, 530)).Document.Pages
+        Assert.True(shown)
+        Assert.Equal({"A", "B"}, pages.Select(Function(p) p.TypeName))
+        Assert.Empty(pages(0).Labels)
+        Assert.Equal({("FB1", 40, False), ("MARKBD", 70, False), ("FB2", 10, True)},
+                     pages(1).Labels.Select(Function(l) (l.Text, l.Top, l.RightColumn)))
+        Assert.Equal("True", PrintClosed(ini))
+    End Sub
+
     Private Shared Function Types(pick As Form) As CheckedListBox
         Return CType(pick.Controls("lstTypes"), CheckedListBox)
-    End Function
-
-    ''' <summary>
-    ''' Runs act while a timer says OK to its message boxes (Save_SIF's error while the catalog's
-    ''' price lines are missing; the preview control's when there is no printer), and takes the
-    ''' document of the print preview it opens, noting whether the builder hid, and closes it.
-    ''' </summary>
-    Private Function Answering(f As frmPanelBuilder, act As Action) As cPanelTypeDocument
-        Dim doc As cPanelTypeDocument = Nothing
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(b) b.GetType().Name = "MessageBoxForm")
-                                   Dim preview As frmPanelTypePreview = OpenForm(Of frmPanelTypePreview)()
-                                   If box IsNot Nothing Then
-                                       ClickButton(box, "OK")
-                                   ElseIf preview IsNot Nothing AndAlso doc Is Nothing Then
-                                       doc = preview.Document
-                                       builderHidden = Not f.Visible
-                                       preview.Close()
-                                   End If
-                               End Sub
-            t.Start()
-            act()
-        End Using
-        Return doc
     End Function
 End Class

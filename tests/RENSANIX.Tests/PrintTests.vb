@@ -1,0 +1,48 @@
+Imports RENSANIX
+Imports PBPrint
+
+''' <summary>
+''' Preview and print of saved panel types, through the builder's own DoPrintPreview and DoPrint.
+''' The tests stop at the laid-out pages (see Printing.Answering).
+''' </summary>
+Public Class PrintTests
+    Private Shared Sub Run(body As Action(Of frmBuilder))
+        WriteHostKeys("RENSANIX", NewProject(), "CAP")
+        RunBuilder(Of frmBuilder)(Sub() Call New cPBCAP().LaunchPanelBuilder(False), body)
+    End Sub
+
+    ''' <summary>Clicks a base frame of the palette and says OK to its options (the cover).</summary>
+    Private Shared Sub PickFrame(f As frmBuilder, frame As String)
+        Later(Of frmPanelOptions)(Sub(o) ClickButton(o, "bntOK"))
+        Raise(Field(Of PictureBox)(f, frame), "OnMouseDown", Mouse(5, 5))
+    End Sub
+
+    <Fact>
+    Public Sub PreviewLaysOutTheSavedTypeAndShowsTheBuilderAgain()
+        Run(Sub(f)
+                PickFrame(f, "Ex_SSBaseFrame_1")
+                Dim p As cPreviewPage = PreviewSaved(f, "42", mDeclare.strPathINI).Pages(0)
+                Assert.Equal(mDeclare.cPanel(0).PartNumber, p.Options(0)(0))
+                Assert.Equal(2, p.Legend.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnsavedTypeIsRefusedAndNothingPickedPrintsNothing()
+        Run(Sub(f)
+                PickFrame(f, "Ex_SSBaseFrame_1")
+                AnswerMessage("OK")
+                Invoke(f, "DoPrintPreview")
+                AnswerMessage("OK")
+                Invoke(f, "DoPrint")
+                Assert.Equal({"To preview, You must save this panel type.", "To print, You must save this panel type."}, Messages)
+
+                Answering(f, Sub() Invoke(f, "SaveFiles"))
+                LaterDialog("Print Panel Types", Sub(d) ClickButton(d, "btnCancel"))
+                Invoke(f, "DoPrint")
+                Assert.Equal(-1, mDeclare.SelectedListIndex)
+                Assert.Equal("False", PrintClosed(mDeclare.strPathINI))
+                Assert.True(f.Visible)
+            End Sub)
+    End Sub
+End Class
