@@ -19,11 +19,34 @@ End Class
 ''' <summary>Pictures of controls as they are drawn on screen.</summary>
 Public Class cCaptureScreen
     Public Function GetFormImage(ByVal c As Control) As Bitmap
-        ' Taken from the screen: Mono's DrawToBitmap leaves out the child controls (frames, tiles).
         Dim bmp As New Bitmap(Math.Max(1, c.Width), Math.Max(1, c.Height))
-        Using g As Graphics = Graphics.FromImage(bmp)
-            g.CopyFromScreen(c.PointToScreen(Point.Empty), Point.Empty, bmp.Size)
+        Using g As Graphics = Graphics.FromImage(bmp), p As New Painter
+            p.PaintTree(g, c)
         End Using
         Return bmp
     End Function
+
+    ''' <summary>
+    ''' Paints a control and, in their places, its visible children (Mono's DrawToBitmap leaves out
+    ''' the children: the frames and tiles of a panel picture).
+    ''' </summary>
+    Private Class Painter
+        Inherits Control
+
+        Friend Sub PaintTree(ByVal g As Graphics, ByVal c As Control)
+            Dim e As New PaintEventArgs(g, New Rectangle(Point.Empty, c.Size))
+            InvokePaintBackground(c, e)
+            InvokePaint(c, e)
+            ' The first child is on top: it is painted last.
+            For i As Integer = c.Controls.Count - 1 To 0 Step -1
+                Dim child As Control = c.Controls(i)
+                If Not child.Visible Then Continue For
+                Dim state As Drawing2D.GraphicsState = g.Save()
+                g.TranslateTransform(child.Left, child.Top)
+                g.IntersectClip(New Rectangle(Point.Empty, child.Size))
+                PaintTree(g, child)
+                g.Restore(state)
+            Next
+        End Sub
+    End Class
 End Class
