@@ -84,17 +84,20 @@ Public Class PrintTests
     ''' </summary>
     <Fact>
     Public Sub PreviewPutsEachTypesLabelsBesideItsPicture()
-        Dim options As PBComm.cPanelBuilder.PanelOptionPreviewType() = {Nothing, Nothing}
-        Dim ini As String = Path.GetTempFileName(), shown As Boolean
-        Dim pages As List(Of cPreviewPage) = Answering(Nothing, Sub() shown = New cPanelTypePreview().LoadPrintPreview(
-            {New Bitmap(10, 10), New Bitmap(10, 10)}, "|;40,70|10", "|;FB1,MARKBD|FB2", {"C:\P\A.pty", "C:\P\B.pty"}, New String(1, 1) {}, 760,
-            Nothing, New String(1, 2) {}, 9, 2, {"", ""}, options, Nothing, ini, False, 530)).Document.Pages
-        Assert.True(shown)
-        Assert.Equal({"A", "B"}, pages.Select(Function(p) p.TypeName))
-        Assert.Empty(pages(0).Labels)
-        Assert.Equal({("FB1", 40, False), ("MARKBD", 70, False), ("FB2", 10, True)},
-                     pages(1).Labels.Select(Function(l) (l.Text, l.Top, l.RightColumn)))
-        Assert.Equal("True", PrintClosed(ini))
+        ' From inside a builder, as the builders open the preview.
+        Builder.Run(Sub(f)
+                        Dim options As PBComm.cPanelBuilder.PanelOptionPreviewType() = {Nothing, Nothing}
+                        Dim ini As String = Path.GetTempFileName(), shown As Boolean
+                        Dim pages As List(Of cPreviewPage) = Answering(Nothing, Sub() shown = New cPanelTypePreview().LoadPrintPreview(
+                            {New Bitmap(10, 10), New Bitmap(10, 10)}, "|;40,70|10", "|;FB1,MARKBD|FB2", {"C:\P\A.pty", "C:\P\B.pty"}, New String(1, 1) {}, 760,
+                            Nothing, New String(1, 2) {}, 9, 2, {"", ""}, options, Nothing, ini, False, 530)).Document.Pages
+                        Assert.True(shown)
+                        Assert.Equal({"A", "B"}, pages.Select(Function(p) p.TypeName))
+                        Assert.Empty(pages(0).Labels)
+                        Assert.Equal({("FB1", 40, False), ("MARKBD", 70, False), ("FB2", 10, True)},
+                                     pages(1).Labels.Select(Function(l) (l.Text, l.Top, l.RightColumn)))
+                        Assert.Equal("True", PrintClosed(ini))
+                    End Sub)
     End Sub
 
     Private Shared Function Types(pick As Form) As CheckedListBox
