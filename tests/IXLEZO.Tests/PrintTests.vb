@@ -3,8 +3,7 @@ Imports PBPrint
 
 ''' <summary>
 ''' Preview and print of saved panel types, through the builder's own DoPrintPreview and DoPrint.
-''' The tests stop at the laid-out pages: without a printer the preview control only says so in a
-''' message box.
+''' The tests stop at the laid-out pages (a printer is a device).
 ''' </summary>
 Public Class PrintTests
     <Fact>

@@ -3,7 +3,7 @@ Imports PBPrint
 
 ''' <summary>
 ''' Preview and print of saved panel types, through the builder's own DoPrintPreview and DoPrint.
-''' The tests stop at the laid-out pages (see Printing.Answering).
+''' The tests stop at the laid-out pages (a printer is a device).
 ''' </summary>
 Public Class PrintTests
     Private Shared Sub Run(body As Action(Of frmBuilder))

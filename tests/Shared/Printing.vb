@@ -4,18 +4,19 @@ Imports PBPrint
 Friend Module Printing
     ''' <summary>
     ''' Runs act while a timer says OK to its message boxes (Save_SIF's error while the catalog's
-    ''' price lines are missing; the preview control's when there is no printer), takes the document
-    ''' of the print preview it opens, and whether the builder (if any) had hidden then, and closes it.
+    ''' price lines are missing), takes the document of the print preview it opens, and whether the
+    ''' builder (if any) had hidden then, and closes it.
     ''' </summary>
     Friend Function Answering(builder As Form, act As Action) As (Document As cPanelTypeDocument, BuilderHidden As Boolean)
         Dim result As (Document As cPanelTypeDocument, BuilderHidden As Boolean) = (Nothing, False)
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
-                                   Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(b) b.GetType().Name = "MessageBoxForm")
+                                   ' A window counts once it shows (with its buttons), as Ui.WhenOpen has it.
+                                   Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(b) b.Visible AndAlso b.GetType().Name = "MessageBoxForm")
                                    Dim preview As frmPanelTypePreview = OpenForm(Of frmPanelTypePreview)()
                                    If box IsNot Nothing Then
                                        ClickButton(box, "OK")
-                                   ElseIf preview IsNot Nothing AndAlso result.Document Is Nothing Then
+                                   ElseIf preview IsNot Nothing AndAlso preview.Visible AndAlso result.Document Is Nothing Then
                                        result = (preview.Document, builder IsNot Nothing AndAlso Not builder.Visible)
                                        preview.Close()
                                    End If
