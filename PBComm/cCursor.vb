@@ -22,6 +22,25 @@ Public Class cCaptureScreen
         Dim bmp As New Bitmap(Math.Max(1, c.Width), Math.Max(1, c.Height))
         Using g As Graphics = Graphics.FromImage(bmp), p As New Painter
             p.PaintTree(g, c)
+            ' Controls of the form that lie in front of the control's own branch, such as the tiles
+            ' dragged onto a panel, are painted over it where they overlap it.
+            Dim form As Form = c.FindForm()
+            If form IsNot Nothing AndAlso form IsNot c Then
+                Dim branch As Control = c
+                While branch.Parent IsNot form
+                    branch = branch.Parent
+                End While
+                Dim origin As Point = form.PointToClient(c.PointToScreen(Point.Empty))
+                For i As Integer = form.Controls.IndexOf(branch) - 1 To 0 Step -1
+                    Dim front As Control = form.Controls(i)
+                    If Not front.Visible Then Continue For
+                    Dim state As Drawing2D.GraphicsState = g.Save()
+                    g.TranslateTransform(front.Left - origin.X, front.Top - origin.Y)
+                    g.IntersectClip(New Rectangle(Point.Empty, front.Size))
+                    p.PaintTree(g, front)
+                    g.Restore(state)
+                Next
+            End If
         End Using
         Return bmp
     End Function
