@@ -355,6 +355,9 @@ Partial Public Class frmBuilder
         CommComponent.INI_Write("Print", "PrintClosed", "False", strPathINI)
         Me.Visible = False
         ShowPrintPreview(SelectedListIndex)
+        ' A form hidden in ShowDialog ends its dialog once this handler returns: answer messages
+        ' here until Timer_Tick has shown it again.
+        Do Until Visible : Application.DoEvents() : Threading.Thread.Sleep(10) : Loop
         ' Reset so the next print or preview must set the count again.
         SelectedListIndex = 0
     End Sub
@@ -401,7 +404,7 @@ Partial Public Class frmBuilder
         End If
     End Sub
 
-    Private Sub mnuTileToDefault_Click(sender As Object, e As EventArgs)
+    Private Sub mnuTileToDefault_Click(sender As Object, e As EventArgs) Handles mnuTileToDefault.Click
         ' The ACAD colour is derived from the same colour so the tile's two colour values stay in
         ' step.
         cTile(IntcurrentTile).ButtonColor = picStatusBarColor.BackColor
@@ -409,7 +412,7 @@ Partial Public Class frmBuilder
 
     End Sub
 
-    Private Sub mnuDefaultToTile_Click(sender As Object, e As EventArgs)
+    Private Sub mnuDefaultToTile_Click(sender As Object, e As EventArgs) Handles mnuDefaultToTile.Click
         picStatusBarColor.BackColor = cTile(IntcurrentTile).ButtonColor
         ' Saved to settings so the default fabric colour survives a restart.
         My.Settings.FabricColor = picStatusBarColor.BackColor

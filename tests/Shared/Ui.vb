@@ -1,30 +1,88 @@
 Imports System.Reflection
+Imports System.Runtime.ExceptionServices
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Drives the builders' windows from a test: a modal window is answered by steps run from a
-''' Windows Forms timer, and a form's private handlers are reached as its events would reach them.
+''' Drives the builders' windows from a test: the builder runs in its own modal loop, and the test's
+''' body runs inside it from a Windows Forms timer; dialogs and message boxes it opens are answered
+''' the same way. Events are raised on the form's controls as the user's clicks raise them.
 ''' </summary>
 Public Module Ui
+    ''' <summary>The text of each message box answered by AnswerMessage, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly Pending As New List(Of Timer)
+
     ''' <summary>
-    ''' Starts a timer that calls each step in turn, every 100 ms, until the step returns True;
-    ''' the steps run inside whatever modal loop is open. Call before the modal call.
+    ''' Calls launch, which opens a builder window of type T modally, runs body on that window once
+    ''' it is shown, and closes it (saying No to a prompt for saving). A failure in body is thrown
+    ''' when launch returns.
     ''' </summary>
-    Public Sub Answer(ParamArray steps As Func(Of Boolean)())
-        Dim i As Integer = 0
-        Dim started As Date = Now
+    Public Sub RunBuilder(Of T As Form)(launch As Action, body As Action(Of T))
+        Dim failure As Exception = Nothing
+        Dim ticks As Integer = 0, busy As Boolean = False, done As Boolean = False
+        Messages.Clear()
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
+                                   If busy OrElse done Then Exit Sub
+                                   Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                   If f Is Nothing OrElse Not f.Visible Then Exit Sub
+                                   ticks += 1
+                                   If ticks < 3 Then Exit Sub ' lets the Shown handlers end
+                                   busy = True
+                                   Try
+                                       body(f)
+                                   Catch ex As Exception
+                                       failure = ex
+                                   End Try
+                                   done = True
+                                   timer.Stop()
+                                   AnswerMessage("No")
+                                   f.Close()
+                               End Sub
+        timer.Start()
+        ' A message box that no step answers within 5 seconds is taken as a failure and closed, so
+        ' that a test never waits forever.
+        Dim unanswered As New List(Of String)
+        Dim seen As New Dictionary(Of Form, Integer)
+        Dim watchdog As New Timer With {.Interval = 500}
+        AddHandler watchdog.Tick, Sub()
+                                      For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.GetType().Name = "MessageBoxForm").ToList()
+                                          seen(box) = If(seen.ContainsKey(box), seen(box), 0) + 1
+                                          If seen(box) < 10 Then Continue For
+                                          unanswered.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
+                                          box.Controls.OfType(Of Button)().Last().PerformClick()
+                                      Next
+                                  End Sub
+        watchdog.Start()
+        Try
+            launch()
+        Finally
+            watchdog.Dispose()
+            timer.Dispose()
+            For Each p As Timer In Pending.ToList()
+                p.Dispose()
+            Next
+            Pending.Clear()
+        End Try
+        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+        If unanswered.Count > 0 Then Throw New Xunit.Sdk.XunitException("Unanswered message: " & String.Join(" | ", unanswered))
+    End Sub
+
+    ''' <summary>
+    ''' Starts a timer that calls each step in turn, every 100 ms, until the step returns True; the
+    ''' steps run inside whatever modal loop is open. Call before the modal call.
+    ''' </summary>
+    Public Sub Answer(ParamArray steps As Func(Of Boolean)())
+        Dim i As Integer = 0, busy As Boolean = False
+        Dim timer As New Timer With {.Interval = 100}
+        Pending.Add(timer)
+        AddHandler timer.Tick, Sub()
+                                   If busy Then Exit Sub
                                    If i >= steps.Length Then timer.Stop() : Exit Sub
-                                   If (Now - started).TotalSeconds > 60 Then
-                                       timer.Stop()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                           f.Close()
-                                       Next
-                                       Exit Sub
-                                   End If
+                                   busy = True
                                    If steps(i)() Then i += 1
+                                   busy = False
                                End Sub
         timer.Start()
     End Sub
@@ -34,17 +92,110 @@ Public Module Ui
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
     End Function
 
-    ''' <summary>Calls a form's private handler (or any private method) by name.</summary>
+    ''' <summary>When a visible form of type T opens (a dialog), calls act on it once.</summary>
+    Public Sub Later(Of T As Form)(act As Action(Of T))
+        WhenOpen(Function(x) TypeOf x Is T, Sub(f) act(CType(f, T)))
+    End Sub
+
+    ''' <summary>When a visible window titled title opens (a dialog built in code), calls act on it once.</summary>
+    Public Sub LaterDialog(title As String, act As Action(Of Form))
+        WhenOpen(Function(x) x.Text = title, act)
+    End Sub
+
+    Private Sub WhenOpen(match As Func(Of Form, Boolean), act As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 100}
+        Pending.Add(timer)
+        AddHandler timer.Tick, Sub()
+                                   Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso match(x))
+                                   If f Is Nothing Then Exit Sub
+                                   timer.Stop()
+                                   Pending.Remove(timer)
+                                   act(f)
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Clicks the button of a dialog whose name or text is given.</summary>
+    Public Sub ClickButton(dialog As Form, nameOrText As String)
+        Dim all As New List(Of Control)
+        Dim walk As Action(Of Control) = Sub(c)
+                                              all.Add(c)
+                                              For Each child As Control In c.Controls
+                                                  walk(child)
+                                              Next
+                                          End Sub
+        walk(dialog)
+        all.OfType(Of Button)().First(Function(b) b.Name = nameOrText OrElse b.Text.Replace("&", "") = nameOrText).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Sets a property through a property grid as a user's edit does, raising the grid's
+    ''' PropertyValueChanged.
+    ''' </summary>
+    Public Sub EditInGrid(grid As PropertyGrid, name As String, value As Object)
+        Dim root As GridItem = grid.SelectedGridItem
+        While root.Parent IsNot Nothing
+            root = root.Parent
+        End While
+        Dim items As New List(Of GridItem)
+        Dim walk As Action(Of GridItem) = Sub(g)
+                                               items.Add(g)
+                                               For Each child As GridItem In g.GridItems
+                                                   walk(child)
+                                               Next
+                                           End Sub
+        walk(root)
+        Dim item As GridItem = items.First(Function(g) g.PropertyDescriptor IsNot Nothing AndAlso g.PropertyDescriptor.Name = name)
+        Dim old As Object = item.Value
+        item.PropertyDescriptor.SetValue(grid.SelectedObject, value)
+        Raise(grid, "OnPropertyValueChanged", New PropertyValueChangedEventArgs(item, old))
+    End Sub
+
+    ''' <summary>When a message box opens, keeps its text in Messages and clicks its button named answer.</summary>
+    Public Sub AnswerMessage(answer As String)
+        WhenOpen(Function(x) x.GetType().Name = "MessageBoxForm",
+                 Sub(box)
+                     Messages.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
+                     ClickButton(box, answer)
+                 End Sub)
+    End Sub
+
+    ''' <summary>Raises an event on a control as Windows Forms does (OnMouseDown, OnClick, ...).</summary>
+    Public Sub Raise(target As Object, onEvent As String, e As EventArgs)
+        Invoke(target, onEvent, e)
+    End Sub
+
+    ''' <summary>Moves the pointer to a screen point and waits until the form knows it is there.</summary>
+    Public Sub MovePointer(screen As Point)
+        Cursor.Position = screen
+        Dim until As Date = Now.AddSeconds(2)
+        While Control.MousePosition <> screen AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    Public Function Mouse(x As Integer, y As Integer, Optional button As MouseButtons = MouseButtons.Left) As MouseEventArgs
+        Return New MouseEventArgs(button, 1, x, y, 0)
+    End Function
+
+    ''' <summary>Calls a private method (a handler) of the target by name.</summary>
     Public Function Invoke(target As Object, name As String, ParamArray args As Object()) As Object
-        Dim m As MethodInfo = target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Static)
+        Dim m As MethodInfo = Nothing
+        Dim t As Type = target.GetType()
+        While m Is Nothing AndAlso t IsNot Nothing
+            m = t.GetMethods(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.DeclaredOnly).FirstOrDefault(Function(x) x.Name = name AndAlso x.GetParameters().Length = args.Length)
+            t = t.BaseType
+        End While
         Try
             Return m.Invoke(target, args)
         Catch ex As TargetInvocationException
-            Throw ex.InnerException
+            ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+            Return Nothing
         End Try
     End Function
 
-    ''' <summary>A private field of the form, such as a control.</summary>
+    ''' <summary>A private field of the form, such as a control or a flag.</summary>
     Public Function Field(Of T)(target As Object, name As String) As T
         Dim f As FieldInfo = target.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase)
         If f IsNot Nothing Then Return CType(f.GetValue(target), T)
@@ -59,11 +210,14 @@ Public Module Ui
         Return p
     End Function
 
-    ''' <summary>Writes the host's keys for a builder, as the example host does.</summary>
-    Public Sub WriteHostKeys(builder As String, project As String, catalog As String)
+    ''' <summary>
+    ''' Writes the host's keys for a builder into its INI, as the example host does; into a new INI
+    ''' unless the builder's own keys are to be kept.
+    ''' </summary>
+    Public Sub WriteHostKeys(builder As String, project As String, catalog As String, Optional freshIni As Boolean = True)
         Dim c As New PBComm.cComm
         Dim ini As String = c.iniPath(builder)
-        If File.Exists(ini) Then File.Delete(ini)
+        If freshIni AndAlso File.Exists(ini) Then File.Delete(ini)
         c.INI_Write(builder, "Project Path", project, ini)
         c.INI_Write(builder, "Project Name", Path.GetFileName(project), ini)
         c.INI_Write(builder, "SIF Path", Path.Combine(project, "SIF"), ini)
