@@ -4,6 +4,8 @@ Imports IXLEZO
 Public Module Builder
     Public Sub Run(body As Action(Of frmPanelBuilder), Optional project As String = Nothing, Optional freshIni As Boolean = True)
         WriteHostKeys("IXLEZO", If(project, NewProject()), "OBMEVEX", freshIni)
+        ' The settings a user keeps between starts begin at their defaults, unless kept on purpose.
+        If freshIni Then DefaultSettings(IXLEZO.My.MySettings.Default)
         RunBuilder(Of frmPanelBuilder)(Sub() Call New cPBCNU().LaunchPanelBuilder(False, False, "1.0"), body)
     End Sub
 

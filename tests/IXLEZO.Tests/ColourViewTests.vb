@@ -100,13 +100,15 @@ Public Class ColourViewTests
                         Assert.Equal(If(was("mnuPN"), "Acoustic", tile.PartNumber), tile.Caption)
                         Assert.Equal(Not was("mnuStatusbar"), Field(Of StatusStrip)(f, "StatusBar").Visible)
                         Assert.Equal(Not was("mnuShowTip"), Field(Of ToolTip)(f, "ToolTip").Active)
+                        ' The next start reopens the last type; this one was never saved.
+                        ToolbarClick(f, "btNew")
                     End Sub)
         Builder.Run(Sub(f)
                         For Each name In items
                             Assert.NotEqual(was(name), Field(Of ToolStripMenuItem)(f, name).Checked)
                             Menu(f, name).PerformClick()
                         Next
-                    End Sub)
+                    End Sub, freshIni:=False)
     End Sub
 
     <Fact>

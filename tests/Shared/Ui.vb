@@ -202,6 +202,14 @@ Public Module Ui
         Return CType(target.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase).GetValue(target), T)
     End Function
 
+    ''' <summary>Sets every user setting back to its default value and saves them.</summary>
+    Public Sub DefaultSettings(settings As Configuration.ApplicationSettingsBase)
+        For Each p As Configuration.SettingsProperty In settings.Properties
+            settings(p.Name) = ComponentModel.TypeDescriptor.GetConverter(p.PropertyType).ConvertFromInvariantString(CStr(p.DefaultValue))
+        Next
+        settings.Save()
+    End Sub
+
     ''' <summary>A fresh project folder with its SIF and 3DSym folders.</summary>
     Public Function NewProject() As String
         Dim p As String = Path.Combine(Path.GetTempPath(), "pbtest-" & Guid.NewGuid().ToString("N").Substring(0, 8))
