@@ -1,54 +1,35 @@
-Public Class FrameTests
-    ''' <summary>Presses the left button on a palette box, as a click does.</summary>
-    Private Shared Sub Press(f As Form, box As Control)
-        f.BeginInvoke(New Action(Sub() Invoke(box, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))))
-    End Sub
+Imports RENSANIX
+Imports RENSANIX.cCAPPanel
 
+Public Class FrameTests
     <Fact>
-    Public Sub BaseFrameFromPaletteGoesThroughPanelOptions()
-        WriteHostKeys("RENSANIX", NewProject(), "CAP")
-        Dim f As RENSANIX.frmBuilder = Nothing
-        Dim partNumber As String = Nothing, frameHeight As Integer, afterCancel As RENSANIX.cCAPPanel.PanelHeights
-        Answer(Function()
-                   f = OpenForm(Of RENSANIX.frmBuilder)()
-                   If f Is Nothing OrElse RENSANIX.mDeclare.cPanel(0) Is Nothing Then Return False
-                   Press(f, Field(Of PictureBox)(f, "Ex_SSBaseFrame_1"))
-                   Return True
-               End Function,
-               Function()
-                   ' The cover chosen here goes into the frame's part number.
-                   Dim o = OpenForm(Of RENSANIX.frmPanelOptions)()
-                   If o Is Nothing Then Return False
-                   Field(Of RadioButton)(o, "CC_twoCover").Checked = True
-                   Field(Of Button)(o, "bntOK").PerformClick()
-                   Return True
-               End Function,
-               Function()
-                   If OpenForm(Of RENSANIX.frmPanelOptions)() IsNot Nothing OrElse Not RENSANIX.mDeclare.Outsidepanel(0).Visible Then Return False
-                   partNumber = Field(Of Label)(f, "lblFrame0PN").Text
-                   frameHeight = RENSANIX.mDeclare.Outsidepanel(0).Height
-                   Press(f, Field(Of PictureBox)(f, "Ex_HBaseFrame_3"))
-                   Return True
-               End Function,
-               Function()
-                   Dim o = OpenForm(Of RENSANIX.frmPanelOptions)()
-                   If o Is Nothing Then Return False
-                   Field(Of Button)(o, "bntCancel").PerformClick()
-                   Return True
-               End Function,
-               Function()
-                   If OpenForm(Of RENSANIX.frmPanelOptions)() IsNot Nothing Then Return False
-                   afterCancel = RENSANIX.mDeclare.cPanel(0).pHeight
-                   RENSANIX.mDeclare.typeChanged = False
-                   f.Close()
-                   Return True
-               End Function)
-        Call New RENSANIX.cPBCAP().LaunchPanelBuilder(False)
-        Assert.Equal("C8FRxx42.S.CC", partNumber)
-        ' A 42'' base frame is drawn 3 pixels to the inch above its 6'' beltway: 36'' of tiles.
-        Assert.Equal(36 * 3, frameHeight)
-        ' Cancel in the options keeps the frame that was there.
-        Assert.Equal(RENSANIX.cCAPPanel.PanelHeights.PH_42, afterCancel)
-        Assert.False(RENSANIX.mDeclare.Cancel)
+    Public Sub EachKindOfBaseFrameIsDrawnThroughItsOptionsAndCancelKeepsTheOldFrame()
+        Dim kinds = {("Ex_SSBaseFrame_0", PanelTypes.Standard, BeltwayType.Standard, PanelHeights.PH_34),
+                     ("Ex_SPBaseFrame_2", PanelTypes.Standard, BeltwayType.Powered, PanelHeights.PH_50),
+                     ("Ex_PSBaseFrame_3", PanelTypes.Powered, BeltwayType.Standard, PanelHeights.PH_58),
+                     ("Ex_PPBaseFrame_4", PanelTypes.Powered, BeltwayType.Powered, PanelHeights.PH_66),
+                     ("Ex_HBaseFrame_1", PanelTypes.Hardwire, BeltwayType.Standard, PanelHeights.PH_42)}
+        Builder.Run(Sub(f)
+                        For Each k In kinds
+                            Base(f, k.Item1)
+                            Dim p As cCAPPanel = mDeclare.cPanel(0)
+                            Assert.Equal((k.Item2, k.Item3, k.Item4), (p.Type, p.Beltway, p.pHeight))
+                            Assert.True(p.Visible And mDeclare.Outsidepanel(0).Visible And mDeclare.Insidepanel(0).Visible, k.Item1)
+                            Assert.Equal(p.PartNumber, Field(Of Label)(f, "lblFrame0PN").Text)
+                            Assert.Equal(p.pHeightSTR, Field(Of Label)(f, "lblBaseHeight").Text)
+                        Next
+
+                        ' The cover chosen in the options goes into the part number.
+                        Base(f, "Ex_SSBaseFrame_1", "CC_twoCover")
+                        Assert.Equal("C8FRxx42.S.CC", Field(Of Label)(f, "lblFrame0PN").Text)
+                        ' A 42'' base frame is drawn 3 pixels to the inch above its 6'' beltway.
+                        Assert.Equal(36 * 3, mDeclare.Outsidepanel(0).Height)
+
+                        Later(Of frmPanelOptions)(Sub(o) ClickButton(o, "bntCancel"))
+                        Click(f, "Ex_HBaseFrame_3")
+                        Assert.Equal((PanelTypes.Standard, PanelHeights.PH_42), (mDeclare.cPanel(0).Type, mDeclare.cPanel(0).pHeight))
+                        Assert.Equal("C8FRxx42.S.CC", mDeclare.cPanel(0).PartNumber)
+                        Assert.False(mDeclare.Cancel)
+                    End Sub)
     End Sub
 End Class
