@@ -399,7 +399,7 @@ Partial Public Class frmBuilder
         End If
     End Sub
 
-    Private Sub mnuOptions_DropDownOpening(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub mnuOptions_DropDownOpening(ByVal sender As Object, ByVal e As EventArgs) Handles mnuOptions.DropDownOpening
         Call UpdatePanelOptionMenu()
     End Sub
 

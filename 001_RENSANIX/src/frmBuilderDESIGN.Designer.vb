@@ -144,6 +144,7 @@ Partial Class frmBuilder
         Me.Controls.Add(Me.mnuMain)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.Name = "frmBuilder"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
