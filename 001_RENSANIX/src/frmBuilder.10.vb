@@ -44,7 +44,7 @@ Partial Public Class frmBuilder
             'save as MSB file
             Call Save_MSB(mDeclare.strThe3DSym_Dir & "\" & mDeclare.strPanelTypeName & ".msb")
             'Create .BMP file
-            Call SavePanelBMP(mDeclare.strTheSIFFiles_Dir & "\" & mDeclare.strPanelTypeName)
+            Call SavePanelBMP(IO.Path.Combine(mDeclare.strTheSIFFiles_Dir, mDeclare.strPanelTypeName))
             'Add type name to list box
             Dim strTypeFile As String = mDeclare.strPanelTypeName & ".pty"
             Dim intItem As Integer

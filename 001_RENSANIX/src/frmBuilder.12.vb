@@ -106,6 +106,7 @@ Partial Public Class frmBuilder
                         ' Keys follow "<panel>_<location>_<level>_<field>"; location 2, level 3 of
                         ' the top trim gives "0_2_3_trON=". Both indexes start at 1.
                         PrintLine(1, 0 & "_" & locations & "_" & levels & "_trON=" & cPanel(0).TopTrimOption.ONs(locations, levels))
+                        PrintLine(1, 0 & "_" & locations & "_" & levels & "_trOD=" & cPanel(0).TopTrimOption.ODs(locations, levels))
                         PrintLine(1, 0 & "_" & locations & "_" & levels & "_trOG=" & cPanel(0).TopTrimOption.OGs(locations, levels))
                         PrintLine(1, 0 & "_" & locations & "_" & levels & "_trOL=" & cPanel(0).TopTrimOption.OLs(locations, levels))
                     Next

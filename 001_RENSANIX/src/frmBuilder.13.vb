@@ -93,7 +93,7 @@ Partial Public Class frmBuilder
         Dim strTag4 As String = ""
 
         Try
-            If boolReplaceExistFile Then
+            If CommComponent.ReplaceExistingFile Then
                 ' This pass walks all six widths, including those WidthOK rejects below. When
                 ' replacing, it deletes old files for every width, not only the widths written
                 ' again.
