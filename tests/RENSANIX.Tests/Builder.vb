@@ -4,6 +4,8 @@ Imports RENSANIX
 Public Module Builder
     Public Sub Run(body As Action(Of frmBuilder), Optional project As String = Nothing, Optional freshIni As Boolean = True)
         WriteHostKeys("RENSANIX", If(project, NewProject()), "CAP", freshIni)
+        ' The settings a user keeps between starts begin at their defaults, unless kept on purpose.
+        If freshIni Then DefaultSettings(RENSANIX.My.MySettings.Default)
         RunBuilder(Of frmBuilder)(Sub() Call New cPBCAP().LaunchPanelBuilder(False, False, "1.0"), body)
     End Sub
 

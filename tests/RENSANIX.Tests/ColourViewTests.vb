@@ -113,7 +113,7 @@ Public Class ColourViewTests
                             Assert.NotEqual(was(name), Field(Of ToolStripMenuItem)(f, name).Checked)
                             Menu(f, name).PerformClick()
                         Next
-                    End Sub)
+                    End Sub, freshIni:=False)
     End Sub
 
     <Fact>
