@@ -427,6 +427,8 @@ Partial Public Class frmBuilder
 
         ' The width passed is the first default width that WidthOK accepts.
         CatalogReader(index, cTile(index).PartNumber, w, isFrame, isToptrim, editOption)
+        ' A cancelled new tile is already cleared, so its Cancel is not left for the next frame.
+        Cancel = False
         AssignTileImage(index)
         cButton = Nothing
     End Sub

@@ -232,6 +232,7 @@ Module mReadCatalog
                     .TopTrimOptions = ""
                     .TopTrimOptiondescriptions = ""
 
+                    .TopTrimOptionComplete = True
                     For G = 1 To .TopTrim_Gtable_Counter
                         .TopTrimON_Level(G) = intONLevel(G)
                         ' This loop starts at 0, unlike the frame and tile loops, so any fields
@@ -242,8 +243,6 @@ Module mReadCatalog
                             ' IncompleteOptions_Panel also writes.
                             If .TopTrimOption.ONs(G, O) = "??" Or .TopTrimOption.ONs(G, O) = "?" Then
                                 .TopTrimOptionComplete = False
-                            Else
-                                .TopTrimOptionComplete = True
                             End If
                             .TopTrimOption.ODs(G, O) = strODs(G, O)
                             .TopTrimOption.OGs(G, O) = strOGs(G, O)
@@ -283,14 +282,13 @@ Module mReadCatalog
                         ReDim .sifData.OGs(GTableCounter, OptCounter)
                         ReDim .sifData.OLs(GTableCounter, OptCounter)
 
+                        .Complete = True
                         For G = 1 To .GTable_Counter
                             .FrameON_Level(G) = intONLevel(G)
                             For O = 1 To .FrameON_Level(G)
                                 .sifData.ONs(G, O) = strONs(G, O)
                                 If .sifData.ONs(G, O) = "??" Or .sifData.ONs(G, O) = "?" Then
                                     .Complete = False
-                                Else
-                                    .Complete = True
                                 End If
                                 .sifData.ODs(G, O) = strODs(G, O)
                                 ' Every option is appended, including empty ones, each followed by
@@ -330,6 +328,7 @@ Module mReadCatalog
                     ReDim .sifData.OGs(GTableCounter, OptCounter)
                     ReDim .sifData.OLs(GTableCounter, OptCounter)
 
+                    .Complete = True
                     For G = 1 To .GTable_Counter
                         .TileON_Level(G) = intONLevel(G)
                         For O = 1 To intONLevel(G)
@@ -337,8 +336,6 @@ Module mReadCatalog
                             .sifData.ONs(G, O) = strONs(G, O)
                             If .sifData.ONs(G, O) = "??" Or .sifData.ONs(G, O) = "?" Then
                                 .Complete = False
-                            Else
-                                .Complete = True
                             End If
                             ' Tag follows the last ".PF" or ".FF" option seen. Any other value
                             ' leaves Tag unchanged.
