@@ -5,49 +5,14 @@ Imports IXLEZO
 ''' whose answer is stored on the frame or tile.
 ''' </summary>
 Public Class CatalogTests
-    ''' <summary>
-    ''' When the catalog picker opens on part (xx for its width), picks an option in each group (its
-    ''' index, 0 for none) and presses OK, or Cancel; the choices as they were shown go to shown. A
-    ''' picker of another part is cancelled.
-    ''' </summary>
-    Private Shared Sub Pick(part As String, ok As Boolean, Optional choices As Integer() = Nothing, Optional shown As List(Of String) = Nothing)
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   Dim p As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.Name = "frmCatalogPicker")
-                                   If p Is Nothing Then Exit Sub
-                                   timer.Dispose()
-                                   ok = ok AndAlso p.Text Like "Catalog OBMEVEX: " & part.Replace("xx", "##")
-                                   For g As Integer = 0 To If(choices, {}).Length - 1
-                                       If shown IsNot Nothing Then shown.Add(p.Controls("cboGroup" & g).Text)
-                                       CType(p.Controls("cboGroup" & g), ComboBox).SelectedIndex = choices(g)
-                                   Next
-                                   ClickButton(p, If(ok, "btOK", "btCancel"))
-                               End Sub
-        timer.Start()
-    End Sub
-
-    ''' <summary>
-    ''' Turns Catalog View on, as the toolbar button does, but leaves the settings that every test
-    ''' run shares alone (a test stopped half way would leave it on for the others).
-    ''' </summary>
-    Private Shared Sub CatalogViewOn(f As frmPanelBuilder)
-        f.GetType().GetField("boolCatalogView", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(f, True)
-    End Sub
-
-    ''' <summary>The tooltip that hovering over an option icon shows.</summary>
-    Private Shared Function Tip(owner As Control, icon As Control) As String
-        Raise(icon, "OnMouseHover", EventArgs.Empty)
-        Return Field(Of ToolTip)(owner, "ToolTip").GetToolTip(icon)
-    End Function
-
     <Fact>
     Public Sub PlacingAFrameAndATileStoresTheChosenOptions()
         Dim project As String = NewProject()
         Builder.Run(Sub(f)
                         CatalogViewOn(f)
-                        Pick("FRxx14", True, {2, 2})
+                        Pick("OBMEVEX", "FRxx14", True, {2, 2})
                         Click(f, "Ex_SSBaseFrame_8")
-                        Pick("ATxx02", True, {2})
+                        Pick("OBMEVEX", "ATxx02", True, {2})
                         DragTile(f, "ex_Acoustic12", Slot(3))
 
                         Dim frame = mDeclare.cPanel(0)
@@ -75,7 +40,7 @@ Public Class CatalogTests
     Public Sub AGroupLeftUnchosenLeavesTheFrameIncomplete()
         Builder.Run(Sub(f)
                         CatalogViewOn(f)
-                        Pick("FRxx14", True, {0, 1})
+                        Pick("OBMEVEX", "FRxx14", True, {0, 1})
                         Click(f, "Ex_SSBaseFrame_8")
                         Assert.Equal("? GLS ", mDeclare.cPanel(0).FrameOptions)
                         Assert.False(mDeclare.cPanel(0).Complete)
@@ -87,15 +52,15 @@ Public Class CatalogTests
         Dim shown As New List(Of String)
         Builder.Run(Sub(f)
                         CatalogViewOn(f)
-                        Pick("FRxx14", True, {3, 1})
+                        Pick("OBMEVEX", "FRxx14", True, {3, 1})
                         Click(f, "Ex_SSBaseFrame_8")
-                        Pick("ATxx02", True, {3})
+                        Pick("OBMEVEX", "ATxx02", True, {3})
                         DragTile(f, "ex_Acoustic12", Slot(3))
-                        Pick("ATxx02", False)
+                        Pick("OBMEVEX", "ATxx02", False)
                         DragTile(f, "ex_Acoustic12", Slot(6))
                         Assert.Single(PlacedTiles())
 
-                        Pick("FRxx14", True, {3, 2}, shown)
+                        Pick("OBMEVEX", "FRxx14", True, {3, 2}, shown)
                         Field(Of ToolStripMenuItem)(f, "mnuCatalogView_Panel").PerformClick()
                         Assert.Equal({"FPB   Paint, black", "GLS   Standard glides"}, shown)
                         Assert.Equal("FPB GLA ", mDeclare.cPanel(0).FrameOptions)
@@ -104,7 +69,7 @@ Public Class CatalogTests
                         Dim tile = PlacedTiles().Single()
                         Raise(tile, "OnMouseDown", Mouse(5, 5, MouseButtons.Right))
                         shown.Clear()
-                        Pick("ATxx02", True, {0}, shown)
+                        Pick("OBMEVEX", "ATxx02", True, {0}, shown)
                         Field(Of ToolStripMenuItem)(f, "mnuCatalogView_Tile").PerformClick()
                         Assert.Equal({"FB3   Grade 3 fabric"}, shown)
                         Assert.Equal("? ", tile.TileOptions)
@@ -116,9 +81,9 @@ Public Class CatalogTests
     Public Sub CancelOnAStackerLeavesTheBaseFrameAlone()
         Builder.Run(Sub(f)
                         CatalogViewOn(f)
-                        Pick("FRxx10", True, {1, 1})
+                        Pick("OBMEVEX", "FRxx10", True, {1, 1})
                         Click(f, "Ex_SSBaseFrame_4")
-                        Pick("STFxx02", False)
+                        Pick("OBMEVEX", "STFxx02", False)
                         Click(f, "Ex_Stacker1")
                         Assert.Equal(1, mDeclare.cPanel(0).StackOnCount)
                         Assert.Equal("FPW GLS ", mDeclare.cPanel(0).FrameOptions)
