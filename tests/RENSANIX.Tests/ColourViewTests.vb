@@ -107,6 +107,8 @@ Public Class ColourViewTests
                         Assert.Equal(Not was("mnuStatusbar"), Field(Of StatusStrip)(f, "StatusBar").Visible)
                         Assert.Equal(Not was("mnuShowTip"), Field(Of ToolTip)(f, "ToolTip").Active)
                         Assert.Equal(Not was("mnuOnTop"), f.TopMost)
+                        ' The next start reopens the last type; this one was never saved.
+                        ToolbarClick(f, "btNew")
                     End Sub)
         Builder.Run(Sub(f)
                         For Each name In items
