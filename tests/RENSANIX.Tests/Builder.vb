@@ -9,14 +9,6 @@ Public Module Builder
         RunBuilder(Of frmBuilder)(Sub() Call New cPBCAP().LaunchPanelBuilder(False, False, "1.0"), body)
     End Sub
 
-    ''' <summary>Clicks a palette picture or face (a MouseDown, as the form handles clicks).</summary>
-    Public Sub Click(f As frmBuilder, control As String)
-        Dim c As Control = Field(Of Control)(f, control)
-        Raise(c, "OnMouseMove", Mouse(5, 5, MouseButtons.None))
-        Raise(c, "OnMouseDown", Mouse(5, 5))
-        Raise(c, "OnMouseUp", Mouse(5, 5))
-    End Sub
-
     ''' <summary>
     ''' Clicks a base frame of the palette and answers the options window it opens with OK, choosing
     ''' the cover named (a radio button of frmPanelOptions) if one is.
@@ -30,33 +22,11 @@ Public Module Builder
     End Sub
 
     ''' <summary>
-    ''' Drags a palette tile so that its top left corner lands just above the form point target (a
-    ''' tile snaps down into its slot): left button down on the tile, the pointer moved there, and
-    ''' let go.
-    ''' </summary>
-    Public Sub DragTile(f As frmBuilder, palette As String, target As Point)
-        Dim tile As Control = Field(Of Control)(f, palette)
-        Raise(tile, "OnMouseDown", Mouse(10, 5))
-        ' The form moves the tile to the pointer less the grab point, plus 2.
-        MovePointer(f.PointToScreen(New Point(target.X + 8, target.Y + 1)))
-        ' The tile is checked where it stood before each move, so it takes more than one.
-        For moves As Integer = 1 To 3
-            Raise(tile, "OnMouseMove", Mouse(10, 5))
-        Next
-        Raise(tile, "OnMouseUp", Mouse(10, 5))
-    End Sub
-
-    ''' <summary>
     ''' Presses (or lets go of) a key on a control of the form as the keyboard does: the form sees it
     ''' only when it previews its controls' keys.
     ''' </summary>
     Public Sub Key(c As Control, k As Keys, down As Boolean)
         Invoke(c, "ProcessKeyMessage", Message.Create(c.Handle, If(down, &H100, &H101), New IntPtr(k), IntPtr.Zero))
-    End Sub
-
-    ''' <summary>Clicks a button of a toolbar (the main one unless named), which the form handles in ItemClicked.</summary>
-    Public Sub ToolbarClick(f As frmBuilder, button As String, Optional toolbar As String = "MnuToolBar")
-        Raise(Field(Of ToolStrip)(f, toolbar), "OnItemClicked", New ToolStripItemClickedEventArgs(Field(Of ToolStripItem)(f, button)))
     End Sub
 
     ''' <summary>

@@ -3,9 +3,8 @@ Imports PBPrint
 ''' <summary>Answers what a builder's print or preview opens.</summary>
 Friend Module Printing
     ''' <summary>
-    ''' Runs act while a timer says OK to its message boxes (Save_SIF's error while the catalog's
-    ''' price lines are missing), takes the document of the print preview it opens, and whether the
-    ''' builder (if any) had hidden then, and closes it.
+    ''' Runs act while a timer says OK to its message boxes, takes the document of the print preview
+    ''' it opens, and whether the builder (if any) had hidden then, and closes it.
     ''' </summary>
     Friend Function Answering(builder As Form, act As Action) As (Document As cPanelTypeDocument, BuilderHidden As Boolean)
         Dim result As (Document As cPanelTypeDocument, BuilderHidden As Boolean) = (Nothing, False)
@@ -13,7 +12,7 @@ Friend Module Printing
             AddHandler t.Tick, Sub()
                                    ' A window counts once it shows (with its buttons), as Ui.WhenOpen has it.
                                    Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(b) b.Visible AndAlso b.GetType().Name = "MessageBoxForm")
-                                   Dim preview As frmPanelTypePreview = OpenForm(Of frmPanelTypePreview)()
+                                   Dim preview As frmPanelTypePreview = Application.OpenForms.OfType(Of frmPanelTypePreview)().FirstOrDefault()
                                    If box IsNot Nothing Then
                                        ClickButton(box, "OK")
                                    ElseIf preview IsNot Nothing AndAlso preview.Visible AndAlso result.Document Is Nothing Then

@@ -69,29 +69,6 @@ Public Module Ui
         If unanswered.Count > 0 Then Throw New Xunit.Sdk.XunitException("Unanswered message: " & String.Join(" | ", unanswered))
     End Sub
 
-    ''' <summary>
-    ''' Starts a timer that calls each step in turn, every 100 ms, until the step returns True; the
-    ''' steps run inside whatever modal loop is open. Call before the modal call.
-    ''' </summary>
-    Public Sub Answer(ParamArray steps As Func(Of Boolean)())
-        Dim i As Integer = 0, busy As Boolean = False
-        Dim timer As New Timer With {.Interval = 100}
-        Pending.Add(timer)
-        AddHandler timer.Tick, Sub()
-                                   If busy Then Exit Sub
-                                   If i >= steps.Length Then timer.Stop() : Exit Sub
-                                   busy = True
-                                   If steps(i)() Then i += 1
-                                   busy = False
-                               End Sub
-        timer.Start()
-    End Sub
-
-    ''' <summary>The open form of type T, or Nothing.</summary>
-    Public Function OpenForm(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
-    End Function
-
     ''' <summary>When a visible form of type T opens (a dialog), calls act on it once.</summary>
     Public Sub Later(Of T As Form)(act As Action(Of T))
         WhenOpen(Function(x) TypeOf x Is T, Sub(f) act(CType(f, T)))
@@ -158,6 +135,36 @@ Public Module Ui
                      Messages.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
                      ClickButton(box, answer)
                  End Sub)
+    End Sub
+
+    ''' <summary>Clicks a palette picture or face (a MouseDown, as the form handles clicks).</summary>
+    Public Sub Click(f As Form, control As String)
+        Dim c As Control = Field(Of Control)(f, control)
+        Raise(c, "OnMouseMove", Mouse(5, 5, MouseButtons.None))
+        Raise(c, "OnMouseDown", Mouse(5, 5))
+        Raise(c, "OnMouseUp", Mouse(5, 5))
+    End Sub
+
+    ''' <summary>
+    ''' Drags a palette tile so that its top left corner lands just above the form point target (a
+    ''' tile snaps down into its slot): left button down on the tile, the pointer moved there, and
+    ''' let go.
+    ''' </summary>
+    Public Sub DragTile(f As Form, palette As String, target As Point)
+        Dim tile As Control = Field(Of Control)(f, palette)
+        Raise(tile, "OnMouseDown", Mouse(10, 5))
+        ' The form moves the tile to the pointer less the grab point, plus 2.
+        MovePointer(f.PointToScreen(New Point(target.X + 8, target.Y + 1)))
+        ' The tile is checked where it stood before each move, so it takes more than one.
+        For moves As Integer = 1 To 3
+            Raise(tile, "OnMouseMove", Mouse(10, 5))
+        Next
+        Raise(tile, "OnMouseUp", Mouse(10, 5))
+    End Sub
+
+    ''' <summary>Clicks a button of a toolbar (the main one unless named), which the form handles in ItemClicked.</summary>
+    Public Sub ToolbarClick(f As Form, button As String, Optional toolbar As String = "MnuToolBar")
+        Raise(Field(Of ToolStrip)(f, toolbar), "OnItemClicked", New ToolStripItemClickedEventArgs(Field(Of ToolStripItem)(f, button)))
     End Sub
 
     ''' <summary>Raises an event on a control as Windows Forms does (OnMouseDown, OnClick, ...).</summary>
