@@ -22,13 +22,10 @@ Public Class cComm
         Dim inSection As Boolean
         For Each line As String In IO.File.ReadAllLines(file)
             Dim t As String = line.Trim()
-            If t.StartsWith("[") AndAlso t.EndsWith("]") Then
-                inSection = String.Equals(t.Substring(1, t.Length - 2).Trim(), section, StringComparison.OrdinalIgnoreCase)
-            ElseIf inSection Then
-                Dim eq As Integer = t.IndexOf("="c)
-                If eq > 0 AndAlso String.Equals(t.Substring(0, eq).Trim(), key, StringComparison.OrdinalIgnoreCase) Then
-                    Return t.Substring(eq + 1).Trim()
-                End If
+            If SectionOf(t) IsNot Nothing Then
+                inSection = SameName(SectionOf(t), section)
+            ElseIf inSection AndAlso SameName(KeyOf(t), key) Then
+                Return t.Substring(t.IndexOf("="c) + 1).Trim()
             End If
         Next
         Return def
@@ -48,16 +45,13 @@ Public Class cComm
         Dim sectionStart As Integer = -1, sectionEnd As Integer = lines.Count
         For i As Integer = 0 To lines.Count - 1
             Dim t As String = lines(i).Trim()
-            If t.StartsWith("[") AndAlso t.EndsWith("]") Then
+            If SectionOf(t) IsNot Nothing Then
                 If sectionStart >= 0 Then sectionEnd = i : Exit For
-                If String.Equals(t.Substring(1, t.Length - 2).Trim(), section, StringComparison.OrdinalIgnoreCase) Then sectionStart = i
-            ElseIf sectionStart >= 0 Then
-                Dim eq As Integer = t.IndexOf("="c)
-                If eq > 0 AndAlso String.Equals(t.Substring(0, eq).Trim(), key, StringComparison.OrdinalIgnoreCase) Then
-                    lines(i) = key & "=" & value
-                    IO.File.WriteAllLines(file, lines)
-                    Exit Sub
-                End If
+                If SameName(SectionOf(t), section) Then sectionStart = i
+            ElseIf sectionStart >= 0 AndAlso SameName(KeyOf(t), key) Then
+                lines(i) = key & "=" & value
+                IO.File.WriteAllLines(file, lines)
+                Exit Sub
             End If
         Next
         If sectionStart < 0 Then
@@ -71,6 +65,22 @@ Public Class cComm
         lines.Insert(sectionEnd, key & "=" & value)
         IO.File.WriteAllLines(file, lines)
     End Sub
+
+    ''' <summary>The name of a "[section]" line (trimmed), or Nothing for any other line.</summary>
+    Private Shared Function SectionOf(ByVal t As String) As String
+        If t.StartsWith("[") AndAlso t.EndsWith("]") Then Return t.Substring(1, t.Length - 2).Trim()
+        Return Nothing
+    End Function
+
+    ''' <summary>The key of a "key=value" line, or Nothing for a line without one.</summary>
+    Private Shared Function KeyOf(ByVal t As String) As String
+        Dim eq As Integer = t.IndexOf("="c)
+        Return If(eq > 0, t.Substring(0, eq).Trim(), Nothing)
+    End Function
+
+    Private Shared Function SameName(ByVal a As String, ByVal b As String) As Boolean
+        Return a IsNot Nothing AndAlso String.Equals(a, b, StringComparison.OrdinalIgnoreCase)
+    End Function
 #End Region
 
 #Region "Conversions"

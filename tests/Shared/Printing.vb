@@ -11,7 +11,7 @@ Friend Module Printing
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    ' A window counts once it shows (with its buttons), as Ui.WhenOpen has it.
-                                   Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(b) b.Visible AndAlso b.GetType().Name = "MessageBoxForm")
+                                   Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(b) b.Visible AndAlso IsMessageBox(b))
                                    Dim preview As frmPanelTypePreview = Application.OpenForms.OfType(Of frmPanelTypePreview)().FirstOrDefault()
                                    If box IsNot Nothing Then
                                        ClickButton(box, "OK")

@@ -47,10 +47,10 @@ Public Module Ui
         Dim seen As New Dictionary(Of Form, Integer)
         Dim watchdog As New Timer With {.Interval = 500}
         AddHandler watchdog.Tick, Sub()
-                                      For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.GetType().Name = "MessageBoxForm").ToList()
+                                      For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso IsMessageBox(x)).ToList()
                                           seen(box) = If(seen.ContainsKey(box), seen(box), 0) + 1
                                           If seen(box) < 10 Then Continue For
-                                          unanswered.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
+                                          unanswered.Add(MessageText(box))
                                           box.Controls.OfType(Of Button)().Last().PerformClick()
                                       Next
                                   End Sub
@@ -128,11 +128,21 @@ Public Module Ui
         Raise(grid, "OnPropertyValueChanged", New PropertyValueChangedEventArgs(item, old))
     End Sub
 
+    ''' <summary>Whether a window is a message box (Mono's MessageBoxForm).</summary>
+    Public Function IsMessageBox(f As Form) As Boolean
+        Return f.GetType().Name = "MessageBoxForm"
+    End Function
+
+    ''' <summary>The text a message box shows.</summary>
+    Private Function MessageText(box As Form) As String
+        Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
+    End Function
+
     ''' <summary>When a message box opens, keeps its text in Messages and clicks its button named answer.</summary>
     Public Sub AnswerMessage(answer As String)
-        WhenOpen(Function(x) x.GetType().Name = "MessageBoxForm",
+        WhenOpen(AddressOf IsMessageBox,
                  Sub(box)
-                     Messages.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
+                     Messages.Add(MessageText(box))
                      ClickButton(box, answer)
                  End Sub)
     End Sub
