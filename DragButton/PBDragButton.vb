@@ -22,15 +22,16 @@ Public Class PBDragButton
         Inside_Panel = 7
         NotSpecified = 8
         Undefined = 9
-        PP_SIDE = 10
-        PP_TOP_TRIM = 11
-        PT_In = 12
-        LargeTile = 13
-        smallTile = 14
-        laminate_inside = 15
-        laminate_outside = 16
-        pnl0_BPBinR2L = 17
-        pnl0_BPBinL2R = 18
+        ' The builders' other names of the two faces.
+        PP_SIDE = Outside
+        PP_TOP_TRIM = Inside
+        PT_In = Inside
+        LargeTile = Inside
+        smallTile = Outside
+        laminate_inside = Inside
+        laminate_outside = Outside
+        pnl0_BPBinR2L = Inside
+        pnl0_BPBinL2R = Outside
     End Enum
 
     Public Enum PlacementConstants

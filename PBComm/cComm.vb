@@ -193,8 +193,7 @@ Public Class cComm
     End Function
 
     ''' <summary>
-    ''' Shows the splash picture with the version and copyright lines. As About (about = True) it
-    ''' waits for OK; otherwise it shows for three seconds and closes itself.
+    ''' Shows the splash picture with the version and copyright lines as About: it waits for OK.
     ''' </summary>
     Public Sub ShowSplash(ByVal about As Boolean, ByVal picture As Bitmap, ByVal version As String, ByVal copyright As String)
         Dim f As New Form With {.Text = "About", .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterScreen,
@@ -204,21 +203,11 @@ Public Class cComm
         layout.Controls.Add(New Label With {.Text = version, .AutoSize = True, .Name = "lblVersion"})
         layout.Controls.Add(New Label With {.Text = copyright, .AutoSize = True, .Name = "lblCopyright"})
         f.Controls.Add(layout)
-        If about Then
-            Dim ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK}
-            layout.Controls.Add(ok)
-            f.AcceptButton = ok
-            f.ShowDialog()
-            f.Dispose()
-        Else
-            Dim t As New Timer With {.Interval = 3000}
-            AddHandler t.Tick, Sub()
-                                   t.Dispose()
-                                   f.Close()
-                               End Sub
-            f.Show()
-            t.Start()
-        End If
+        Dim ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK}
+        layout.Controls.Add(ok)
+        f.AcceptButton = ok
+        f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Public Sub ShowProjectPath(ByVal projectPath As String)

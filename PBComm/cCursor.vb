@@ -8,10 +8,6 @@ Public Class cCursor
     Public Sub LoadCustomCursors()
         customCursors(0) = Cursors.SizeAll
         customCursors(1) = Cursors.Hand
-        customCursors(2) = Cursors.Default
-        customCursors(3) = Cursors.Default
-        customCursors(4) = Cursors.Default
-        customCursors(5) = Cursors.Default
         customCursors(6) = Cursors.No
     End Sub
 End Class

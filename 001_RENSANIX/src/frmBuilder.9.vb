@@ -230,6 +230,7 @@ Partial Public Class frmBuilder
 
                 'Assign Property
                 cTile(ndx).Type = cTile(Captured_Index).Type
+                cTile(ndx).Tag = cTile(Captured_Index).Tag
                 cTile(ndx).Picture = cTile(Captured_Index).Picture
                 cTile(ndx).ButtonColor = cTile(Captured_Index).ButtonColor
                 cTile(ndx).ACADColor = cTile(Captured_Index).ACADColor

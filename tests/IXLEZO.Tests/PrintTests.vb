@@ -77,25 +77,20 @@ Public Class PrintTests
     End Sub
 
     ''' <summary>
-    ''' The labels come as the builders join them: a ";" entry a type, in it "left|right" comma
-    ''' lists of texts and of their tops. (Neither builder hands any yet: the tile locations their
-    ''' labels are picked by are never set.)
+    ''' A saved type's tiles are labelled beside their faces: the outside face's left of the
+    ''' picture, the inside face's right of it, each at its tile's top; the parts list names the sides.
     ''' </summary>
     <Fact>
-    Public Sub PreviewPutsEachTypesLabelsBesideItsPicture()
-        ' From inside a builder, as the builders open the preview.
+    Public Sub PreviewPutsEachTilesLabelBesideItsFace()
         Builder.Run(Sub(f)
-                        Dim options As PBComm.cPanelBuilder.PanelOptionPreviewType() = {Nothing, Nothing}
-                        Dim ini As String = Path.GetTempFileName(), shown As Boolean
-                        Dim pages As List(Of cPreviewPage) = Answering(Nothing, Sub() shown = New cPanelTypePreview().LoadPrintPreview(
-                            {New Bitmap(10, 10), New Bitmap(10, 10)}, "|;40,70|10", "|;FB1,MARKBD|FB2", {"C:\P\A.pty", "C:\P\B.pty"}, New String(1, 1) {}, 760,
-                            Nothing, New String(1, 2) {}, 9, 2, {"", ""}, options, Nothing, ini, False, 530)).Document.Pages
-                        Assert.True(shown)
-                        Assert.Equal({"A", "B"}, pages.Select(Function(p) p.TypeName))
-                        Assert.Empty(pages(0).Labels)
-                        Assert.Equal({("FB1", 40, False), ("MARKBD", 70, False), ("FB2", 10, True)},
-                                     pages(1).Labels.Select(Function(l) (l.Text, l.Top, l.RightColumn)))
-                        Assert.Equal("True", PrintClosed(ini))
+                        Click(f, "Ex_SSBaseFrame_8")
+                        DragTile(f, "Marker24", Slot(8))
+                        DragTile(f, "Ex_PerforatedSteel24", Slot(5, inside:=True))
+                        Dim tops = PlacedTiles().Select(Function(t) t.Top - 60).ToArray()
+                        Dim p As cPreviewPage = PreviewSaved(f, "85", mDeclare.strPathINI).Pages(0)
+                        Assert.Equal({("MARKBD", tops(0), False), ("STEEL", tops(1), True)},
+                                     p.Labels.Select(Function(l) (l.Text, l.Top, l.RightColumn)))
+                        Assert.Equal({"Out", "In"}, p.Options.Skip(1).Select(Function(row) row(1)))
                     End Sub)
     End Sub
 

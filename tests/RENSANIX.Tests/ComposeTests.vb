@@ -111,6 +111,10 @@ Public Class ComposeTests
                         Assert.Equal(2, tiles.Count)
                         Assert.All(tiles, Sub(t) Assert.Equal(CAPPAD.TileTypes.Fabric_Tackable, t.Type))
                         Assert.Equal(Slot(4), tiles.Last().Location)
+                        ' The inserted tile opens the tile pop-up, with the colour item of a fabric tile.
+                        Raise(tiles.Last(), "OnMouseDown", Mouse(5, 5, MouseButtons.Right))
+                        Assert.Same(Field(Of ContextMenuStrip)(f, "mnuPopupTile"), tiles.Last().ContextMenuStrip)
+                        Assert.True(Field(Of ToolStripMenuItem)(f, "mnuTileColor").Available)
                     End Sub)
     End Sub
 

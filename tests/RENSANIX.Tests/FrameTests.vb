@@ -1,5 +1,6 @@
 Imports RENSANIX
 Imports RENSANIX.cCAPPanel
+Imports DragButton.PBDragButton
 
 Public Class FrameTests
     <Fact>
@@ -30,6 +31,22 @@ Public Class FrameTests
                         Assert.Equal((PanelTypes.Standard, PanelHeights.PH_42), (mDeclare.cPanel(0).Type, mDeclare.cPanel(0).pHeight))
                         Assert.Equal("C8FRxx42.S.CC", mDeclare.cPanel(0).PartNumber)
                         Assert.False(mDeclare.Cancel)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub APoweredBeltwayWithTwoCutOutCoversGetsAPowerTileOnEachFaceThatSavesAndReopens()
+        Builder.Run(Sub(f)
+                        Base(f, "Ex_SPBaseFrame_4", "CC_twoCover")
+                        Dim onFaces = Function() PlacedTiles().Select(Function(t) (t.Type, t.PanelLocation, t.Level, t.Location)).ToArray()
+                        Dim expected = {(CAPPAD.TileTypes.Power_Data, PanelLocations.Inside, 2S, Slot(2, inside:=True)),
+                                        (CAPPAD.TileTypes.Power_Data, PanelLocations.Outside, 2S, Slot(2))}
+                        Assert.Equal(expected, onFaces())
+                        ToolbarClick(f, "btSave")
+                        ToolbarClick(f, "btNew")
+                        Field(Of ListBox)(f, "lstTypesList").SelectedIndex = 0
+                        ToolbarClick(f, "btnOpenPanelType", "PanelTypeTooBar")
+                        Assert.Equal(expected, onFaces())
                     End Sub)
     End Sub
 End Class

@@ -17,13 +17,18 @@ Public Class PrintTests
         Raise(Field(Of PictureBox)(f, frame), "OnMouseDown", Mouse(5, 5))
     End Sub
 
+    ''' <summary>The tiles are labelled beside their faces: the outside face's left of the picture, the inside face's right of it.</summary>
     <Fact>
     Public Sub PreviewLaysOutTheSavedTypeAndShowsTheBuilderAgain()
         Run(Sub(f)
-                PickFrame(f, "Ex_SSBaseFrame_1")
-                Dim p As cPreviewPage = PreviewSaved(f, "42", mDeclare.strPathINI).Pages(0)
+                PickFrame(f, "Ex_SSBaseFrame_4")
+                DragTile(f, "Ex_Markboard_1", Slot(4))
+                DragTile(f, "Ex_Steel1", Slot(5, inside:=True))
+                Dim tops = PlacedTiles().Select(Function(t) t.Top - 60).ToArray()
+                Dim p As cPreviewPage = PreviewSaved(f, "66", mDeclare.strPathINI).Pages(0)
                 Assert.Equal(mDeclare.cPanel(0).PartNumber, p.Options(0)(0))
                 Assert.Equal(2, p.Legend.Count)
+                Assert.Equal({("MARKBD", tops(0), False), ("STEEL", tops(1), True)}, p.Labels.Select(Function(l) (l.Text, l.Top, l.RightColumn)))
             End Sub)
     End Sub
 
