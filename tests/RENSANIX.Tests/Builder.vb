@@ -6,6 +6,8 @@ Public Module Builder
         WriteHostKeys("RENSANIX", If(project, NewProject()), "CAP", freshIni)
         ' The settings a user keeps between starts begin at their defaults, unless kept on purpose.
         If freshIni Then DefaultSettings(RENSANIX.My.MySettings.Default)
+        ' As in a new process: no print count of an earlier test (a cancelled print leaves -1, and Open refuses it).
+        mDeclare.SelectedListIndex = 0
         RunBuilder(Of frmBuilder)(Sub() Call New cPBCAP().LaunchPanelBuilder(False, False, "1.0"), body)
     End Sub
 
