@@ -6,48 +6,37 @@ Imports PBPrint
 ''' The tests stop at the laid-out pages (a printer is a device).
 ''' </summary>
 Public Class PrintTests
-    Private Shared Sub Run(body As Action(Of frmBuilder))
-        WriteHostKeys("RENSANIX", NewProject(), "CAP")
-        RunBuilder(Of frmBuilder)(Sub() Call New cPBCAP().LaunchPanelBuilder(False), body)
-    End Sub
-
-    ''' <summary>Clicks a base frame of the palette and says OK to its options (the cover).</summary>
-    Private Shared Sub PickFrame(f As frmBuilder, frame As String)
-        Later(Of frmPanelOptions)(Sub(o) ClickButton(o, "bntOK"))
-        Raise(Field(Of PictureBox)(f, frame), "OnMouseDown", Mouse(5, 5))
-    End Sub
-
     ''' <summary>The tiles are labelled beside their faces: the outside face's left of the picture, the inside face's right of it.</summary>
     <Fact>
     Public Sub PreviewLaysOutTheSavedTypeAndShowsTheBuilderAgain()
-        Run(Sub(f)
-                PickFrame(f, "Ex_SSBaseFrame_4")
-                DragTile(f, "Ex_Markboard_1", Slot(4))
-                DragTile(f, "Ex_Steel1", Slot(5, inside:=True))
-                Dim tops = PlacedTiles().Select(Function(t) t.Top - 60).ToArray()
-                Dim p As cPreviewPage = PreviewSaved(f, "66", mDeclare.strPathINI).Pages(0)
-                Assert.Equal(mDeclare.cPanel(0).PartNumber, p.Options(0)(0))
-                Assert.Equal(2, p.Legend.Count)
-                Assert.Equal({("MARKBD", tops(0), False), ("STEEL", tops(1), True)}, p.Labels.Select(Function(l) (l.Text, l.Top, l.RightColumn)))
-            End Sub)
+        Builder.Run(Sub(f)
+                        Base(f, "Ex_SSBaseFrame_4")
+                        DragTile(f, "Ex_Markboard_1", Slot(4))
+                        DragTile(f, "Ex_Steel1", Slot(5, inside:=True))
+                        Dim tops = PlacedTiles().Select(Function(t) t.Top - 60).ToArray()
+                        Dim p As cPreviewPage = PreviewSaved(f, "66", mDeclare.strPathINI).Pages(0)
+                        Assert.Equal(mDeclare.cPanel(0).PartNumber, p.Options(0)(0))
+                        Assert.Equal(2, p.Legend.Count)
+                        Assert.Equal({("MARKBD", tops(0), False), ("STEEL", tops(1), True)}, p.Labels.Select(Function(l) (l.Text, l.Top, l.RightColumn)))
+                    End Sub)
     End Sub
 
     <Fact>
     Public Sub UnsavedTypeIsRefusedAndNothingPickedPrintsNothing()
-        Run(Sub(f)
-                PickFrame(f, "Ex_SSBaseFrame_1")
-                AnswerMessage("OK")
-                Invoke(f, "DoPrintPreview")
-                AnswerMessage("OK")
-                Invoke(f, "DoPrint")
-                Assert.Equal({"To preview, You must save this panel type.", "To print, You must save this panel type."}, Messages)
+        Builder.Run(Sub(f)
+                        Base(f, "Ex_SSBaseFrame_1")
+                        AnswerMessage("OK")
+                        Invoke(f, "DoPrintPreview")
+                        AnswerMessage("OK")
+                        Invoke(f, "DoPrint")
+                        Assert.Equal({"To preview, You must save this panel type.", "To print, You must save this panel type."}, Messages)
 
-                Answering(f, Sub() Invoke(f, "SaveFiles"))
-                LaterDialog("Print Panel Types", Sub(d) ClickButton(d, "btnCancel"))
-                Invoke(f, "DoPrint")
-                Assert.Equal(-1, mDeclare.SelectedListIndex)
-                Assert.Equal("False", PrintClosed(mDeclare.strPathINI))
-                Assert.True(f.Visible)
-            End Sub)
+                        Answering(f, Sub() Invoke(f, "SaveFiles"))
+                        LaterDialog("Print Panel Types", Sub(d) ClickButton(d, "btnCancel"))
+                        Invoke(f, "DoPrint")
+                        Assert.Equal(-1, mDeclare.SelectedListIndex)
+                        Assert.Equal("False", PrintClosed(mDeclare.strPathINI))
+                        Assert.True(f.Visible)
+                    End Sub)
     End Sub
 End Class
