@@ -23,7 +23,7 @@ Partial Public Class frmBuilder
             End If
 
             If CommComponent.ReplaceExistingFile Then
-                Kill(FilePath)
+                If File.Exists(FilePath) Then Kill(FilePath)
             Else
                 If File.Exists(FilePath) Then
                     If CommComponent.ConfirmFileOverwrite(strPanelTypeName, STITLE) Then
