@@ -197,7 +197,7 @@ Partial Public Class frmBuilder
                 Next
 
                 With cPanel(0)
-                    PrintLine(1, "PN=" & FindPartNumber_Full(.TopCapPartnumber, CStr(PartCount)))
+                    PrintLine(1, "PN=" & FindPartNumber_Full(.TopTrimPartNumber, CStr(PartCount)))
                     strOutSideTrimOPtions = .TopTrimOptions
 
                     Dim cpCON As Integer = .TopTrimON_Counter
