@@ -65,18 +65,19 @@ Partial Public Class frmBuilder
                                         ' A freshly grown slot is Nothing, which compares equal to
                                         ' "", so the first value is stored without a leading
                                         ' newline.
+                                        Dim firstOption As Boolean = (.OC(currentItemcount) = "")
                                         If .OC(currentItemcount) = "" Then
                                             .OC(currentItemcount) = cPanel(curPanelCol).sifData.ONs(j, col)
                                         Else
                                             .OC(currentItemcount) &= Environment.NewLine & cPanel(curPanelCol).sifData.ONs(j, col)
                                         End If
-                                        If .OD(currentItemcount) = "" Then
+                                        If firstOption Then
                                             .OD(currentItemcount) = cPanel(curPanelCol).sifData.ODs(j, col)
                                         Else
                                             .OD(currentItemcount) &= Environment.NewLine & cPanel(curPanelCol).sifData.ODs(j, col)
                                         End If
 
-                                        If .UL(currentItemcount) = "" Then
+                                        If firstOption Then
                                             .UL(currentItemcount) = cPanel(curPanelCol).sifData.OLs(j, col)
                                         Else
                                             .UL(currentItemcount) &= Environment.NewLine & cPanel(curPanelCol).sifData.OLs(j, col)
@@ -208,8 +209,8 @@ Partial Public Class frmBuilder
     ''' <returns>string of tile top offsets for small and big tiles - small|big</returns>
 
     Private Function ColorTextLabelTop() As String
-        Dim arrTileLabels1(16) As Integer
-        Dim arrTileLabels2(16) As Integer
+        Dim arrTileLabels1(19) As Integer
+        Dim arrTileLabels2(19) As Integer
 
         Dim strTilelabel2 As String = ""
         Dim strTilelabel1 As String = ""
@@ -248,10 +249,10 @@ Partial Public Class frmBuilder
         Return strTTilelabel
     End Function
     Private Function ColorTextLabel() As String
-        Dim arrTileLabels1(16) As String
+        Dim arrTileLabels1(19) As String
         Dim strTilelabel1 As String = ""
 
-        Dim arrTileLabels2(16) As String
+        Dim arrTileLabels2(19) As String
         Dim strTilelabel2 As String = ""
 
         Dim i As Integer, tile_indexBig As Integer, tile_indexSmall As Integer
@@ -528,7 +529,9 @@ Partial Public Class frmBuilder
             dash_pen_design.DashStyle = DashStyle.Dash
             ' Dashed line across the design area marking the 98 inch maximum height.
             e.Graphics.DrawLine(dash_pen_design, 0, 85, 363, 85)
-            e.Graphics.DrawString($"Max Height 98'' ", New Font("Arial", 7), Brushes.Fuchsia, 10, 64)
+            Using fMax As New Font("Arial", 7)
+                e.Graphics.DrawString($"Max Height 98'' ", fMax, Brushes.Fuchsia, 10, 64)
+            End Using
             dash_pen_design.DashStyle = DashStyle.Solid
             If Outsidepanel(0).Visible Then
                 Dim bbTopOfPanel As Integer, bbBottomOfPanel As Integer
@@ -560,7 +563,7 @@ Partial Public Class frmBuilder
                 tmp = 29
                 gr.DrawLine(dash_pen_design, g, bigBottomline + 4, g, bigBottomline)
                 gr.DrawLine(dash_pen_design, k, bigBottomline, tmp, bigBottomline)
-                gr.DrawString(temp, New Font("Arial", 6.75F), br, k, bigBottomline + 4)
+                gr.DrawString(temp, f, br, k, bigBottomline + 4)
                 gr.DrawLine(dash_pen_design, g, smallBottomline - 4, g, smallBottomline)
                 gr.DrawLine(dash_pen_design, k, smallBottomline, tmp, smallBottomline)
                 If Outsidepanel(0).Visible Then
@@ -570,59 +573,59 @@ Partial Public Class frmBuilder
                     temp = ConvertPanelHeight_PH_STR(cPanel(0).pHeight) & Chr(34)
                     gr.DrawLine(dash_pen_design, 5, bPnlTopOfPanel, 5, bPnlTopOfPanel + m - 2)
                     gr.DrawLine(dash_pen_design, 1, bPnlTopOfPanel, tmp, bPnlTopOfPanel)
-                    gr.DrawString(temp, New Font("Arial", 6.75F), br, 1, bPnlTopOfPanel + m - 2)
+                    gr.DrawString(temp, f, br, 1, bPnlTopOfPanel + m - 2)
                     gr.DrawLine(dash_pen_design, 1, smallBottomline, tmp, smallBottomline)
                     gr.DrawLine(dash_pen_design, 5, smallBottomline, 5, smallBottomline - m + 2)
                     temp = "28" & Chr(34)
                     ptm = 40
                     gr.DrawLine(dash_pen_design, g, bbBottomOfPanel, g, bbBottomOfPanel + 40)
-                    gr.DrawString(temp, New Font("Arial", 6.75F), br, k, bbBottomOfPanel + 40)
+                    gr.DrawString(temp, f, br, k, bbBottomOfPanel + 40)
                     gr.DrawLine(dash_pen_design, g, bigBottomline, g, bigBottomline - 40)
                     ' Only heights 42, 50, 58 and 66 get the 8 and 16 inch segment marks. Other
                     ' heights show just the panel height and 28 inch marks.
                     If cPanel(0).pHeight = cCAPPanel.PanelHeights.PH_42 Then
                         temp = "8" & Chr(34)
                         gr.DrawLine(dash_pen_design, g, bbTopOfPanel, g, bbTopOfPanel + 10)
-                        gr.DrawString(temp, New Font("Arial", 6.75F), br, k, bbTopOfPanel + 10)
+                        gr.DrawString(temp, f, br, k, bbTopOfPanel + 10)
                         gr.DrawLine(dash_pen_design, g, bbTopOfPanel + 14, g, bbBottomOfPanel)
                         gr.DrawLine(dash_pen_design, k, bbBottomOfPanel, tmp, bbBottomOfPanel)
                     ElseIf cPanel(0).pHeight = cCAPPanel.PanelHeights.PH_50 Then
                         temp = "8" & Chr(34)
                         gr.DrawLine(dash_pen_design, g, bPnlTopOfPanel, g, bPnlTopOfPanel + 8)
-                        gr.DrawString(temp, New Font("Arial", 6.75F), br, k, bPnlTopOfPanel + 8)
+                        gr.DrawString(temp, f, br, k, bPnlTopOfPanel + 8)
                         gr.DrawLine(dash_pen_design, g, bPnlTopOfPanel + 14, g, bPnlTopOfPanel + 24)
                         gr.DrawLine(dash_pen_design, k, bbBottomOfPanel, tmp, bbBottomOfPanel)
                         gr.DrawLine(dash_pen_design, k, bbTopOfPanel, tmp, bbTopOfPanel)
                         gr.DrawLine(dash_pen_design, g, bPnlTopOfPanel + 24, g, bPnlTopOfPanel + 34)
-                        gr.DrawString(temp, New Font("Arial", 6.75F), br, k, bPnlTopOfPanel + 34)
+                        gr.DrawString(temp, f, br, k, bPnlTopOfPanel + 34)
                         gr.DrawLine(dash_pen_design, g, bPnlTopOfPanel + 38, g, bbBottomOfPanel)
                     ElseIf cPanel(0).pHeight = cCAPPanel.PanelHeights.PH_58 Then
                         temp = "8" & Chr(34)
                         gr.DrawLine(dash_pen_design, g, bPnlTopOfPanel, g, bPnlTopOfPanel + 10)
-                        gr.DrawString(temp, New Font("Arial", 6.75F), br, k, bPnlTopOfPanel + 10)
+                        gr.DrawString(temp, f, br, k, bPnlTopOfPanel + 10)
                         gr.DrawLine(dash_pen_design, g, bPnlTopOfPanel + 14, g, bPnlTopOfPanel + 24)
                         gr.DrawLine(dash_pen_design, k, bbTopOfPanel - 24, tmp, bbTopOfPanel - 24)
                         gr.DrawLine(dash_pen_design, g, bbTopOfPanel - 24, g, bbTopOfPanel - 14)
-                        gr.DrawString(temp, New Font("Arial", 6.75F), br, k, bbTopOfPanel - 14)
+                        gr.DrawString(temp, f, br, k, bbTopOfPanel - 14)
                         gr.DrawLine(dash_pen_design, g, bbTopOfPanel - 14, g, bbTopOfPanel)
                         gr.DrawLine(dash_pen_design, g, bbTopOfPanel, g, bbTopOfPanel + 10)
-                        gr.DrawString(temp, New Font("Arial", 6.75F), br, k, bbTopOfPanel + 10)
+                        gr.DrawString(temp, f, br, k, bbTopOfPanel + 10)
                         gr.DrawLine(dash_pen_design, g, bbTopOfPanel + 14, g, bbBottomOfPanel)
                         gr.DrawLine(dash_pen_design, k, bbBottomOfPanel, tmp, bbBottomOfPanel)
                         gr.DrawLine(dash_pen_design, k, bbTopOfPanel, tmp, bbTopOfPanel)
                     ElseIf cPanel(0).pHeight = cCAPPanel.PanelHeights.PH_66 Then
                         temp = "16" & Chr(34)
                         gr.DrawLine(dash_pen_design, g, bPnlTopOfPanel, g, bPnlTopOfPanel + 22)
-                        gr.DrawString(temp, New Font("Arial", 6.75F), br, k, bPnlTopOfPanel + 22)
+                        gr.DrawString(temp, f, br, k, bPnlTopOfPanel + 22)
                         gr.DrawLine(dash_pen_design, g, bPnlTopOfPanel + 26, g, bbTopOfPanel - 24)
                         gr.DrawLine(dash_pen_design, k, bbTopOfPanel - 24, tmp, bbTopOfPanel - 24)
                         temp = "8" & Chr(34)
                         gr.DrawLine(dash_pen_design, g, bbTopOfPanel - 24, g, bbTopOfPanel - 14)
-                        gr.DrawString(temp, New Font("Arial", 6.75F), br, k, bbTopOfPanel - 14)
+                        gr.DrawString(temp, f, br, k, bbTopOfPanel - 14)
                         gr.DrawLine(dash_pen_design, g, bbTopOfPanel - 10, g, bbTopOfPanel)
                         gr.DrawLine(dash_pen_design, k, bbTopOfPanel, tmp, bbTopOfPanel)
                         gr.DrawLine(dash_pen_design, g, bbTopOfPanel, g, bbTopOfPanel + 10)
-                        gr.DrawString(temp, New Font("Arial", 6.75F), br, k, bbTopOfPanel + 10)
+                        gr.DrawString(temp, f, br, k, bbTopOfPanel + 10)
                         gr.DrawLine(dash_pen_design, g, bbTopOfPanel + 14, g, bbBottomOfPanel)
                         gr.DrawLine(dash_pen_design, k, bbBottomOfPanel, tmp, bbBottomOfPanel)
                     End If
@@ -638,14 +641,15 @@ Partial Public Class frmBuilder
                         ' gives CInt(33.5) = 34, so the label sits 34 below the top and the line
                         ' resumes at CInt(42.5) = 42.
                         gr.DrawLine(dash_pen_design, g, k1, g, k1 + CInt(Outsidepanel(ib).Height / 2 - 4))
-                        gr.DrawString(temp, New Font("Arial", 6.75F), br, k, k1 + CInt(Outsidepanel(ib).Height / 2 - 4))
+                        gr.DrawString(temp, f, br, k, k1 + CInt(Outsidepanel(ib).Height / 2 - 4))
                         gr.DrawLine(dash_pen_design, g, k1 + CInt((Outsidepanel(ib).Height / 2) + 5), g, k1 + Outsidepanel(ib).Height)
                     End If
                 Next
             End If
-            dash_pen_design.Dispose()
-            gr.Dispose()
         End If
+        dash_pen_design.Dispose()
+        dash_pen.Dispose()
+        f.Dispose()
     End Sub
 
     Private Sub lblFrameOPT_MouseDown(sender As Object, e As MouseEventArgs) Handles lblFrame0OPT.MouseDown, lblFrame2OPT.MouseDown, lblFrame1OPT.MouseDown
