@@ -126,8 +126,8 @@ Partial Public Class frmBuilder
             If strPanelTypeName = "Untitled" Then
                 strPanelTypeName = ""
             End If
-            ' Returning True makes FormClosing cancel the close. No and Yes return False, so the
-            ' form closes.
+            ' Returning True makes FormClosing cancel the close. No returns False, and Yes returns
+            ' False once the save succeeds, so the form closes.
             If msgResult = MsgBoxResult.Cancel Then
                 Return True
             ElseIf msgResult = MsgBoxResult.No Then
@@ -135,11 +135,10 @@ Partial Public Class frmBuilder
                 Return False
             Else
                 If strPanelTypeName = "" Then
-                    SaveAs()
+                    Return Not SaveAs()
                 Else
-                    SaveFiles()
+                    Return Not SaveFiles()
                 End If
-                Return False
             End If
         Else
         End If
@@ -289,7 +288,7 @@ Partial Public Class frmBuilder
 #End Region
 
     Private Sub frmBuilder_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
-        Me.TopMost = True
+        Me.TopMost = boolAlwaysOnTop
     End Sub
 
     Private Sub frmBuilder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -600,10 +599,11 @@ Partial Public Class frmBuilder
     Private Sub Ex_SPBaseFrame_1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
         Ex_SPBaseFrame_1.MouseDown, Ex_SPBaseFrame_2.MouseDown, Ex_SPBaseFrame_3.MouseDown, Ex_SPBaseFrame_4.MouseDown
         Dim Index As Integer = CommComponent.ConvertStrToInt(CStr(CType(sender, PictureBox).Tag))
-        ' The old type and height are kept so they can be restored if the option window sets
-        ' Cancel.
+        ' The old type, height and beltway are kept so they can be restored if the option window
+        ' sets Cancel.
         Dim oldPanelType As cCAPPanel.PanelTypes = cPanel(0).Type
         Dim oldPanelHeight As cCAPPanel.PanelHeights = cPanel(0).pHeight
+        Dim oldBeltway As cCAPPanel.BeltwayType = cPanel(0).Beltway
         cPanel(0).Type = cCAPPanel.PanelTypes.Standard
         cPanel(0).Beltway = cCAPPanel.BeltwayType.Powered
         ' Indexes 1 to 4 map to base heights 42, 50, 58 and 66.
@@ -626,6 +626,7 @@ Partial Public Class frmBuilder
             Cancel = False
             cPanel(0).Type = oldPanelType
             cPanel(0).pHeight = oldPanelHeight
+            cPanel(0).Beltway = oldBeltway
         Else
             ClearFrame()
             SetBaseFrameInfo(True)
