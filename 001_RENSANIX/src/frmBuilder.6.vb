@@ -19,6 +19,7 @@ Partial Public Class frmBuilder
         index = CommComponent.ConvertStrToInt(CType(sender, PictureBox).Tag) '0 - top cap panel
         oldtype = mDeclare.cPanel(0).Type
         oldheight = mDeclare.cPanel(0).pHeight
+        Dim oldbeltway As cCAPPanel.BeltwayType = mDeclare.cPanel(0).Beltway
 
 
         mDeclare.cPanel(0).Type = cCAPPanel.PanelTypes.Powered
@@ -49,12 +50,13 @@ Partial Public Class frmBuilder
             Call ShowPanelOption(True)
         End If
 
-        ' On Cancel from the option window, type and height return to the values saved above and
+        ' On Cancel from the option window, type, height and beltway return to the saved values and
         ' nothing is cleared. The flag is reset so the next selection is not treated as cancelled.
         If mDeclare.Cancel Then
             mDeclare.Cancel = False
             mDeclare.cPanel(0).Type = oldtype
             mDeclare.cPanel(0).pHeight = oldheight
+            mDeclare.cPanel(0).Beltway = oldbeltway
         Else
             ' ClearFrame must come first. It clears placed tiles, frame options and highlighted
             ' images, and SetBaseFrameInfo(True) then places any default beltway tiles and
@@ -80,6 +82,8 @@ Partial Public Class frmBuilder
 		oldheight = mDeclare.cPanel(0).pHeight
 
 
+		Dim oldbeltway As cCAPPanel.BeltwayType
+		oldbeltway = mDeclare.cPanel(0).Beltway
 		mDeclare.cPanel(0).Type = cCAPPanel.PanelTypes.Powered
 		mDeclare.cPanel(0).Beltway = cCAPPanel.BeltwayType.Powered
 
@@ -105,6 +109,7 @@ Partial Public Class frmBuilder
 			mDeclare.Cancel = False
 			mDeclare.cPanel(0).Type = oldtype
 			mDeclare.cPanel(0).pHeight = oldheight
+			mDeclare.cPanel(0).Beltway = oldbeltway
 		Else
 			' This follows the same clear-then-set order as Ex_PSBaseFrame_0_MouseDown.
 			ClearFrame()
@@ -190,6 +195,7 @@ Partial Public Class frmBuilder
 		index = CommComponent.ConvertStrToInt(CType(sender, PictureBox).Tag) '0 - top cap panel
 		oldtype = mDeclare.cPanel(0).Type
 		oldheight = mDeclare.cPanel(0).pHeight
+		Dim oldbeltway As cCAPPanel.BeltwayType = mDeclare.cPanel(0).Beltway
 
 
 		mDeclare.cPanel(0).Type = cCAPPanel.PanelTypes.Hardwire
@@ -223,6 +229,7 @@ Partial Public Class frmBuilder
 			mDeclare.Cancel = False
 			mDeclare.cPanel(0).Type = oldtype
 			mDeclare.cPanel(0).pHeight = oldheight
+			mDeclare.cPanel(0).Beltway = oldbeltway
 		Else
 			' This follows the same clear-then-set order as Ex_PSBaseFrame_0_MouseDown.
 			ClearFrame()
@@ -246,6 +253,7 @@ Partial Public Class frmBuilder
 		index = CommComponent.ConvertStrToInt(CType(sender, PictureBox).Tag) '0 - top cap panel
 		oldtype = mDeclare.cPanel(0).Type
 		oldheight = mDeclare.cPanel(0).pHeight
+		Dim oldbeltway As cCAPPanel.BeltwayType = mDeclare.cPanel(0).Beltway
 
 
 		mDeclare.cPanel(0).Type = cCAPPanel.PanelTypes.Standard
@@ -279,6 +287,7 @@ Partial Public Class frmBuilder
 			mDeclare.Cancel = False
 			mDeclare.cPanel(0).Type = oldtype
 			mDeclare.cPanel(0).pHeight = oldheight
+			mDeclare.cPanel(0).Beltway = oldbeltway
 		Else
 			' This follows the same clear-then-set order as Ex_PSBaseFrame_0_MouseDown.
 			ClearFrame()
@@ -317,7 +326,7 @@ Partial Public Class frmBuilder
     ''' <summary>
     ''' pnlType here is the cPanel index, and it hides the pnlType control inside this method. Only
     ''' the one PictureBox matching type, beltway and height gets its "a" image. Combinations
-    ''' without a case, such as hardwire at PH_34, change nothing.
+    ''' without a case, such as a powered beltway at PH_34, change nothing.
     ''' </summary>
     Private Sub SetExFrameImage(ByVal pnlType As Integer)
 
@@ -383,6 +392,8 @@ Partial Public Class frmBuilder
 
             Case cCAPPanel.PanelTypes.Hardwire
                 Select Case cPanel(pnlType).pHeight
+                    Case cCAPPanel.PanelHeights.PH_34
+                        Ex_HBaseFrame_0.Image = My.Resources.Base34a
                     Case cCAPPanel.PanelHeights.PH_42
                         Ex_HBaseFrame_1.Image = My.Resources.Base42a
                     Case cCAPPanel.PanelHeights.PH_50

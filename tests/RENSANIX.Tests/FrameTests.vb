@@ -31,6 +31,10 @@ Public Class FrameTests
                         Assert.Equal((PanelTypes.Standard, PanelHeights.PH_42), (mDeclare.cPanel(0).Type, mDeclare.cPanel(0).pHeight))
                         Assert.Equal("C8FRxx42.S.CC", mDeclare.cPanel(0).PartNumber)
                         Assert.False(mDeclare.Cancel)
+                        ' A powered beltway frame cancelled leaves the standard beltway.
+                        Later(Of frmPanelOptions)(Sub(o) ClickButton(o, "bntCancel"))
+                        Click(f, "Ex_PPBaseFrame_2")
+                        Assert.Equal(BeltwayType.Standard, mDeclare.cPanel(0).Beltway)
                     End Sub)
     End Sub
 
