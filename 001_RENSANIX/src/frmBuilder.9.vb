@@ -763,7 +763,7 @@ Partial Public Class frmBuilder
     ''' </summary>
     Private Sub OptionCheckMarkerOff(ByVal taking As Boolean)
         Dim X As Integer
-        For X = 0 To 14
+        For X = 0 To 19
             If cTile(X).Placed Then
                 cTile(X).picOption.Visible = taking
             End If
