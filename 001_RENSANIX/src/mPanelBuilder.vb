@@ -17,7 +17,7 @@ Module mPanelBuilder
             Dim tmp2 As String = ""
 
             For i = 1 To pnlIndex
-                If tmp1 = "" Then
+                If i = 1 Then
                     tmp1 = TileColorTextLabel(i)
                     tmp2 = TileColorTextLabelTop(i)
                 Else
