@@ -114,7 +114,7 @@ Partial Public Class frmPanelBuilder
         ' 100 is the value taken to mean no free slot; it lies outside cTile(0 To 44), so it must
         ' never reach TileMouseDown.
         If IntcurrentTile = 100 Then
-            MsgBox("Error - Ran out of Tiles to place.", MsgBoxStyle.Question + MsgBoxStyle.Information, "  ProjectPanel - Error")
+            MsgBox("Error - Ran out of Tiles to place.", MsgBoxStyle.Critical, "  ProjectPanel - Error")
             Exit Sub
         End If
         ' index is the palette control's Tag and must match one of these height strings exactly.
