@@ -448,7 +448,12 @@ Partial Public Class frmPanelBuilder
     ''' tile's level, stack level, height and colour. CheckForStrays pairs the two by matching Top.
     ''' </summary>
     Private Sub PlaceGlazeOpenBack(ByVal Index As Integer)
+        If HasBackTile(Index) Then Exit Sub
         Dim intX As Short = FindAvailableTileIndex()
+        If intX = 100 Then
+            MsgBox("Run out of Tiles.")
+            Exit Sub
+        End If
         With cTile(intX)
             .Index = intX
             If cTile(Index).tType = TileTypes.Window Then
@@ -469,6 +474,21 @@ Partial Public Class frmPanelBuilder
             CheckForStrays()
         End With
     End Sub
+
+    Private Function HasBackTile(ByVal Index As Integer) As Boolean
+        Dim A As Integer
+        Dim Fronts As Integer = 1
+        Dim Backs As Integer = 0
+        For A = 0 To 43
+            If A <> Index And cTile(A).Placed = True Then
+                If cTile(A).Top > cTile(Index).Top - 2 And cTile(A).Top < cTile(Index).Top + 2 Then
+                    If cTile(A).tType = TileTypes.Window Or cTile(A).tType = TileTypes.Passage Then Fronts += 1
+                    If cTile(A).tType = TileTypes.Window_Back Or cTile(A).tType = TileTypes.Passage_Back Then Backs += 1
+                End If
+            End If
+        Next
+        Return Backs >= Fronts
+    End Function
 
     Private Sub CheckForStrays()
         Dim A As Integer

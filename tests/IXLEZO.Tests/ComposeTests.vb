@@ -78,6 +78,11 @@ Public Class ComposeTests
                         Assert.Equal(PanelLocations.Inside, wood.PanelLocation)
                         Assert.Equal(Slot(8, inside:=True), wood.Location)
                         Assert.Equal(mDeclare.cColor.tileColorWood, wood.ButtonColor)
+
+                        ' A window gets one back tile on the inside face, also when it is dropped on its row again.
+                        DragTile(f, "Ex_Window12", Slot(10))
+                        DragTile(f, PlacedTiles().Single(Function(t) t.tType = BRASADEX.TileTypes.Window), Slot(10))
+                        Assert.Single(PlacedTiles(), Function(t) t.tType = BRASADEX.TileTypes.Window_Back)
                     End Sub)
     End Sub
 

@@ -161,7 +161,11 @@ Public Module Ui
     ''' let go.
     ''' </summary>
     Public Sub DragTile(f As Form, palette As String, target As Point)
-        Dim tile As Control = Field(Of Control)(f, palette)
+        DragTile(f, Field(Of Control)(f, palette), target)
+    End Sub
+
+    ''' <summary>Drags a tile (of the palette, or one placed) to the form point of its top left.</summary>
+    Public Sub DragTile(f As Form, tile As Control, target As Point)
         Raise(tile, "OnMouseDown", Mouse(10, 5))
         ' The form moves the tile to the pointer less the grab point, plus 2.
         MovePointer(f.PointToScreen(New Point(target.X + 8, target.Y + 1)))
