@@ -318,7 +318,7 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub mnuPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPath.Click
-        Call cmm.ShowProjectPath(strTheProjectPath) : TopMost = False
+        TopMost = False : Call cmm.ShowProjectPath(strTheProjectPath) : TopMost = boolAlwaysOnTop
     End Sub
 
     Private Sub mnuOnTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOnTop.Click
@@ -403,10 +403,10 @@ Partial Public Class frmPanelBuilder
 
     Private Sub MnuToolBar_ItemClicked(sender As Object, e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MnuToolBar.ItemClicked
         ' Actions are chosen by each toolbar item's Tag text, and errors raised here or in the
-        ' called actions are ignored.
-        On Error Resume Next
+        ' called actions are reported to the user.
+        On Error GoTo ToolbarError
 
-        Select Case e.ClickedItem.Tag.ToString
+        Select Case CStr(e.ClickedItem.Tag)
             Case "New"
                 Menu_Click(mnuName:="NEW")
             Case "Open"
@@ -433,6 +433,9 @@ Partial Public Class frmPanelBuilder
                 btCatalogView.Checked = Not btCatalogView.Checked : boolCatalogView = btCatalogView.Checked
                 My.Settings.CatalogView = boolCatalogView : My.Settings.Save()
         End Select
+        Exit Sub
+ToolbarError:
+        MsgBox(Prompt:=Err.Description, Buttons:=MsgBoxStyle.Critical)
     End Sub
 
     Private Sub EditTileColor(ByVal LoadColor As System.Drawing.Color, ByVal EditTile As Boolean)
