@@ -26,7 +26,7 @@ Partial Public Class frmPanelBuilder
         End If
         ' With this setting on, any existing file is deleted without asking.
         If cmm.ReplaceExistingFile Then
-            Kill(FilePath)
+            If File.Exists(FilePath) Then Kill(FilePath)
         Else
             If File.Exists(FilePath) Then
                 If cmm.ConfirmFileOverwrite(strPanelTypeName, STITLE) Then
@@ -43,9 +43,7 @@ Partial Public Class frmPanelBuilder
                         End If
                     End If
                 Else
-                    ' Declining clears the changed flag, so the design counts as handled even
-                    ' though no file was written.
-                    typeChanged = False
+                    ' Declining leaves the changed flag as it is, because no file was written.
                     Me.Cursor = Cursors.Default
                     Return False
                 End If
