@@ -49,7 +49,7 @@ Partial Public Class frmPanelBuilder
                     strFileName = FilePath & "\" & Width & cboTypes.Text & ".sif"
 
                     'kill existing files with same name.
-                    If strFileName = "" Then
+                    If FilePath = "" Then
                         MsgBox("No file path specified to save to.", MsgBoxStyle.Exclamation, "  No Save Path Specified")
                         Save_SIF = False
                         Exit Function
