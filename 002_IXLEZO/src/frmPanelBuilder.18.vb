@@ -565,6 +565,7 @@ Partial Public Class frmPanelBuilder
 
         Dim frmFHTile As New frmFullHeightOptions
         frmFHTile.ShowDialog()
+        frmFHTile.Dispose()
         If FH_Type = FullHeightType.FH_Canceled Then Exit Sub
         ' Any full-height tiles already present in the 44 tile slots (0 to 43) are cleared first.
         ' Only the newly chosen pair then remains. A cancelled dialog leaves the existing tiles
