@@ -118,8 +118,8 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub frmBuilder_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' PromptForSaving returns True only when the user picks Cancel, which keeps the form open.
-        ' Yes and No both let it close.
+        ' PromptForSaving returns True when the user picks Cancel or a Yes save does not complete,
+        ' which keeps the form open. No and a completed Yes let it close.
         If PromptForSaving() = True Then
             e.Cancel = True
         End If
@@ -156,11 +156,10 @@ Partial Public Class frmPanelBuilder
                 Else
                     'call save code
                     If strPanelTypeName = "" Then
-                        SaveAs()
+                        Return Not SaveAs()
                     Else
-                        SaveFiles()
+                        Return Not SaveFiles()
                     End If
-                    Return False
                 End If
             End If
         Else
@@ -324,8 +323,8 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub frmBuilder_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        ' Forces TopMost on every activation, whatever the AlwaysOnTop setting holds.
-        TopMost = True
+        ' Applies the AlwaysOnTop setting on every activation.
+        TopMost = boolAlwaysOnTop
     End Sub
 
     Private Sub frmBuilder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
