@@ -532,12 +532,12 @@ Partial Public Class frmPanelBuilder
         If cPanel(0).Type = cOBMEVEXPanel.PanelTypes.System_Sliding_Door Then
             Return True
         ElseIf cPanel(0).Type = cOBMEVEXPanel.PanelTypes.FullHeight_Door Or cPanel(0).Type = cOBMEVEXPanel.PanelTypes.System_Door Then
-            ' On a door with stackers, a tile is rejected once its bottom reaches the top
+            ' On a door with stackers, a tile is rejected once its bottom reaches the lowest
             ' stacker's bottom plus 3 pixels, so only tiles wholly on the stackers pass. On a door
             ' with no stackers, every tile is rejected.
             If cPanel(0).StackOnCount >= 1 Then
                 'This is case one or more stacker is connected and the height of stacker is less than the height of door
-                intStackBottom = Outsidepanel(cPanel(0).StackOnCount).Bottom + panelTop + 3
+                intStackBottom = Outsidepanel(1).Bottom + panelTop + 3
 
                 intAbsoluteTileBottom = cTile(index).Bottom
                 If intAbsoluteTileBottom >= intStackBottom Then Return True Else Return False
