@@ -58,7 +58,7 @@ Module mTileInfo
     End Function
 
     ''' <summary>
-    ''' 60 has no case here and yields PW_0, even though ConvertPanelWidth_PW_STR produces "60".
+    ''' Widths with no case here yield PW_0.
     ''' </summary>
     Public Function ConvertPanelWidth_INT_PW(PanelWidth As Integer) As cOBMEVEXPanel.PanelWidths
         Select Case PanelWidth
@@ -76,6 +76,8 @@ Module mTileInfo
                 ConvertPanelWidth_INT_PW = cOBMEVEXPanel.PanelWidths.PW_42
             Case 48
                 ConvertPanelWidth_INT_PW = cOBMEVEXPanel.PanelWidths.PW_48
+            Case 60
+                ConvertPanelWidth_INT_PW = cOBMEVEXPanel.PanelWidths.PW_60
             Case Else
                 ConvertPanelWidth_INT_PW = cOBMEVEXPanel.PanelWidths.PW_0
         End Select
