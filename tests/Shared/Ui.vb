@@ -27,6 +27,9 @@ Public Module Ui
                                    If busy OrElse done Then Exit Sub
                                    Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
                                    If f Is Nothing OrElse Not f.Visible Then Exit Sub
+                                   ' A start that is still in its Load or Shown handler pumps this
+                                   ' timer from Application.DoEvents; the body waits for it to end.
+                                   If New Diagnostics.StackTrace().GetFrames().Any(Function(x) x.GetMethod().Name = "DoEvents") Then Exit Sub
                                    ticks += 1
                                    If ticks < 3 Then Exit Sub ' lets the Shown handlers end
                                    busy = True
