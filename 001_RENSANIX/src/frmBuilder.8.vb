@@ -418,7 +418,7 @@ Partial Public Class frmBuilder
         Me.Cursor = cCursors.customCursors(0)
         intcurrentTile = mTileInfo.FindAvailableTileIndex
         If intcurrentTile = 100 Then
-            MsgBox("Error - Ran out of Tiles to place.", MsgBoxStyle.Question + MsgBoxStyle.Information, "  ProjectPanel - Error")
+            MsgBox("Error - Ran out of Tiles to place.", MsgBoxStyle.Critical, "  ProjectPanel - Error")
             Exit Sub
         End If
 
