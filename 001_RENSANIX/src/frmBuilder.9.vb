@@ -410,8 +410,9 @@ Partial Public Class frmBuilder
     End Sub
 
     Private Sub mnuPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPath.Click
-        CommComponent.ShowProjectPath(strTheProjectPath)
         Me.TopMost = False
+        CommComponent.ShowProjectPath(strTheProjectPath)
+        Me.TopMost = boolAlwaysOnTop
     End Sub
 
     Private Sub mnuOnTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOnTop.Click
