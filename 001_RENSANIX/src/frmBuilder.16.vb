@@ -364,9 +364,9 @@ Partial Public Class frmBuilder
 
     Private Sub UpdatePanelOptionMenu()
         Dim isPlaced As Boolean
-        ' Tile slots 0 to 14 are scanned, so cTile must hold at least 15 entries. The clear and
-        ' match items are enabled once any tile is placed.
-        For I As Integer = 0 To 14
+        ' All 20 tile slots are scanned. The clear and match items are enabled once any tile is
+        ' placed.
+        For I As Integer = 0 To 19
             If cTile(I).Placed Then
                 isPlaced = True
                 Exit For
@@ -460,7 +460,7 @@ Partial Public Class frmBuilder
             strTag3 = strtemp
             UpdateFrameProperty(0)
         End If
-        Me.TopMost = True
+        Me.TopMost = boolAlwaysOnTop
 
     End Sub
 
