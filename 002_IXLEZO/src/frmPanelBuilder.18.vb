@@ -322,7 +322,7 @@ Partial Public Class frmPanelBuilder
             strTag3 = strMessage
             UpdateFrameProperty(0)
         End If
-        Me.TopMost = True
+        Me.TopMost = boolAlwaysOnTop
     End Sub
 
     Private Function SelectedBasePanelHeight(ByVal I As Integer) As cOBMEVEXPanel.PanelHeights
