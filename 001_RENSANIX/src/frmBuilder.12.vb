@@ -39,10 +39,7 @@ Partial Public Class frmBuilder
                             Exit Function
                         End If
                     Else
-                        'Not sure if this needs to be in here
-                        'whats the difference between pm/rensanix since
-                        'the clean dim command is not needed
-                        typeChanged = False
+                        ' Declining leaves the changed flag as it is, because no file was written.
                         Me.Cursor = Cursors.Default
                         Save_PTY = False
                         Exit Function
