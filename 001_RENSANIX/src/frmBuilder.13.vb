@@ -129,7 +129,7 @@ Partial Public Class frmBuilder
 
                 CombinedFileName = FilePath & "\" & PartCount & cboTypes.Text & ".sif"
 
-                If CombinedFileName = "" Then
+                If FilePath = "" Then
                     MsgBox("No file path specified to save to.", MsgBoxStyle.Exclamation, "  No Save Path Specified")
                     Save_SIF = False
                     Exit Function
