@@ -121,18 +121,19 @@ Partial Public Class frmBuilder
                             ' Tile options are appended without a blank check, so every option
                             ' counted by TileON_Level adds a line to all three lists.
                             For i = 1 To intCountOptionTileONs
+                                Dim firstOption As Boolean = (PanelOptionPreview(m).OC(currentItemcount) = "")
                                 If PanelOptionPreview(m).OC(currentItemcount) = "" Then
                                     PanelOptionPreview(m).OC(currentItemcount) = curTile.sifData.ONs(j, i)
                                 Else
                                     PanelOptionPreview(m).OC(currentItemcount) &= Environment.NewLine & curTile.sifData.ONs(j, i)
                                 End If
-                                If PanelOptionPreview(m).OD(currentItemcount) = "" Then
+                                If firstOption Then
                                     PanelOptionPreview(m).OD(currentItemcount) = curTile.sifData.ODs(j, i)
                                 Else
                                     PanelOptionPreview(m).OD(currentItemcount) &= Environment.NewLine & curTile.sifData.ODs(j, i)
                                 End If
 
-                                If PanelOptionPreview(m).UL(currentItemcount) = "" Then
+                                If firstOption Then
                                     PanelOptionPreview(m).UL(currentItemcount) = curTile.sifData.OLs(j, i)
                                 Else
                                     PanelOptionPreview(m).UL(currentItemcount) &= Environment.NewLine & curTile.sifData.OLs(j, i)
