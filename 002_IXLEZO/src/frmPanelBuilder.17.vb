@@ -55,20 +55,20 @@ Partial Public Class frmPanelBuilder
                                     ' together. That keeps OC, OD and UL lined up one line per
                                     ' option.
                                     If cPanel(i).sifData.ONs(k, l) <> "" Then
-
+                                        Dim firstOption As Boolean = (.OC(j) = "")
                                         If .OC(j) = "" Then
                                             .OC(j) = cPanel(i).sifData.ONs(k, l)
                                         Else
                                             .OC(j) += Environment.NewLine & cPanel(i).sifData.ONs(k, l)
                                         End If
 
-                                        If .OD(j) = "" Then
+                                        If firstOption Then
                                             .OD(j) = cPanel(i).sifData.ODs(k, l)
                                         Else
                                             .OD(j) += Environment.NewLine & cPanel(i).sifData.ODs(k, l)
                                         End If
 
-                                        If .UL(j) = "" Then
+                                        If firstOption Then
                                             .UL(j) = cPanel(i).sifData.OLs(k, l)
                                         Else
                                             .UL(j) += Environment.NewLine & cPanel(i).sifData.OLs(k, l)
@@ -100,19 +100,20 @@ Partial Public Class frmPanelBuilder
 
                             For k = 1 To .GTable_Counter
                                 For l = 1 To .TileON_Level(k)
+                                    Dim firstOption As Boolean = (PanelOptionPreview(m).OC(j) = "")
                                     If PanelOptionPreview(m).OC(j) = "" Then
                                         PanelOptionPreview(m).OC(j) = .sifData.ONs(k, l)
                                     Else
                                         PanelOptionPreview(m).OC(j) += Environment.NewLine & .sifData.ONs(k, l)
                                     End If
 
-                                    If PanelOptionPreview(m).OD(j) = "" Then
+                                    If firstOption Then
                                         PanelOptionPreview(m).OD(j) = .sifData.ODs(k, l)
                                     Else
                                         PanelOptionPreview(m).OD(j) += Environment.NewLine & .sifData.ODs(k, l)
                                     End If
 
-                                    If PanelOptionPreview(m).UL(j) = "" Then
+                                    If firstOption Then
                                         PanelOptionPreview(m).UL(j) = .sifData.OLs(k, l)
                                     Else
                                         PanelOptionPreview(m).UL(j) += Environment.NewLine & .sifData.OLs(k, l)
@@ -459,7 +460,9 @@ Partial Public Class frmPanelBuilder
         Const Sys_45_Hight As Integer = 85
         e.Graphics.DrawLine(myperforation, 0, Sys_45_Hight, 363, Sys_45_Hight)
 
-        e.Graphics.DrawString("Max Height 97'' ", New Font("Arial", 7), Brushes.Fuchsia, 10, 64)
+        Using fMax As New Font("Arial", 7)
+            e.Graphics.DrawString("Max Height 97'' ", fMax, Brushes.Fuchsia, 10, 64)
+        End Using
 
         ' Only the maximum-height line is dashed; the markers below are solid.
         myperforation.DashStyle = Drawing2D.DashStyle.Solid
@@ -494,7 +497,7 @@ Partial Public Class frmPanelBuilder
             Otext = ConvertPanelHeight_PH_STR(cPanel(0).pHeight) & ChrW(34)
             e.Graphics.DrawLine(myperforation, 5, Otop, 5, RBottom)
             e.Graphics.DrawLine(myperforation, 1, Otop, RigtIndent, Otop)
-            e.Graphics.DrawString(Otext, New Font("Arial", 6.75), mybrush, 8, Otop + halfHeight - 2)
+            e.Graphics.DrawString(Otext, printFont, mybrush, 8, Otop + halfHeight - 2)
             e.Graphics.DrawLine(myperforation, 1, RBottom, RigtIndent, RBottom)
         End If
         ' Side labels top
@@ -508,13 +511,14 @@ Partial Public Class frmPanelBuilder
                 ' The vertical line is split into two pieces, leaving a gap from half height minus
                 ' 4 to half height plus 5 where the height text is drawn.
                 e.Graphics.DrawLine(myperforation, Left, panelTop, Left, panelTop + CInt(Outsidepanel(j).Height / 2 - 4))
-                e.Graphics.DrawString(Otext, New Font("Arial", 6.75), mybrush, LeftIndent, panelTop + CInt(Outsidepanel(j).Height / 2 - 4))
+                e.Graphics.DrawString(Otext, printFont, mybrush, LeftIndent, panelTop + CInt(Outsidepanel(j).Height / 2 - 4))
                 e.Graphics.DrawLine(myperforation, Left, panelTop + CInt(Outsidepanel(j).Height / 2 + 5), Left, panelTop + Outsidepanel(j).Height)
             End If
             j += 1
         Loop
         myperforation.Dispose()
-        imageGraphics.Dispose()
+        myPen.Dispose()
+        printFont.Dispose()
 
     End Sub
 
