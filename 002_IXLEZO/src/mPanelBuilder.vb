@@ -36,9 +36,7 @@ Module mPanelBuilder
     End Function
     ''' <summary>
     ''' Joins entries 1 to pnlIndex of both label arrays with ";", giving A;B;C for three entries.
-    ''' Entry 0 is skipped, and a pnlIndex of 0 gives two empty strings. Only bmpSelectedTileAbv is
-    ''' tested, so the two lists stay aligned only while every TileColorTextLabel entry is
-    ''' non-empty.
+    ''' Entry 0 is skipped, and a pnlIndex of 0 gives two empty strings.
     ''' </summary>
     Public Sub ShowPrintPreview(ByVal pnlIndex As Integer)
 
@@ -50,7 +48,7 @@ Module mPanelBuilder
             bmpSelectedTileBlw = ""
 
             For j = 1 To pnlIndex
-                If bmpSelectedTileAbv = "" Then
+                If j = 1 Then
                     bmpSelectedTileAbv = TileColorTextLabel(j)
                     bmpSelectedTileBlw = TileColorTextLabelTop(j)
                 Else
