@@ -34,7 +34,7 @@ Partial Public Class frmBuilder
         Me.mnuClose.Image = CType(resources.GetObject("mnuClose.Image"), System.Drawing.Image)
         Me.mnuClose.ImageTransparentColor = System.Drawing.Color.White
         Me.mnuClose.Name = "mnuClose"
-        Me.mnuClose.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
+        Me.mnuClose.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.W), System.Windows.Forms.Keys)
         Me.mnuClose.Size = New System.Drawing.Size(176, 22)
         Me.mnuClose.Tag = "Close"
         Me.mnuClose.Text = "&Close"
