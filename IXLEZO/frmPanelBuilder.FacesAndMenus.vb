@@ -158,7 +158,7 @@ Partial Public Class frmPanelBuilder
     ''' overlap is allowed.
     ''' </summary>
     Private Function BadInsertionPoint(ByVal X1 As Integer, ByVal Y1 As Integer, ByVal Y2 As Integer) As Boolean
-        For i As Integer = 0 To 43
+        For i As Integer = 0 To nMaxTiles
             If cTile(i).Placed = True Then
                 Dim OnTileTop As Integer = cTile(i).Top, OnTileLeft, OnTileRight As Integer
                 Dim OnTileBottom As Integer = OnTileTop + cTile(i).Height
@@ -228,7 +228,7 @@ Partial Public Class frmPanelBuilder
         Dim i As Integer
         ' Part numbers on all 44 tiles and 3 faces are reassigned so the new setting shows at
         ' once.
-        For i = 0 To 43
+        For i = 0 To nMaxTiles
             Call AssignTilePartnumber(i)
         Next
         For i = 0 To 2
@@ -578,7 +578,7 @@ ToolbarError:
     End Sub
 
     Private Sub OptionCheckMarkerOff(ByVal taking As Boolean)
-        For i As Integer = 0 To 43
+        For i As Integer = 0 To nMaxTiles
             If cTile(i).Placed = True Then cTile(i).picOption.Visible = taking
         Next
         For i As Integer = 0 To 2

@@ -72,7 +72,7 @@ Partial Public Class frmPanelBuilder
         ' Creates the 44 tile controls once, slots 0 to 43 of cTile. Each Index equals its slot.
         ' Tiles start hidden at a fixed spot, and their parent is the form, so their coordinates
         ' are form coordinates.
-        For x = 0 To 43
+        For x = 0 To nMaxTiles
             _BRASADEX = New BRASADEX
             With _BRASADEX
                 .Name = "BRASADEX" + x.ToString

@@ -232,7 +232,7 @@ Partial Public Class frmPanelBuilder
             cPanel(0).pHeightTotal = ConvertPanelHeight_STR_PH(lblTotalHeight.Text)
 
             'UPDATE TILES
-            For I = 0 To 43
+            For I = 0 To nMaxTiles
                 If cmm.INI_Read("Tiles", "Tile_" & I & "_tPlaced", FilePath, "") = "True" Then
                     J = FindAvailableTileIndex()
 

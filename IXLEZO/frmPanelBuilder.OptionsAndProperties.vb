@@ -234,7 +234,7 @@ Partial Public Class frmPanelBuilder
         Dim blnTempPlaced As Boolean
         ' Clear All and Match are enabled only when at least one of the 44 tile slots holds a
         ' placed tile.
-        For j As Integer = 0 To 43
+        For j As Integer = 0 To nMaxTiles
             If cTile(j).Placed Then blnTempPlaced = True : Exit For
         Next
 
@@ -570,7 +570,7 @@ Partial Public Class frmPanelBuilder
         ' Any full-height tiles already present in the 44 tile slots (0 to 43) are cleared first.
         ' Only the newly chosen pair then remains. A cancelled dialog leaves the existing tiles
         ' untouched.
-        For i As Integer = 0 To 43
+        For i As Integer = 0 To nMaxTiles
             If cTile(i).Placed Or cTile(i).Visible Then
                 If cTile(i).tType = BRASADEX.TileTypes.FullHeight_Fabric Or cTile(i).tType = BRASADEX.TileTypes.FullHeight_Veneer _
                                                   Then ClearTile(i)

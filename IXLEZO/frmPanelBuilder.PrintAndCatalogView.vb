@@ -82,7 +82,7 @@ Partial Public Class frmPanelBuilder
             Next
 
             ' cTile holds 44 tiles, indexed 0 to 43.
-            For i = 0 To 43
+            For i = 0 To nMaxTiles
                 With cTile(i)
                     If .Placed Then
                         If .GTable_Counter > 0 Then
@@ -187,7 +187,7 @@ Partial Public Class frmPanelBuilder
         Dim l As Integer
         Dim m As Integer
 
-        Do While k <= 43
+        Do While k <= nMaxTiles
             If cTile(k).Placed Then
                 If cTile(k).PanelLocation = PBDragButton.PanelLocations.PP_TOP_TRIM Then
                     Top(l) = CType(cTile(k), Control).Top - 60
@@ -228,7 +228,7 @@ Partial Public Class frmPanelBuilder
         Dim l As Integer
         Dim m As Integer
 
-        Do While k <= 43
+        Do While k <= nMaxTiles
 
             If cTile(k).Placed Then
 

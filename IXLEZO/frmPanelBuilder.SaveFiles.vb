@@ -88,7 +88,7 @@ Partial Public Class frmPanelBuilder
         ' For each side and level from 1 to 16, this records which cTile slot holds the placed
         ' tile. If two tiles share a side and level, the higher slot index is kept. Levels outside
         ' 1 to 16 and tiles on neither side are not recorded.
-        For i = 0 To 43
+        For i = 0 To nMaxTiles
             If cTile(i).Placed Then
                 If cTile(i).PanelLocation = DragButton.PBDragButton.PanelLocations.Inside Then
                     If cTile(i).Level = 1 Then
@@ -231,7 +231,7 @@ Partial Public Class frmPanelBuilder
         ' Tile rules are checked only when the frame type has already allowed the width. Each
         ' placed tile among the 44 slots is tested by its type group.
         If WidthOK Then
-            For i = 0 To 43
+            For i = 0 To nMaxTiles
                 If cTile(i).Placed = True Then
                     Select Case cTile(i).tType
                         Case BRASADEX.TileTypes.Perforated_Steel, BRASADEX.TileTypes.Marker, BRASADEX.TileTypes.Slatwall, BRASADEX.TileTypes.PowerAccess_NPPB, _
@@ -287,7 +287,7 @@ Partial Public Class frmPanelBuilder
         ' Every placed tile adds a 3D component, except Window_Back and Passage_Back. For example,
         ' a panel with one stacker and 4 placed tiles, one of them Window_Back, gives 1 + 1 + 3 =
         ' 5.
-        For i = 0 To 43
+        For i = 0 To nMaxTiles
             If cTile(i).Placed = True Then
                 If cTile(i).tType <> BRASADEX.TileTypes.Window_Back And cTile(i).tType <> BRASADEX.TileTypes.Passage_Back Then Component3D += 1
             End If

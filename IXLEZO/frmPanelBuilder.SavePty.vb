@@ -132,7 +132,7 @@ Partial Public Class frmPanelBuilder
         PrintLine(1, "[Tiles]")
         ' There are 44 tile slots. Only placed tiles are written, and the back tiles are skipped
         ' even when placed.
-        For d = 0 To 43
+        For d = 0 To nMaxTiles
             If cTile(d).Placed Then
                 With cTile(d)
                     If .tType = BRASADEX.TileTypes.Passage_Back Or

@@ -120,7 +120,7 @@ Partial Public Class frmPanelBuilder
 
                     ' Tiles 0 to 43 are checked; back tiles of windows and passages are never
                     ' written, priced or totalled.
-                    For I = 0 To 43
+                    For I = 0 To nMaxTiles
                         With cTile(I)
                             If .Placed Then
                                 If .tType <> BRASADEX.TileTypes.Window_Back And .tType <> BRASADEX.TileTypes.Passage_Back Then

@@ -13,7 +13,7 @@ Partial Public Class frmPanelBuilder
 
         ' Placed tiles on the level being removed are cleared first, while that level still
         ' exists.
-        For i = 0 To 43 Step 1
+        For i = 0 To nMaxTiles Step 1
             If (cTile(i).Placed) Then
                 If cTile(i).StackOnLevel = StackCount Then
                     ClearTile(i)
@@ -220,7 +220,7 @@ Partial Public Class frmPanelBuilder
     Private Sub AssignAllTileImage()
         Dim intCount As Integer
 
-        For intCount = 0 To 43 Step 1
+        For intCount = 0 To nMaxTiles Step 1
             AssignTileImage(intCount)
         Next intCount
     End Sub
@@ -233,7 +233,7 @@ Partial Public Class frmPanelBuilder
         ' lookups are compared against the same value.
         Captured_Index = 100
 
-        For i = 0 To 43
+        For i = 0 To nMaxTiles
             ' A full-height tile also takes a stacker frame down before the tile is cleared.
             If cTile(i).tType = BRASADEX.TileTypes.FullHeight_Fabric Or cTile(i).tType = BRASADEX.TileTypes.FullHeight_Veneer Then
                 StackOn_Remove(cTile(i).StackOnLevel)
@@ -412,7 +412,7 @@ Partial Public Class frmPanelBuilder
         Dim intBY1 As Integer, intBY2 As Integer
 
         ' The tile being tested is skipped, and so are tiles that are not placed.
-        For intCount = 0 To 43 Step 1
+        For intCount = 0 To nMaxTiles Step 1
             If intCount <> Index Then
                 If cTile(intCount).Placed Then
                     intAX1 = cTile(intCount).Left

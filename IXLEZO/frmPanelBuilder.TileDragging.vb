@@ -479,7 +479,7 @@ Partial Public Class frmPanelBuilder
         Dim A As Integer
         Dim Fronts As Integer = 1
         Dim Backs As Integer = 0
-        For A = 0 To 43
+        For A = 0 To nMaxTiles
             If A <> Index And cTile(A).Placed = True Then
                 If cTile(A).Top > cTile(Index).Top - 2 And cTile(A).Top < cTile(Index).Top + 2 Then
                     If cTile(A).tType = TileTypes.Window Or cTile(A).tType = TileTypes.Passage Then Fronts += 1
@@ -498,10 +498,10 @@ Partial Public Class frmPanelBuilder
         ' Covers tile slots 0 to 43. A back tile survives only if another placed Window or Passage
         ' tile has a Top within 1 px of its own, meaning a difference of -1, 0 or 1. X is reset
         ' after each kept tile so that the next back tile is judged on its own.
-        For A = 0 To 43
+        For A = 0 To nMaxTiles
             If cTile(A).tType = TileTypes.Window_Back Or cTile(A).tType = TileTypes.Passage_Back Then
                 If cTile(A).Placed = True Then
-                    For B = 0 To 43
+                    For B = 0 To nMaxTiles
                         If B <> A And cTile(B).Placed = True Then
                             If cTile(B).Top > cTile(A).Top - 2 And cTile(B).Top < cTile(A).Top + 2 Then
                                 If cTile(B).tType = TileTypes.Window Or cTile(B).tType = TileTypes.Passage Then
@@ -526,7 +526,7 @@ Partial Public Class frmPanelBuilder
         ' Every inside tile except the back tiles is cleared first. This frees slots for the
         ' copies below and prevents duplicates. Back tiles are kept because they belong to outside
         ' windows and passages.
-        For A = 0 To 43
+        For A = 0 To nMaxTiles
             If cTile(A).Placed = True Then
                 If cTile(A).PanelLocation = PanelLocations.Inside Then
                     If cTile(A).tType <> TileTypes.Passage_Back And _
@@ -534,7 +534,7 @@ Partial Public Class frmPanelBuilder
                 End If
             End If
         Next
-        For A = 0 To 43
+        For A = 0 To nMaxTiles
             If cTile(A).Placed = True And cTile(A).PanelLocation = PanelLocations.Outside Then
                 ' Windows and passages are not copied, because their inside face is already the
                 ' back tile made by PlaceGlazeOpenBack.
