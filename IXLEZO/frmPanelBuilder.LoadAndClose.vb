@@ -194,11 +194,7 @@ Partial Public Class frmPanelBuilder
                     If strPanelTypeName = OldPanelTypeName Then
                         cmm.ReplaceExistingFile = True
                     End If
-                    If SaveFiles() = True Then
-                        Return True
-                    Else
-                        Return False
-                    End If
+                    Return SaveFiles()
                 End If
             End With
         End If

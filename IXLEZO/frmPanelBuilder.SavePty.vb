@@ -35,12 +35,7 @@ Partial Public Class frmPanelBuilder
                     Else
                         ' The overwrite was confirmed but replacement is not selected, so the save
                         ' is handed to SaveAs and nothing is written here.
-                        Dim b As Boolean = SaveAs()
-                        If b Then
-                            Return True
-                        Else
-                            Return False
-                        End If
+                        Return SaveAs()
                     End If
                 Else
                     ' Declining leaves the changed flag as it is, because no file was written.

@@ -177,11 +177,7 @@ Partial Public Class frmBuilder
                     End If
 
 
-                    If SaveFiles() Then
-                        Return True
-                    Else
-                        Return False
-                    End If
+                    Return SaveFiles()
 
                 End If
             End With
