@@ -56,7 +56,7 @@ Partial Public Class frmPanelBuilder
                                     ' option.
                                     If cPanel(i).sifData.ONs(k, l) <> "" Then
                                         Dim firstOption As Boolean = (.OC(j) = "")
-                                        If .OC(j) = "" Then
+                                        If firstOption Then
                                             .OC(j) = cPanel(i).sifData.ONs(k, l)
                                         Else
                                             .OC(j) += Environment.NewLine & cPanel(i).sifData.ONs(k, l)
@@ -101,7 +101,7 @@ Partial Public Class frmPanelBuilder
                             For k = 1 To .GTable_Counter
                                 For l = 1 To .TileON_Level(k)
                                     Dim firstOption As Boolean = (PanelOptionPreview(m).OC(j) = "")
-                                    If PanelOptionPreview(m).OC(j) = "" Then
+                                    If firstOption Then
                                         PanelOptionPreview(m).OC(j) = .sifData.ONs(k, l)
                                     Else
                                         PanelOptionPreview(m).OC(j) += Environment.NewLine & .sifData.ONs(k, l)
@@ -450,7 +450,6 @@ Partial Public Class frmPanelBuilder
         Dim myperforation As New Pen(Color.DarkBlue, 1)
         Dim mybrush As Brush = System.Drawing.Brushes.DarkBlue
 
-        Dim imageGraphics As Graphics = e.Graphics
         Dim printFont As New Font("Arial", 6.75)
 
         myperforation.DashCap = Drawing2D.DashCap.Round

@@ -82,8 +82,7 @@ Partial Public Class frmBuilder
 		oldheight = mDeclare.cPanel(0).pHeight
 
 
-		Dim oldbeltway As cCAPPanel.BeltwayType
-		oldbeltway = mDeclare.cPanel(0).Beltway
+		Dim oldbeltway As cCAPPanel.BeltwayType = mDeclare.cPanel(0).Beltway
 		mDeclare.cPanel(0).Type = cCAPPanel.PanelTypes.Powered
 		mDeclare.cPanel(0).Beltway = cCAPPanel.BeltwayType.Powered
 

@@ -66,7 +66,7 @@ Partial Public Class frmBuilder
                                         ' "", so the first value is stored without a leading
                                         ' newline.
                                         Dim firstOption As Boolean = (.OC(currentItemcount) = "")
-                                        If .OC(currentItemcount) = "" Then
+                                        If firstOption Then
                                             .OC(currentItemcount) = cPanel(curPanelCol).sifData.ONs(j, col)
                                         Else
                                             .OC(currentItemcount) &= Environment.NewLine & cPanel(curPanelCol).sifData.ONs(j, col)
@@ -122,7 +122,7 @@ Partial Public Class frmBuilder
                             ' counted by TileON_Level adds a line to all three lists.
                             For i = 1 To intCountOptionTileONs
                                 Dim firstOption As Boolean = (PanelOptionPreview(m).OC(currentItemcount) = "")
-                                If PanelOptionPreview(m).OC(currentItemcount) = "" Then
+                                If firstOption Then
                                     PanelOptionPreview(m).OC(currentItemcount) = curTile.sifData.ONs(j, i)
                                 Else
                                     PanelOptionPreview(m).OC(currentItemcount) &= Environment.NewLine & curTile.sifData.ONs(j, i)
