@@ -80,7 +80,7 @@ Partial Public Class frmPanelBuilder
     Private Sub FindInsideOutsideTiles()
         Dim i As Short
 
-        For i = 0 To 15
+        For i = 0 To 16
             boolFoundInside(i) = False
             boolFoundOutside(i) = False
         Next i
@@ -250,6 +250,8 @@ Partial Public Class frmPanelBuilder
                         Case Else
                             WidthOK = True
                     End Select
+                    ' A width that one tile refuses stays refused, whatever tile comes later.
+                    If Not WidthOK Then Exit For
                 End If
             Next i
         End If
