@@ -32,7 +32,7 @@ Module mReadCatalog
             If EditOption Then
                 If isFrame Then
                     If isTopTrim Then
-                        If cPanel(Index).TopTrimON_Counter > 0 And (cPanel(Index).TopTrimOptions <> "") Then str2 = cPanel(0).TopTrimOptions
+                        If cPanel(0).TopTrimON_Counter > 0 And (cPanel(0).TopTrimOptions <> "") Then str2 = cPanel(0).TopTrimOptions
                     Else
                         If cPanel(Index).FrameON_Counter > 0 And (cPanel(Index).FrameOptions <> "") Then str2 = cPanel(Index).FrameOptions
                     End If

@@ -34,7 +34,7 @@ Module mReadCatalog
                     If isTopTrim = True Then
                         ' Top trim options are stored on cPanel(0), the same panel the read-back
                         ' fills for top trim.
-                        If cPanel(Index).TopTrimON_Counter > 0 And cPanel(Index).TopTrimOptions <> "" Then
+                        If cPanel(0).TopTrimON_Counter > 0 And cPanel(0).TopTrimOptions <> "" Then
                             TheOptions = cPanel(0).TopTrimOptions
                         End If
                     Else

@@ -34,6 +34,17 @@ Public Class CatalogTests
                         Assert.Contains("|ON=.FF|OD=Fabric face|OG=Power Tile Face|OL=15|", sif)
                         Assert.Contains("|PN=CTC24|PD=Top cap, full frame|PL=38.00|", sif)
                         Assert.Contains("|ON=.F2|OD=Grade 2 fabric|OG=Fabric|OL=18|", sif)
+
+                        ' From a stacker's face to the top cap's icon: its menu opens the top cap's picker with the stored options.
+                        Pick("CAP", "CSFRxx8", True)
+                        Click(f, "Ex_AddFrame_3")
+                        Dim shown As New List(Of String)
+                        Pick("CAP", "CTCxx", True, {1}, shown)
+                        Raise(mDeclare.Outsidepanel(1), "OnMouseMove", Mouse(5, 5, MouseButtons.None))
+                        Raise(Field(Of Control)(f, "picTopTrimOption"), "OnMouseMove", Mouse(5, 5, MouseButtons.None))
+                        Raise(Field(Of ContextMenuStrip)(f, "mnuPopupPanel"), "OnOpening", New ComponentModel.CancelEventArgs())
+                        Field(Of ToolStripMenuItem)(f, "mnuCatalogView_Panel").PerformClick()
+                        Assert.Equal({".TA   Anodized aluminum"}, shown)
                     End Sub, project)
     End Sub
 
