@@ -21,7 +21,7 @@ Partial Public Class frmPanelBuilder
         Dim j As Integer = -1
         Dim MaxOptionNumber As Integer = 14
         Dim totalPanels As Integer = 10
-        ' With no frame options, one empty slot is created and ItemCount becomes 0.
+        ' With no frame options, one empty slot comes first. The frames and tiles with options follow it.
         If cPanel(0).FrameON_Counter <= 0 Then
             j += 1
             ReDim Preserve PanelOptionPreview(m)
@@ -31,11 +31,61 @@ Partial Public Class frmPanelBuilder
             ReDim Preserve PanelOptionPreview(m).UL(j)
             ReDim Preserve PanelOptionPreview(m).Side(j)
             ReDim Preserve PanelOptionPreview(m).IndexLevel(j)
-        Else
-            ReDim Preserve PanelOptionPreview(m)
-            For i = 0 To 2
-                If Outsidepanel(i).Visible Then
-                    If cPanel(i).GTable_Counter > 0 Then
+        End If
+        ReDim Preserve PanelOptionPreview(m)
+        For i = 0 To 2
+            If Outsidepanel(i).Visible Then
+                If cPanel(i).GTable_Counter > 0 Then
+                    j += 1
+                    ReDim Preserve PanelOptionPreview(m).PN(j)
+                    ReDim Preserve PanelOptionPreview(m).OC(j)
+                    ReDim Preserve PanelOptionPreview(m).OD(j)
+                    ReDim Preserve PanelOptionPreview(m).UL(j)
+                    ReDim Preserve PanelOptionPreview(m).Side(j)
+                    ReDim Preserve PanelOptionPreview(m).IndexLevel(j)
+                    With PanelOptionPreview(m)
+                        .PN(j) = cPanel(i).PartNumber
+                        .Side(j) = " "
+                        ' Frames 0, 1 and 2 get IndexLevel 11, 12 and 13.
+                        .IndexLevel(j) = CInt(i + totalPanels + 1)
+
+                        For k = 1 To cPanel(i).GTable_Counter
+                            For l = 1 To cPanel(i).FrameON_Level(k)
+                                ' Blank option numbers are skipped for all three columns
+                                ' together. That keeps OC, OD and UL lined up one line per
+                                ' option.
+                                If cPanel(i).sifData.ONs(k, l) <> "" Then
+                                    Dim firstOption As Boolean = (.OC(j) = "")
+                                    If firstOption Then
+                                        .OC(j) = cPanel(i).sifData.ONs(k, l)
+                                    Else
+                                        .OC(j) += Environment.NewLine & cPanel(i).sifData.ONs(k, l)
+                                    End If
+
+                                    If firstOption Then
+                                        .OD(j) = cPanel(i).sifData.ODs(k, l)
+                                    Else
+                                        .OD(j) += Environment.NewLine & cPanel(i).sifData.ODs(k, l)
+                                    End If
+
+                                    If firstOption Then
+                                        .UL(j) = cPanel(i).sifData.OLs(k, l)
+                                    Else
+                                        .UL(j) += Environment.NewLine & cPanel(i).sifData.OLs(k, l)
+                                    End If
+                                End If
+                            Next
+                        Next
+                    End With
+                End If
+            End If
+        Next
+
+        ' cTile holds 44 tiles, indexed 0 to 43.
+        For i = 0 To nMaxTiles
+            With cTile(i)
+                If .Placed Then
+                    If .GTable_Counter > 0 Then
                         j += 1
                         ReDim Preserve PanelOptionPreview(m).PN(j)
                         ReDim Preserve PanelOptionPreview(m).OC(j)
@@ -43,88 +93,37 @@ Partial Public Class frmPanelBuilder
                         ReDim Preserve PanelOptionPreview(m).UL(j)
                         ReDim Preserve PanelOptionPreview(m).Side(j)
                         ReDim Preserve PanelOptionPreview(m).IndexLevel(j)
-                        With PanelOptionPreview(m)
-                            .PN(j) = cPanel(i).PartNumber
-                            .Side(j) = " "
-                            ' Frames 0, 1 and 2 get IndexLevel 11, 12 and 13.
-                            .IndexLevel(j) = CInt(i + totalPanels + 1)
 
-                            For k = 1 To cPanel(i).GTable_Counter
-                                For l = 1 To cPanel(i).FrameON_Level(k)
-                                    ' Blank option numbers are skipped for all three columns
-                                    ' together. That keeps OC, OD and UL lined up one line per
-                                    ' option.
-                                    If cPanel(i).sifData.ONs(k, l) <> "" Then
-                                        Dim firstOption As Boolean = (.OC(j) = "")
-                                        If firstOption Then
-                                            .OC(j) = cPanel(i).sifData.ONs(k, l)
-                                        Else
-                                            .OC(j) += Environment.NewLine & cPanel(i).sifData.ONs(k, l)
-                                        End If
+                        PanelOptionPreview(m).PN(j) = .PartNumber
+                        PanelOptionPreview(m).Side(j) = ConvertTileLocation_Str(.PanelLocation)
+                        PanelOptionPreview(m).IndexLevel(j) = .Level
 
-                                        If firstOption Then
-                                            .OD(j) = cPanel(i).sifData.ODs(k, l)
-                                        Else
-                                            .OD(j) += Environment.NewLine & cPanel(i).sifData.ODs(k, l)
-                                        End If
+                        For k = 1 To .GTable_Counter
+                            For l = 1 To .TileON_Level(k)
+                                Dim firstOption As Boolean = (PanelOptionPreview(m).OC(j) = "")
+                                If firstOption Then
+                                    PanelOptionPreview(m).OC(j) = .sifData.ONs(k, l)
+                                Else
+                                    PanelOptionPreview(m).OC(j) += Environment.NewLine & .sifData.ONs(k, l)
+                                End If
 
-                                        If firstOption Then
-                                            .UL(j) = cPanel(i).sifData.OLs(k, l)
-                                        Else
-                                            .UL(j) += Environment.NewLine & cPanel(i).sifData.OLs(k, l)
-                                        End If
-                                    End If
-                                Next
+                                If firstOption Then
+                                    PanelOptionPreview(m).OD(j) = .sifData.ODs(k, l)
+                                Else
+                                    PanelOptionPreview(m).OD(j) += Environment.NewLine & .sifData.ODs(k, l)
+                                End If
+
+                                If firstOption Then
+                                    PanelOptionPreview(m).UL(j) = .sifData.OLs(k, l)
+                                Else
+                                    PanelOptionPreview(m).UL(j) += Environment.NewLine & .sifData.OLs(k, l)
+                                End If
                             Next
-                        End With
+                        Next
                     End If
                 End If
-            Next
-
-            ' cTile holds 44 tiles, indexed 0 to 43.
-            For i = 0 To nMaxTiles
-                With cTile(i)
-                    If .Placed Then
-                        If .GTable_Counter > 0 Then
-                            j += 1
-                            ReDim Preserve PanelOptionPreview(m).PN(j)
-                            ReDim Preserve PanelOptionPreview(m).OC(j)
-                            ReDim Preserve PanelOptionPreview(m).OD(j)
-                            ReDim Preserve PanelOptionPreview(m).UL(j)
-                            ReDim Preserve PanelOptionPreview(m).Side(j)
-                            ReDim Preserve PanelOptionPreview(m).IndexLevel(j)
-
-                            PanelOptionPreview(m).PN(j) = .PartNumber
-                            PanelOptionPreview(m).Side(j) = ConvertTileLocation_Str(.PanelLocation)
-                            PanelOptionPreview(m).IndexLevel(j) = .Level
-
-                            For k = 1 To .GTable_Counter
-                                For l = 1 To .TileON_Level(k)
-                                    Dim firstOption As Boolean = (PanelOptionPreview(m).OC(j) = "")
-                                    If firstOption Then
-                                        PanelOptionPreview(m).OC(j) = .sifData.ONs(k, l)
-                                    Else
-                                        PanelOptionPreview(m).OC(j) += Environment.NewLine & .sifData.ONs(k, l)
-                                    End If
-
-                                    If firstOption Then
-                                        PanelOptionPreview(m).OD(j) = .sifData.ODs(k, l)
-                                    Else
-                                        PanelOptionPreview(m).OD(j) += Environment.NewLine & .sifData.ODs(k, l)
-                                    End If
-
-                                    If firstOption Then
-                                        PanelOptionPreview(m).UL(j) = .sifData.OLs(k, l)
-                                    Else
-                                        PanelOptionPreview(m).UL(j) += Environment.NewLine & .sifData.OLs(k, l)
-                                    End If
-                                Next
-                            Next
-                        End If
-                    End If
-                End With
-            Next
-        End If
+            End With
+        Next
         ' ItemCount is the last slot index, not the count. If no slot was made, the previous value
         ' is left unchanged.
         If j >= 0 Then PanelOptionPreview(m).ItemCount = j

@@ -17,8 +17,8 @@ Partial Public Class frmBuilder
         Dim indexPanelSelected As Integer = 10
         currentItemcount = -1
 
-        ' With no frame options on, the entry gets a single blank row at index 0, so the preview
-        ' still has one row for this type.
+        ' With no frame options on, the entry gets a blank row at index 0, so the preview still has
+        ' a row for this type. The frames and tiles with options follow it.
         If cPanel(0).FrameON_Counter <= 0 Then
             currentItemcount += 1
             ' ReDim Preserve keeps the entries already built for earlier types while growing the
@@ -32,121 +32,119 @@ Partial Public Class frmBuilder
             ReDim Preserve PanelOptionPreview(m).Side(currentItemcount)
             ReDim Preserve PanelOptionPreview(m).IndexLevel(currentItemcount)
 
-        Else
-            ReDim Preserve PanelOptionPreview(m)
-            For curPanelCol = 0 To 2
-                If Outsidepanel(curPanelCol).Visible Then
-                    If cPanel(curPanelCol).GTable_Counter > 0 Then
-                        currentItemcount += 1
-                        ReDim Preserve PanelOptionPreview(m).PN(currentItemcount)
-                        ReDim Preserve PanelOptionPreview(m).OC(currentItemcount)
-                        ReDim Preserve PanelOptionPreview(m).OD(currentItemcount)
-                        ReDim Preserve PanelOptionPreview(m).UL(currentItemcount)
-                        ReDim Preserve PanelOptionPreview(m).Side(currentItemcount)
-                        ReDim Preserve PanelOptionPreview(m).IndexLevel(currentItemcount)
+        End If
+        ReDim Preserve PanelOptionPreview(m)
+        For curPanelCol = 0 To 2
+            If Outsidepanel(curPanelCol).Visible Then
+                If cPanel(curPanelCol).GTable_Counter > 0 Then
+                    currentItemcount += 1
+                    ReDim Preserve PanelOptionPreview(m).PN(currentItemcount)
+                    ReDim Preserve PanelOptionPreview(m).OC(currentItemcount)
+                    ReDim Preserve PanelOptionPreview(m).OD(currentItemcount)
+                    ReDim Preserve PanelOptionPreview(m).UL(currentItemcount)
+                    ReDim Preserve PanelOptionPreview(m).Side(currentItemcount)
+                    ReDim Preserve PanelOptionPreview(m).IndexLevel(currentItemcount)
 
-                        With PanelOptionPreview(m)
-                            .PN(currentItemcount) = cPanel(curPanelCol).PartNumber
-                            .Side(currentItemcount) = " "
-                            ' Frame rows get levels 11 to 13, so panel 0 gives 11 and panel 2
-                            ' gives 13. Tile rows use the tile's own Level.
-                            .IndexLevel(currentItemcount) = curPanelCol + indexPanelSelected + 1
+                    With PanelOptionPreview(m)
+                        .PN(currentItemcount) = cPanel(curPanelCol).PartNumber
+                        .Side(currentItemcount) = " "
+                        ' Frame rows get levels 11 to 13, so panel 0 gives 11 and panel 2
+                        ' gives 13. Tile rows use the tile's own Level.
+                        .IndexLevel(currentItemcount) = curPanelCol + indexPanelSelected + 1
 
-                            Dim intFrameLevelShow As Integer, col As Integer, intCountOptionONs As Integer
-                            intFrameLevelShow = cPanel(curPanelCol).GTable_Counter
-                            For j = 1 To intFrameLevelShow
-                                intCountOptionONs = cPanel(curPanelCol).FrameON_Level(j)
+                        Dim intFrameLevelShow As Integer, col As Integer, intCountOptionONs As Integer
+                        intFrameLevelShow = cPanel(curPanelCol).GTable_Counter
+                        For j = 1 To intFrameLevelShow
+                            intCountOptionONs = cPanel(curPanelCol).FrameON_Level(j)
 
-                                For col = 1 To intCountOptionONs
-                                    ' Blank frame option codes are skipped, and their descriptions
-                                    ' and labels are skipped with them, so the three newline lists
-                                    ' stay line for line aligned.
-                                    If cPanel(curPanelCol).sifData.ONs(j, col) <> "" Then
-                                        ' A freshly grown slot is Nothing, which compares equal to
-                                        ' "", so the first value is stored without a leading
-                                        ' newline.
-                                        Dim firstOption As Boolean = (.OC(currentItemcount) = "")
-                                        If firstOption Then
-                                            .OC(currentItemcount) = cPanel(curPanelCol).sifData.ONs(j, col)
-                                        Else
-                                            .OC(currentItemcount) &= Environment.NewLine & cPanel(curPanelCol).sifData.ONs(j, col)
-                                        End If
-                                        If firstOption Then
-                                            .OD(currentItemcount) = cPanel(curPanelCol).sifData.ODs(j, col)
-                                        Else
-                                            .OD(currentItemcount) &= Environment.NewLine & cPanel(curPanelCol).sifData.ODs(j, col)
-                                        End If
-
-                                        If firstOption Then
-                                            .UL(currentItemcount) = cPanel(curPanelCol).sifData.OLs(j, col)
-                                        Else
-                                            .UL(currentItemcount) &= Environment.NewLine & cPanel(curPanelCol).sifData.OLs(j, col)
-                                        End If
+                            For col = 1 To intCountOptionONs
+                                ' Blank frame option codes are skipped, and their descriptions
+                                ' and labels are skipped with them, so the three newline lists
+                                ' stay line for line aligned.
+                                If cPanel(curPanelCol).sifData.ONs(j, col) <> "" Then
+                                    ' A freshly grown slot is Nothing, which compares equal to
+                                    ' "", so the first value is stored without a leading
+                                    ' newline.
+                                    Dim firstOption As Boolean = (.OC(currentItemcount) = "")
+                                    If firstOption Then
+                                        .OC(currentItemcount) = cPanel(curPanelCol).sifData.ONs(j, col)
+                                    Else
+                                        .OC(currentItemcount) &= Environment.NewLine & cPanel(curPanelCol).sifData.ONs(j, col)
                                     End If
-                                Next
-                            Next
-                        End With
-                    End If
-                End If
-            Next curPanelCol
+                                    If firstOption Then
+                                        .OD(currentItemcount) = cPanel(curPanelCol).sifData.ODs(j, col)
+                                    Else
+                                        .OD(currentItemcount) &= Environment.NewLine & cPanel(curPanelCol).sifData.ODs(j, col)
+                                    End If
 
-            Dim indexTileSelected As Integer
-
-            Dim i As Integer
-            Dim curTile As CAPPAD
-            For indexTileSelected = 0 To 19
-                curTile = cTile(indexTileSelected)
-
-                If curTile.Placed Then
-
-                    If curTile.GTable_Counter > 0 Then
-                        currentItemcount += 1
-                        ReDim Preserve PanelOptionPreview(m).PN(currentItemcount)
-                        ReDim Preserve PanelOptionPreview(m).OC(currentItemcount)
-                        ReDim Preserve PanelOptionPreview(m).OD(currentItemcount)
-                        ReDim Preserve PanelOptionPreview(m).UL(currentItemcount)
-                        ReDim Preserve PanelOptionPreview(m).Side(currentItemcount)
-                        ReDim Preserve PanelOptionPreview(m).IndexLevel(currentItemcount)
-
-                        PanelOptionPreview(m).PN(currentItemcount) = curTile.PartNumber
-                        PanelOptionPreview(m).Side(currentItemcount) = ConvertTileLocation_Str(curTile.PanelLocation)
-                        PanelOptionPreview(m).IndexLevel(currentItemcount) = curTile.Level
-
-
-                        Dim intTileLevelShow As Integer, intCountOptionTileONs As Integer
-                        intTileLevelShow = curTile.GTable_Counter
-                        For j = 1 To intTileLevelShow
-                            intCountOptionTileONs = curTile.TileON_Level(j)
-
-                            ' Tile options are appended without a blank check, so every option
-                            ' counted by TileON_Level adds a line to all three lists.
-                            For i = 1 To intCountOptionTileONs
-                                Dim firstOption As Boolean = (PanelOptionPreview(m).OC(currentItemcount) = "")
-                                If firstOption Then
-                                    PanelOptionPreview(m).OC(currentItemcount) = curTile.sifData.ONs(j, i)
-                                Else
-                                    PanelOptionPreview(m).OC(currentItemcount) &= Environment.NewLine & curTile.sifData.ONs(j, i)
-                                End If
-                                If firstOption Then
-                                    PanelOptionPreview(m).OD(currentItemcount) = curTile.sifData.ODs(j, i)
-                                Else
-                                    PanelOptionPreview(m).OD(currentItemcount) &= Environment.NewLine & curTile.sifData.ODs(j, i)
-                                End If
-
-                                If firstOption Then
-                                    PanelOptionPreview(m).UL(currentItemcount) = curTile.sifData.OLs(j, i)
-                                Else
-                                    PanelOptionPreview(m).UL(currentItemcount) &= Environment.NewLine & curTile.sifData.OLs(j, i)
+                                    If firstOption Then
+                                        .UL(currentItemcount) = cPanel(curPanelCol).sifData.OLs(j, col)
+                                    Else
+                                        .UL(currentItemcount) &= Environment.NewLine & cPanel(curPanelCol).sifData.OLs(j, col)
+                                    End If
                                 End If
                             Next
                         Next
-
-                    End If
+                    End With
                 End If
-                curTile = Nothing
-            Next indexTileSelected
+            End If
+        Next curPanelCol
 
-        End If
+        Dim indexTileSelected As Integer
+
+        Dim i As Integer
+        Dim curTile As CAPPAD
+        For indexTileSelected = 0 To 19
+            curTile = cTile(indexTileSelected)
+
+            If curTile.Placed Then
+
+                If curTile.GTable_Counter > 0 Then
+                    currentItemcount += 1
+                    ReDim Preserve PanelOptionPreview(m).PN(currentItemcount)
+                    ReDim Preserve PanelOptionPreview(m).OC(currentItemcount)
+                    ReDim Preserve PanelOptionPreview(m).OD(currentItemcount)
+                    ReDim Preserve PanelOptionPreview(m).UL(currentItemcount)
+                    ReDim Preserve PanelOptionPreview(m).Side(currentItemcount)
+                    ReDim Preserve PanelOptionPreview(m).IndexLevel(currentItemcount)
+
+                    PanelOptionPreview(m).PN(currentItemcount) = curTile.PartNumber
+                    PanelOptionPreview(m).Side(currentItemcount) = ConvertTileLocation_Str(curTile.PanelLocation)
+                    PanelOptionPreview(m).IndexLevel(currentItemcount) = curTile.Level
+
+
+                    Dim intTileLevelShow As Integer, intCountOptionTileONs As Integer
+                    intTileLevelShow = curTile.GTable_Counter
+                    For j = 1 To intTileLevelShow
+                        intCountOptionTileONs = curTile.TileON_Level(j)
+
+                        ' Tile options are appended without a blank check, so every option
+                        ' counted by TileON_Level adds a line to all three lists.
+                        For i = 1 To intCountOptionTileONs
+                            Dim firstOption As Boolean = (PanelOptionPreview(m).OC(currentItemcount) = "")
+                            If firstOption Then
+                                PanelOptionPreview(m).OC(currentItemcount) = curTile.sifData.ONs(j, i)
+                            Else
+                                PanelOptionPreview(m).OC(currentItemcount) &= Environment.NewLine & curTile.sifData.ONs(j, i)
+                            End If
+                            If firstOption Then
+                                PanelOptionPreview(m).OD(currentItemcount) = curTile.sifData.ODs(j, i)
+                            Else
+                                PanelOptionPreview(m).OD(currentItemcount) &= Environment.NewLine & curTile.sifData.ODs(j, i)
+                            End If
+
+                            If firstOption Then
+                                PanelOptionPreview(m).UL(currentItemcount) = curTile.sifData.OLs(j, i)
+                            Else
+                                PanelOptionPreview(m).UL(currentItemcount) &= Environment.NewLine & curTile.sifData.OLs(j, i)
+                            End If
+                        Next
+                    Next
+
+                End If
+            End If
+            curTile = Nothing
+        Next indexTileSelected
 
         If currentItemcount >= 0 Then
             ' ItemCount holds the last row index, not the number of rows: two rows give 1. When no

@@ -94,6 +94,20 @@ Public Class PrintTests
                     End Sub)
     End Sub
 
+    ''' <summary>A frame without option groups (a catalog part that has none) leaves its tiles' options in the printout.</summary>
+    <Fact>
+    Public Sub AFrameWithoutOptionsKeepsItsTilesOptionsInThePreview()
+        Builder.Run(Sub(f)
+                        Click(f, "Ex_SSBaseFrame_8")
+                        DragTile(f, "Marker24", Slot(8))
+                        Dim tile As String = PlacedTiles().Single().PartNumber
+                        mDeclare.cPanel(0).FrameON_Counter = 0
+                        mDeclare.cPanel(0).GTable_Counter = 0
+                        Dim p As cPreviewPage = PreviewSaved(f, "85", mDeclare.strPathINI).Pages(0)
+                        Assert.Equal({(tile, "Out")}, p.Options.Select(Function(row) (row(0), row(1))))
+                    End Sub)
+    End Sub
+
     Private Shared Function Types(pick As Form) As CheckedListBox
         Return CType(pick.Controls("lstTypes"), CheckedListBox)
     End Function

@@ -21,6 +21,20 @@ Public Class PrintTests
                     End Sub)
     End Sub
 
+    ''' <summary>A frame without option groups (a catalog part that has none) leaves its tiles' options in the printout.</summary>
+    <Fact>
+    Public Sub AFrameWithoutOptionsKeepsItsTilesOptionsInThePreview()
+        Builder.Run(Sub(f)
+                        Base(f, "Ex_SSBaseFrame_4")
+                        DragTile(f, "Ex_Markboard_1", Slot(4))
+                        Dim tile As String = PlacedTiles().Single().PartNumber
+                        mDeclare.cPanel(0).FrameON_Counter = 0
+                        mDeclare.cPanel(0).GTable_Counter = 0
+                        Dim p As cPreviewPage = PreviewSaved(f, "66", mDeclare.strPathINI).Pages(0)
+                        Assert.Equal({(tile, "Out")}, p.Options.Select(Function(row) (row(0), row(1))))
+                    End Sub)
+    End Sub
+
     <Fact>
     Public Sub UnsavedTypeIsRefusedAndNothingPickedPrintsNothing()
         Builder.Run(Sub(f)
