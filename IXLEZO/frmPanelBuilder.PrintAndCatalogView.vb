@@ -21,10 +21,10 @@ Partial Public Class frmPanelBuilder
         Dim j As Integer = -1
         Dim MaxOptionNumber As Integer = 14
         Dim totalPanels As Integer = 10
+        ReDim Preserve PanelOptionPreview(m)
         ' With no frame options, one empty slot comes first. The frames and tiles with options follow it.
         If cPanel(0).FrameON_Counter <= 0 Then
             j += 1
-            ReDim Preserve PanelOptionPreview(m)
             ReDim Preserve PanelOptionPreview(m).PN(j)
             ReDim Preserve PanelOptionPreview(m).OC(j)
             ReDim Preserve PanelOptionPreview(m).OD(j)
@@ -32,7 +32,6 @@ Partial Public Class frmPanelBuilder
             ReDim Preserve PanelOptionPreview(m).Side(j)
             ReDim Preserve PanelOptionPreview(m).IndexLevel(j)
         End If
-        ReDim Preserve PanelOptionPreview(m)
         For i = 0 To 2
             If Outsidepanel(i).Visible Then
                 If cPanel(i).GTable_Counter > 0 Then

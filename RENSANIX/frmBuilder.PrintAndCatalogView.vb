@@ -17,14 +17,13 @@ Partial Public Class frmBuilder
         Dim indexPanelSelected As Integer = 10
         currentItemcount = -1
 
+        ' ReDim Preserve keeps the entries already built for earlier types while growing the array
+        ' to hold slot m.
+        ReDim Preserve PanelOptionPreview(m)
         ' With no frame options on, the entry gets a blank row at index 0, so the preview still has
         ' a row for this type. The frames and tiles with options follow it.
         If cPanel(0).FrameON_Counter <= 0 Then
             currentItemcount += 1
-            ' ReDim Preserve keeps the entries already built for earlier types while growing the
-            ' array to hold slot m.
-            ReDim Preserve PanelOptionPreview(m)
-
             ReDim Preserve PanelOptionPreview(m).PN(currentItemcount)
             ReDim Preserve PanelOptionPreview(m).OC(currentItemcount)
             ReDim Preserve PanelOptionPreview(m).OD(currentItemcount)
@@ -33,7 +32,6 @@ Partial Public Class frmBuilder
             ReDim Preserve PanelOptionPreview(m).IndexLevel(currentItemcount)
 
         End If
-        ReDim Preserve PanelOptionPreview(m)
         For curPanelCol = 0 To 2
             If Outsidepanel(curPanelCol).Visible Then
                 If cPanel(curPanelCol).GTable_Counter > 0 Then
